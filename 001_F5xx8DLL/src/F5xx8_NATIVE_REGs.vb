@@ -1,0 +1,3 @@
+Partial Public Class F5xx8
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents txtSensorSlopePDetH1 As TextBox
+    Friend WithEvents txtSensorSlopePDetH2 As TextBox
+    Friend WithEvents txtSensorSlopePDetH3 As TextBox
+    Friend WithEvents txtSensorSlopePDetH4 As TextBox
+    Friend WithEvents txtSensorSlopePDetV1 As TextBox
+    Friend WithEvents txtSensorSlopePDetV2 As TextBox
+    Friend WithEvents txtSensorSlopePDetV3 As TextBox
+    Friend WithEvents txtSensorSlopePDetV4 As TextBox
+    Friend WithEvents txtSensorOffsetPDetH2 As TextBox
+    Friend WithEvents txtSensorOffsetPDetH1 As TextBox
+    Friend WithEvents txtSensorOffsetPDetH3 As TextBox
+    Friend WithEvents txtSensorOffsetPDetH4 As TextBox
+    Friend WithEvents txtSensorOffsetPDetV1 As TextBox
+    Friend WithEvents txtSensorOffsetPDetV2 As TextBox
+    Friend WithEvents txtSensorOffsetPDetV3 As TextBox
+    Friend WithEvents txtSensorOffsetPDetV4 As TextBox
+    Friend WithEvents txtSensorCalValPDetH3 As TextBox
+    Friend WithEvents txtSensorCalValPDetH2 As TextBox
+    Friend WithEvents txtSensorCalValPDetH4 As TextBox
+    Friend WithEvents txtSensorCalValPDetV1 As TextBox
+    Friend WithEvents txtSensorCalValPDetV2 As TextBox
+    Friend WithEvents txtSensorCalValPDetV3 As TextBox
+    Friend WithEvents txtSensorCalValPDetV4 As TextBox
+    Friend WithEvents Label37 As Label
+    Friend WithEvents txtSensorDigValPDetH1 As TextBox
+    Friend WithEvents txtSensorDigValPDetH2 As TextBox
+    Friend WithEvents txtSensorDigValPDetH3 As TextBox
+    Friend WithEvents txtSensorDigValPDetH4 As TextBox
+    Friend WithEvents txtSensorDigValPDetV1 As TextBox
+    Friend WithEvents txtSensorDigValPDetV2 As TextBox
+    Friend WithEvents txtSensorDigValPDetV3 As TextBox
+    Friend WithEvents txtSensorDigValPDetV4 As TextBox
+    Friend WithEvents btnSensorMeasPdetGroupH As Button
+    Friend WithEvents Label115 As Label
+    Friend WithEvents Label117 As Label
+    Friend WithEvents Label118 As Label
+    Friend WithEvents Label119 As Label
+    Friend WithEvents Label120 As Label
+    Friend WithEvents Label121 As Label
+    Friend WithEvents Label122 As Label
+    Friend WithEvents Label123 As Label
+    Friend WithEvents Label124 As Label
+    Friend WithEvents btnSensorMeasPdetGroupV As Button
+    Friend WithEvents tabPageSensorTemp As TabPage
+End Class

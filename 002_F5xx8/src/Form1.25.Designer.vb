@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TableLayoutPanel42 As TableLayoutPanel
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label116 As Label
+    Friend WithEvents Label138 As Label
+    Friend WithEvents Label476 As Label
+    Friend WithEvents Label477 As Label
+    Friend WithEvents Label478 As Label
+    Friend WithEvents btnSensorMeasTempH1 As Button
+    Friend WithEvents btnSensorMeasTempH2 As Button
+    Friend WithEvents btnSensorMeasTempH3 As Button
+    Friend WithEvents btnSensorMeasTempH4 As Button
+    Friend WithEvents btnSensorMeasTempV1 As Button
+    Friend WithEvents btnSensorMeasTempV2 As Button
+    Friend WithEvents btnSensorMeasTempV3 As Button
+    Friend WithEvents btnSensorMeasTempV4 As Button
+    Friend WithEvents Label479 As Label
+    Friend WithEvents Label480 As Label
+    Friend WithEvents Label481 As Label
+    Friend WithEvents Label482 As Label
+    Friend WithEvents Label483 As Label
+    Friend WithEvents Label484 As Label
+    Friend WithEvents Label485 As Label
+    Friend WithEvents txtSensorSlopeTempH1 As TextBox
+    Friend WithEvents txtSensorSlopeTempH2 As TextBox
+    Friend WithEvents txtSensorSlopeTempH3 As TextBox
+    Friend WithEvents txtSensorSlopeTempH4 As TextBox
+    Friend WithEvents txtSensorSlopeTempV1 As TextBox
+    Friend WithEvents txtSensorSlopeTempV2 As TextBox
+    Friend WithEvents txtSensorSlopeTempV3 As TextBox
+    Friend WithEvents txtSensorSlopeTempCore As TextBox
+    Friend WithEvents txtSensorOffsetTempH2 As TextBox
+    Friend WithEvents txtSensorOffsetTempH1 As TextBox
+    Friend WithEvents txtSensorOffsetTempH3 As TextBox
+    Friend WithEvents txtSensorOffsetTempH4 As TextBox
+    Friend WithEvents txtSensorOffsetTempV1 As TextBox
+    Friend WithEvents txtSensorOffsetTempV2 As TextBox
+    Friend WithEvents txtSensorOffsetTempV3 As TextBox
+    Friend WithEvents txtSensorValTempH1 As TextBox
+    Friend WithEvents txtSensorOffsetTempCore As TextBox
+    Friend WithEvents txtSensorValTempH3 As TextBox
+    Friend WithEvents txtSensorValTempH2 As TextBox
+    Friend WithEvents txtSensorValTempH4 As TextBox
+    Friend WithEvents txtSensorValTempV1 As TextBox
+    Friend WithEvents txtSensorValTempV2 As TextBox
+    Friend WithEvents txtSensorValTempV3 As TextBox
+End Class
