@@ -927,6 +927,7 @@ Partial Public Class F5xx8
 
 #Region "Setters and attributes for the cal_tool_modules"
     Private _RegPropertyNames As List(Of String)
+    Private _FieldPropertyNames As List(Of String)
     ''' <summary>
     ''' ReadOnly stops callers from replacing the list, but it does not stop them from changing it.
     ''' The getter returns the list itself, so Add, Remove or Clear by a caller changes the names

@@ -57,6 +57,12 @@ Partial Public Class F5xx8
     ''' <para>             <code>If using COMMAND = 0x2 Modify Current address (Global) - subarray 1-3</code></para>
     '''</remarks>
 
+    Overridable Sub WriteRegister(ByVal registerAddress As UInt32, ByVal value As UInt32,
+                        Optional ByVal rfLoad As RF_LOAD = RF_LOAD.REGISTER_IMMEDIATE,
+                        Optional ByVal ChipAddress As Byte = &HFF)
+        WriteRegister(registerAddress, New UInt32() {value}, rfLoad, ChipAddress)
+    End Sub
+
     Overridable Sub WriteRegister(ByVal registerAddress As UInt32, ByVal values() As UInt32,
                         Optional ByVal rfLoad As RF_LOAD = RF_LOAD.REGISTER_IMMEDIATE,
                         Optional ByVal ChipAddress As Byte = &HFF)

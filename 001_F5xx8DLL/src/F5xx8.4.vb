@@ -11,6 +11,7 @@ Partial Public Class F5xx8
    ''' <param name="IoLevelShifterConfiguration">FTDI GPIO level shifter IC configuration.</param>
    Public Sub New(ByRef ioConfiguration As MilaTia.FTDI_BOARD_CONFIGURATION, ByRef IoLevelShifterConfiguration As MilaTia.FTDI_BOARD_CONFIGURATION)
 
+      SetRegisterAddressesAndMasks()
       DefineTypes()
 
       setDefaultTxGainLut()

@@ -324,6 +324,7 @@ Partial Public Class F5xx8
     ''' costs one write each, plus one read each when READ_MODIFY_WRITE is on, rather than a single
     ''' combined access.
     ''' </summary>
+    <System.ComponentModel.DisplayName("SRAM_SEL - SRAM selection MUX")>
     Public Overridable Property SRAM_SEL() As UShort
         Get
             If IoInterface.IsOpen Then Read_BIST()
@@ -345,6 +346,7 @@ Partial Public Class F5xx8
     ''' SRAM_CRC belongs to the BIST register and can be written. CRC_RESULT further down is a
     ''' separate read-only register with its own read routine.
     ''' </summary>
+    <System.ComponentModel.DisplayName("SRAM_CRC - Cyclic redundancy check block input selection MUX")>
     Public Overridable Property SRAM_CRC() As UShort
         Get
             If IoInterface.IsOpen Then Read_BIST()
@@ -362,6 +364,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("SRAM_BIST - Built-in self-test block input selection MUX")>
     Public Overridable Property SRAM_BIST() As UShort
         Get
             If IoInterface.IsOpen Then Read_BIST()
@@ -379,6 +382,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("SRAM_INIT - Initializer block input selection MUX")>
     Public Overridable Property SRAM_INIT() As UShort
         Get
             If IoInterface.IsOpen Then Read_BIST()
@@ -421,6 +425,7 @@ Partial Public Class F5xx8
     ''' Write_ADC_SEL1. Setting each one separately means fifteen writes, and fifteen reads as well
     ''' with READ_MODIFY_WRITE on.
     ''' </summary>
+    <System.ComponentModel.DisplayName("EXT_7 - ADC_SEL7 External SP Enable")>
     Public Overridable Property EXT_7() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -438,6 +443,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("EXT_6 - ADC_SEL6 External SP Enable")>
     Public Overridable Property EXT_6() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -455,6 +461,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("EXT_5 - ADC_SEL5 External SP Enable")>
     Public Overridable Property EXT_5() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -472,6 +479,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("EXT_4 - ADC_SEL4 External SP Enable")>
     Public Overridable Property EXT_4() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -489,6 +497,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("EXT_3 - ADC_SEL3 External SP Enable")>
     Public Overridable Property EXT_3() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -506,6 +515,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("EXT_2 - ADC_SEL2 External SP Enable")>
     Public Overridable Property EXT_2() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -523,6 +533,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("EXT_1 - ADC_SEL1 External SP Enable")>
     Public Overridable Property EXT_1() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -540,6 +551,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_H4 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_H4() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -557,6 +569,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_H3 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_H3() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -574,6 +587,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_H2 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_H2() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -591,6 +605,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_H1 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_H1() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -608,6 +623,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_V4 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_V4() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -625,6 +641,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_V3 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_V3() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -642,6 +659,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_V2 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_V2() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -659,6 +677,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_V1 - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_V1() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -676,6 +695,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("TSENSE_CORE - ADC_SEL1 External SP Enable")>
     Public Overridable Property TSENSE_CORE() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL1()
@@ -701,6 +721,7 @@ Partial Public Class F5xx8
     ''' The sixteen ADC_SEL2 fields, PDREF_H4 through PD_V1, share Read_ADC_SEL2 and Write_ADC_SEL2,
     ''' with the same per-set cost as ADC_SEL1.
     ''' </summary>
+    <System.ComponentModel.DisplayName("PDREF_H4 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_H4() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -718,6 +739,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PDREF_H3 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_H3() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -735,6 +757,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PDREF_H2 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_H2() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -752,6 +775,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PDREF_H1 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_H1() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -769,6 +793,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PDREF_V4 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_V4() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -786,6 +811,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PDREF_V3 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_V3() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -803,6 +829,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PDREF_V2 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_V2() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -820,6 +847,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PDREF_V1 - ADC_SEL[15] PDREF SP Enable")>
     Public Overridable Property PDREF_V1() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -837,6 +865,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_H4 - ADC_SEL[7] PD_H4SP Enable")>
     Public Overridable Property PD_H4() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -854,6 +883,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_H3 - ADC_SEL[6] PD_H3SP Enable")>
     Public Overridable Property PD_H3() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -871,6 +901,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_H2 - ADC_SEL[7] PD_H2SP Enable")>
     Public Overridable Property PD_H2() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -888,6 +919,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_H1 - ADC_SEL[4] PD_H1SP Enable")>
     Public Overridable Property PD_H1() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -905,6 +937,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_V4 - ADC_SEL[3] PD_V4SP Enable")>
     Public Overridable Property PD_V4() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -922,6 +955,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_V3 - ADC_SEL[2] PD_V3SP Enable")>
     Public Overridable Property PD_V3() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -939,6 +973,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_V2 - ADC_SEL[1] PD_V2SP Enable")>
     Public Overridable Property PD_V2() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()
@@ -956,6 +991,7 @@ Partial Public Class F5xx8
         End Set
     End Property
 
+    <System.ComponentModel.DisplayName("PD_V1 - ADC_SEL[0] PD_V1SP Enable")>
     Public Overridable Property PD_V1() As UShort
         Get
             If IoInterface.IsOpen Then Read_ADC_SEL2()

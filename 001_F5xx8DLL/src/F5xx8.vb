@@ -278,7 +278,7 @@ Partial Public Class F5xx8
             Me._pvt_autoStoreSetValuesInLUT = value
         End Set
     End Property
-    Private _pvt_autoStoreSetValuesInLUT As Boolean
+    Private _pvt_autoStoreSetValuesInLUT As Boolean = True
 
     Public Property READ_MODIFY_WRITE() As Boolean
         Get

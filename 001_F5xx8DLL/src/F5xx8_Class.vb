@@ -55,259 +55,7 @@ Partial Public Class F5xx8
         ' Storing set values in the lookup table starts enabled.
         pvt_autoStoreSetValuesInLUT = True
         READ_MODIFY_WRITE = False
-        ' Addresses are assigned in alphabetical order of name, not by address. By number, the
-        ' layout starts with CTRL_CFG at 0, VLUT at 1 and HLUT at 2. Addresses 5 to 18 hold
-        ' MBIAS, the sensor, chip ID, BIST and CRC registers, ADC select and control, OTP and
-        ' PCM control, and the two spares. No name here maps to 3, 4, 19, 20, 43 to 47 or 59
-        ' to 63.
-        _REG_ADC_CLK_CTRL_ADDR = 14
-        _REG_ADC_CTRL_ADDR = 13
-        _REG_ADC_SEL1_ADDR = 11
-        _REG_ADC_SEL2_ADDR = 12
-        _REG_BIST_ADDR = 9
-        _REG_CHIP_ID_ADDR = 8
-        _REG_CRC_RESULT_ADDR = 10
-        _REG_CTRL_CFG_ADDR = 0
-        ' The ADC data registers run from 96 to 127 in order, so ADC_n sits at 95 + n. For
-        ' example, ADC_1 is at 96, ADC_10 at 105 and ADC_32 at 127. The lines are in
-        ' alphabetical name order, which is why 10 to 19 come before 2.
-        _REG_DATA_ADC_1_ADDR = 96
-        _REG_DATA_ADC_10_ADDR = 105
-        _REG_DATA_ADC_11_ADDR = 106
-        _REG_DATA_ADC_12_ADDR = 107
-        _REG_DATA_ADC_13_ADDR = 108
-        _REG_DATA_ADC_14_ADDR = 109
-        _REG_DATA_ADC_15_ADDR = 110
-        _REG_DATA_ADC_16_ADDR = 111
-        _REG_DATA_ADC_17_ADDR = 112
-        _REG_DATA_ADC_18_ADDR = 113
-        _REG_DATA_ADC_19_ADDR = 114
-        _REG_DATA_ADC_2_ADDR = 97
-        _REG_DATA_ADC_20_ADDR = 115
-        _REG_DATA_ADC_21_ADDR = 116
-        _REG_DATA_ADC_22_ADDR = 117
-        _REG_DATA_ADC_23_ADDR = 118
-        _REG_DATA_ADC_24_ADDR = 119
-        _REG_DATA_ADC_25_ADDR = 120
-        _REG_DATA_ADC_26_ADDR = 121
-        _REG_DATA_ADC_27_ADDR = 122
-        _REG_DATA_ADC_28_ADDR = 123
-        _REG_DATA_ADC_29_ADDR = 124
-        _REG_DATA_ADC_3_ADDR = 98
-        _REG_DATA_ADC_30_ADDR = 125
-        _REG_DATA_ADC_31_ADDR = 126
-        _REG_DATA_ADC_32_ADDR = 127
-        _REG_DATA_ADC_4_ADDR = 99
-        _REG_DATA_ADC_5_ADDR = 100
-        _REG_DATA_ADC_6_ADDR = 101
-        _REG_DATA_ADC_7_ADDR = 102
-        _REG_DATA_ADC_8_ADDR = 103
-        _REG_DATA_ADC_9_ADDR = 104
-        ' The eight OTP data registers take 24 to 31 in order, so OTPn is at 23 + n. The three
-        ' PCM data registers sit just below them, at 21 to 23.
-        _REG_DATA_OTP1_ADDR = 24
-        _REG_DATA_OTP2_ADDR = 25
-        _REG_DATA_OTP3_ADDR = 26
-        _REG_DATA_OTP4_ADDR = 27
-        _REG_DATA_OTP5_ADDR = 28
-        _REG_DATA_OTP6_ADDR = 29
-        _REG_DATA_OTP7_ADDR = 30
-        _REG_DATA_OTP8_ADDR = 31
-        _REG_DATA_PCM1_ADDR = 21
-        _REG_DATA_PCM2_ADDR = 22
-        _REG_DATA_PCM3_ADDR = 23
-        ' The H block mirrors the V block 16 addresses higher. ENV is at 32 and ENH at 48,
-        ' RXV_LNA at 33 and RXH_LNA at 49, TXV_PA at 37 and TXH_PA at 53, and PDETV at 42 and
-        ' PDETH at 58. Changing an address on one side without the matching one on the other
-        ' breaks that pairing.
-        _REG_ENH_ADDR = 48
-        _REG_ENV_ADDR = 32
-        _REG_HLUT_ADDR = 2
-        _REG_MBIAS_ADDR = 5
-        _REG_OTP_CTRL_ADDR = 15
-        _REG_PCM_CTRL_ADDR = 16
-        _REG_PDETH_ADDR = 58
-        _REG_PDETV_ADDR = 42
-        ' The per-channel registers interleave by channel. For V channel n (1 to 4), RXV_SET
-        ' is at 60 + 4n, TXV_SET at 61 + 4n, RXV_BIAS at 62 + 4n and TXV_BIAS at 63 + 4n, so
-        ' channel 1 uses 64 to 67 and channel 4 uses 76 to 79. The H channels follow the same
-        ' pattern 16 higher: RXH_SET_1 is at 80 and TXH_BIAS_4 is at 95. Adding or moving one
-        ' of these addresses means keeping that stride of 4 per channel.
-        _REG_RXH_BIAS_1_ADDR = 82
-        _REG_RXH_BIAS_2_ADDR = 86
-        _REG_RXH_BIAS_3_ADDR = 90
-        _REG_RXH_BIAS_4_ADDR = 94
-        _REG_RXH_LNA_ADDR = 49
-        _REG_RXH_PS_VGA_ADDR = 50
-        _REG_RXH_SET_1_ADDR = 80
-        _REG_RXH_SET_2_ADDR = 84
-        _REG_RXH_SET_3_ADDR = 88
-        _REG_RXH_SET_4_ADDR = 92
-        _REG_RXH_SPARE1_ADDR = 51
-        _REG_RXH_SPARE2_ADDR = 52
-        _REG_RXV_BIAS_1_ADDR = 66
-        _REG_RXV_BIAS_2_ADDR = 70
-        _REG_RXV_BIAS_3_ADDR = 74
-        _REG_RXV_BIAS_4_ADDR = 78
-        _REG_RXV_LNA_ADDR = 33
-        _REG_RXV_PS_VGA_ADDR = 34
-        _REG_RXV_SET_1_ADDR = 64
-        _REG_RXV_SET_2_ADDR = 68
-        _REG_RXV_SET_3_ADDR = 72
-        _REG_RXV_SET_4_ADDR = 76
-        _REG_RXV_SPARE1_ADDR = 35
-        _REG_RXV_SPARE2_ADDR = 36
-        _REG_SENS_CTRL_ADDR = 7
-        _REG_SENS_EN_ADDR = 6
-        _REG_SPARE1_ADDR = 17
-        _REG_SPARE2_ADDR = 18
-        _REG_TXH_BIAS_1_ADDR = 83
-        _REG_TXH_BIAS_2_ADDR = 87
-        _REG_TXH_BIAS_3_ADDR = 91
-        _REG_TXH_BIAS_4_ADDR = 95
-        _REG_TXH_DRV_ADDR = 54
-        _REG_TXH_PA_ADDR = 53
-        _REG_TXH_PS_VGA_ADDR = 55
-        _REG_TXH_SET_1_ADDR = 81
-        _REG_TXH_SET_2_ADDR = 85
-        _REG_TXH_SET_3_ADDR = 89
-        _REG_TXH_SET_4_ADDR = 93
-        _REG_TXH_SPARE1_ADDR = 56
-        _REG_TXH_SPARE2_ADDR = 57
-        _REG_TXV_BIAS_1_ADDR = 67
-        _REG_TXV_BIAS_2_ADDR = 71
-        _REG_TXV_BIAS_3_ADDR = 75
-        _REG_TXV_BIAS_4_ADDR = 79
-        _REG_TXV_DRV_ADDR = 38
-        _REG_TXV_PA_ADDR = 37
-        _REG_TXV_PS_VGA_ADDR = 39
-        _REG_TXV_SET_1_ADDR = 65
-        _REG_TXV_SET_2_ADDR = 69
-        _REG_TXV_SET_3_ADDR = 73
-        _REG_TXV_SET_4_ADDR = 77
-        _REG_TXV_SPARE1_ADDR = 40
-        _REG_TXV_SPARE2_ADDR = 41
-        _REG_VLUT_ADDR = 1
-        ' Each mask is a UInteger, given by the UI suffix. &HFFFF sets all 16 bits of a
-        ' register value.
-        _REG_ADC_CLK_CTRL_READ_COMP_MASK = &HFFFFUI
-        _REG_ADC_CTRL_READ_COMP_MASK = &HFFFFUI
-        _REG_ADC_SEL1_READ_COMP_MASK = &HFFFFUI
-        _REG_ADC_SEL2_READ_COMP_MASK = &HFFFFUI
-        _REG_BIST_READ_COMP_MASK = &HFFFFUI
-        _REG_CHIP_ID_READ_COMP_MASK = &HFFFFUI
-        _REG_CRC_RESULT_READ_COMP_MASK = &HFFFFUI
-        ' &HBFF is 0000 1011 1111 1111 in binary. Bits 0 to 9 and bit 11 are set; bit 10 and
-        ' bits 12 to 15 are clear. Every other mask in this constructor is &HFFFF, so CTRL_CFG
-        ' is the only register whose compare mask leaves bits out. Changing it to &HFFFF would
-        ' bring those five bits into the comparison.
-        _REG_CTRL_CFG_READ_COMP_MASK = &HBFFUI
-        _REG_DATA_ADC_1_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_10_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_11_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_12_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_13_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_14_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_15_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_16_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_17_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_18_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_19_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_2_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_20_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_21_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_22_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_23_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_24_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_25_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_26_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_27_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_28_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_29_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_3_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_30_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_31_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_32_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_4_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_5_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_6_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_7_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_8_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_ADC_9_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP1_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP2_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP3_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP4_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP5_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP6_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP7_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_OTP8_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_PCM1_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_PCM2_READ_COMP_MASK = &HFFFFUI
-        _REG_DATA_PCM3_READ_COMP_MASK = &HFFFFUI
-        _REG_ENH_READ_COMP_MASK = &HFFFFUI
-        _REG_ENV_READ_COMP_MASK = &HFFFFUI
-        _REG_HLUT_READ_COMP_MASK = &HFFFFUI
-        _REG_MBIAS_READ_COMP_MASK = &HFFFFUI
-        _REG_OTP_CTRL_READ_COMP_MASK = &HFFFFUI
-        _REG_PCM_CTRL_READ_COMP_MASK = &HFFFFUI
-        _REG_PDETH_READ_COMP_MASK = &HFFFFUI
-        _REG_PDETV_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_BIAS_1_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_BIAS_2_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_BIAS_3_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_BIAS_4_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_LNA_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_PS_VGA_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_SET_1_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_SET_2_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_SET_3_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_SET_4_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_SPARE1_READ_COMP_MASK = &HFFFFUI
-        _REG_RXH_SPARE2_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_BIAS_1_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_BIAS_2_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_BIAS_3_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_BIAS_4_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_LNA_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_PS_VGA_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_SET_1_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_SET_2_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_SET_3_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_SET_4_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_SPARE1_READ_COMP_MASK = &HFFFFUI
-        _REG_RXV_SPARE2_READ_COMP_MASK = &HFFFFUI
-        _REG_SENS_CTRL_READ_COMP_MASK = &HFFFFUI
-        _REG_SENS_EN_READ_COMP_MASK = &HFFFFUI
-        _REG_SPARE1_READ_COMP_MASK = &HFFFFUI
-        _REG_SPARE2_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_BIAS_1_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_BIAS_2_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_BIAS_3_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_BIAS_4_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_DRV_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_PA_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_PS_VGA_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_SET_1_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_SET_2_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_SET_3_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_SET_4_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_SPARE1_READ_COMP_MASK = &HFFFFUI
-        _REG_TXH_SPARE2_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_BIAS_1_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_BIAS_2_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_BIAS_3_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_BIAS_4_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_DRV_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_PA_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_PS_VGA_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_SET_1_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_SET_2_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_SET_3_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_SET_4_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_SPARE1_READ_COMP_MASK = &HFFFFUI
-        _REG_TXV_SPARE2_READ_COMP_MASK = &HFFFFUI
-        _REG_VLUT_READ_COMP_MASK = &HFFFFUI
+        SetRegisterAddressesAndMasks()
         ' F5268_2P5 is the only device variant set in this constructor.
         pvt_device = F5xx8_DLL.DEVICE.F5268_2P5
         ' The read, write and clock frequencies are given in MHz, so 1.0 means 1 MHz, or
@@ -876,6 +624,265 @@ Partial Public Class F5xx8
 
         'Set the default value of each variable.
         SetDefaultValue()
+    End Sub
+
+    ''' <summary>
+    ''' Gives every register address and read-compare mask its value. Every constructor calls it.
+    ''' </summary>
+    Private Sub SetRegisterAddressesAndMasks()
+        ' Addresses are assigned in alphabetical order of name, not by address. By number, the
+        ' layout starts with CTRL_CFG at 0, VLUT at 1 and HLUT at 2. Addresses 5 to 18 hold
+        ' MBIAS, the sensor, chip ID, BIST and CRC registers, ADC select and control, OTP and
+        ' PCM control, and the two spares. No name here maps to 3, 4, 19, 20, 43 to 47 or 59
+        ' to 63.
+        _REG_ADC_CLK_CTRL_ADDR = 14
+        _REG_ADC_CTRL_ADDR = 13
+        _REG_ADC_SEL1_ADDR = 11
+        _REG_ADC_SEL2_ADDR = 12
+        _REG_BIST_ADDR = 9
+        _REG_CHIP_ID_ADDR = 8
+        _REG_CRC_RESULT_ADDR = 10
+        _REG_CTRL_CFG_ADDR = 0
+        ' The ADC data registers run from 96 to 127 in order, so ADC_n sits at 95 + n. For
+        ' example, ADC_1 is at 96, ADC_10 at 105 and ADC_32 at 127. The lines are in
+        ' alphabetical name order, which is why 10 to 19 come before 2.
+        _REG_DATA_ADC_1_ADDR = 96
+        _REG_DATA_ADC_10_ADDR = 105
+        _REG_DATA_ADC_11_ADDR = 106
+        _REG_DATA_ADC_12_ADDR = 107
+        _REG_DATA_ADC_13_ADDR = 108
+        _REG_DATA_ADC_14_ADDR = 109
+        _REG_DATA_ADC_15_ADDR = 110
+        _REG_DATA_ADC_16_ADDR = 111
+        _REG_DATA_ADC_17_ADDR = 112
+        _REG_DATA_ADC_18_ADDR = 113
+        _REG_DATA_ADC_19_ADDR = 114
+        _REG_DATA_ADC_2_ADDR = 97
+        _REG_DATA_ADC_20_ADDR = 115
+        _REG_DATA_ADC_21_ADDR = 116
+        _REG_DATA_ADC_22_ADDR = 117
+        _REG_DATA_ADC_23_ADDR = 118
+        _REG_DATA_ADC_24_ADDR = 119
+        _REG_DATA_ADC_25_ADDR = 120
+        _REG_DATA_ADC_26_ADDR = 121
+        _REG_DATA_ADC_27_ADDR = 122
+        _REG_DATA_ADC_28_ADDR = 123
+        _REG_DATA_ADC_29_ADDR = 124
+        _REG_DATA_ADC_3_ADDR = 98
+        _REG_DATA_ADC_30_ADDR = 125
+        _REG_DATA_ADC_31_ADDR = 126
+        _REG_DATA_ADC_32_ADDR = 127
+        _REG_DATA_ADC_4_ADDR = 99
+        _REG_DATA_ADC_5_ADDR = 100
+        _REG_DATA_ADC_6_ADDR = 101
+        _REG_DATA_ADC_7_ADDR = 102
+        _REG_DATA_ADC_8_ADDR = 103
+        _REG_DATA_ADC_9_ADDR = 104
+        ' The eight OTP data registers take 24 to 31 in order, so OTPn is at 23 + n. The three
+        ' PCM data registers sit just below them, at 21 to 23.
+        _REG_DATA_OTP1_ADDR = 24
+        _REG_DATA_OTP2_ADDR = 25
+        _REG_DATA_OTP3_ADDR = 26
+        _REG_DATA_OTP4_ADDR = 27
+        _REG_DATA_OTP5_ADDR = 28
+        _REG_DATA_OTP6_ADDR = 29
+        _REG_DATA_OTP7_ADDR = 30
+        _REG_DATA_OTP8_ADDR = 31
+        _REG_DATA_PCM1_ADDR = 21
+        _REG_DATA_PCM2_ADDR = 22
+        _REG_DATA_PCM3_ADDR = 23
+        ' The H block mirrors the V block 16 addresses higher. ENV is at 32 and ENH at 48,
+        ' RXV_LNA at 33 and RXH_LNA at 49, TXV_PA at 37 and TXH_PA at 53, and PDETV at 42 and
+        ' PDETH at 58. Changing an address on one side without the matching one on the other
+        ' breaks that pairing.
+        _REG_ENH_ADDR = 48
+        _REG_ENV_ADDR = 32
+        _REG_HLUT_ADDR = 2
+        _REG_MBIAS_ADDR = 5
+        _REG_OTP_CTRL_ADDR = 15
+        _REG_PCM_CTRL_ADDR = 16
+        _REG_PDETH_ADDR = 58
+        _REG_PDETV_ADDR = 42
+        ' The per-channel registers interleave by channel. For V channel n (1 to 4), RXV_SET
+        ' is at 60 + 4n, TXV_SET at 61 + 4n, RXV_BIAS at 62 + 4n and TXV_BIAS at 63 + 4n, so
+        ' channel 1 uses 64 to 67 and channel 4 uses 76 to 79. The H channels follow the same
+        ' pattern 16 higher: RXH_SET_1 is at 80 and TXH_BIAS_4 is at 95. Adding or moving one
+        ' of these addresses means keeping that stride of 4 per channel.
+        _REG_RXH_BIAS_1_ADDR = 82
+        _REG_RXH_BIAS_2_ADDR = 86
+        _REG_RXH_BIAS_3_ADDR = 90
+        _REG_RXH_BIAS_4_ADDR = 94
+        _REG_RXH_LNA_ADDR = 49
+        _REG_RXH_PS_VGA_ADDR = 50
+        _REG_RXH_SET_1_ADDR = 80
+        _REG_RXH_SET_2_ADDR = 84
+        _REG_RXH_SET_3_ADDR = 88
+        _REG_RXH_SET_4_ADDR = 92
+        _REG_RXH_SPARE1_ADDR = 51
+        _REG_RXH_SPARE2_ADDR = 52
+        _REG_RXV_BIAS_1_ADDR = 66
+        _REG_RXV_BIAS_2_ADDR = 70
+        _REG_RXV_BIAS_3_ADDR = 74
+        _REG_RXV_BIAS_4_ADDR = 78
+        _REG_RXV_LNA_ADDR = 33
+        _REG_RXV_PS_VGA_ADDR = 34
+        _REG_RXV_SET_1_ADDR = 64
+        _REG_RXV_SET_2_ADDR = 68
+        _REG_RXV_SET_3_ADDR = 72
+        _REG_RXV_SET_4_ADDR = 76
+        _REG_RXV_SPARE1_ADDR = 35
+        _REG_RXV_SPARE2_ADDR = 36
+        _REG_SENS_CTRL_ADDR = 7
+        _REG_SENS_EN_ADDR = 6
+        _REG_SPARE1_ADDR = 17
+        _REG_SPARE2_ADDR = 18
+        _REG_TXH_BIAS_1_ADDR = 83
+        _REG_TXH_BIAS_2_ADDR = 87
+        _REG_TXH_BIAS_3_ADDR = 91
+        _REG_TXH_BIAS_4_ADDR = 95
+        _REG_TXH_DRV_ADDR = 54
+        _REG_TXH_PA_ADDR = 53
+        _REG_TXH_PS_VGA_ADDR = 55
+        _REG_TXH_SET_1_ADDR = 81
+        _REG_TXH_SET_2_ADDR = 85
+        _REG_TXH_SET_3_ADDR = 89
+        _REG_TXH_SET_4_ADDR = 93
+        _REG_TXH_SPARE1_ADDR = 56
+        _REG_TXH_SPARE2_ADDR = 57
+        _REG_TXV_BIAS_1_ADDR = 67
+        _REG_TXV_BIAS_2_ADDR = 71
+        _REG_TXV_BIAS_3_ADDR = 75
+        _REG_TXV_BIAS_4_ADDR = 79
+        _REG_TXV_DRV_ADDR = 38
+        _REG_TXV_PA_ADDR = 37
+        _REG_TXV_PS_VGA_ADDR = 39
+        _REG_TXV_SET_1_ADDR = 65
+        _REG_TXV_SET_2_ADDR = 69
+        _REG_TXV_SET_3_ADDR = 73
+        _REG_TXV_SET_4_ADDR = 77
+        _REG_TXV_SPARE1_ADDR = 40
+        _REG_TXV_SPARE2_ADDR = 41
+        _REG_VLUT_ADDR = 1
+        ' Each mask is a UInteger, given by the UI suffix. &HFFFF sets all 16 bits of a
+        ' register value.
+        _REG_ADC_CLK_CTRL_READ_COMP_MASK = &HFFFFUI
+        _REG_ADC_CTRL_READ_COMP_MASK = &HFFFFUI
+        _REG_ADC_SEL1_READ_COMP_MASK = &HFFFFUI
+        _REG_ADC_SEL2_READ_COMP_MASK = &HFFFFUI
+        _REG_BIST_READ_COMP_MASK = &HFFFFUI
+        _REG_CHIP_ID_READ_COMP_MASK = &HFFFFUI
+        _REG_CRC_RESULT_READ_COMP_MASK = &HFFFFUI
+        ' &HBFF is 0000 1011 1111 1111 in binary. Bits 0 to 9 and bit 11 are set; bit 10 and
+        ' bits 12 to 15 are clear. Every other mask in this constructor is &HFFFF, so CTRL_CFG
+        ' is the only register whose compare mask leaves bits out. Changing it to &HFFFF would
+        ' bring those five bits into the comparison.
+        _REG_CTRL_CFG_READ_COMP_MASK = &HBFFUI
+        _REG_DATA_ADC_1_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_10_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_11_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_12_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_13_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_14_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_15_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_16_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_17_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_18_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_19_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_2_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_20_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_21_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_22_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_23_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_24_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_25_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_26_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_27_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_28_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_29_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_3_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_30_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_31_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_32_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_4_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_5_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_6_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_7_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_8_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_ADC_9_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP1_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP2_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP3_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP4_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP5_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP6_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP7_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_OTP8_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_PCM1_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_PCM2_READ_COMP_MASK = &HFFFFUI
+        _REG_DATA_PCM3_READ_COMP_MASK = &HFFFFUI
+        _REG_ENH_READ_COMP_MASK = &HFFFFUI
+        _REG_ENV_READ_COMP_MASK = &HFFFFUI
+        _REG_HLUT_READ_COMP_MASK = &HFFFFUI
+        _REG_MBIAS_READ_COMP_MASK = &HFFFFUI
+        _REG_OTP_CTRL_READ_COMP_MASK = &HFFFFUI
+        _REG_PCM_CTRL_READ_COMP_MASK = &HFFFFUI
+        _REG_PDETH_READ_COMP_MASK = &HFFFFUI
+        _REG_PDETV_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_BIAS_1_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_BIAS_2_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_BIAS_3_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_BIAS_4_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_LNA_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_PS_VGA_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_SET_1_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_SET_2_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_SET_3_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_SET_4_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_SPARE1_READ_COMP_MASK = &HFFFFUI
+        _REG_RXH_SPARE2_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_BIAS_1_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_BIAS_2_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_BIAS_3_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_BIAS_4_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_LNA_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_PS_VGA_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_SET_1_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_SET_2_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_SET_3_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_SET_4_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_SPARE1_READ_COMP_MASK = &HFFFFUI
+        _REG_RXV_SPARE2_READ_COMP_MASK = &HFFFFUI
+        _REG_SENS_CTRL_READ_COMP_MASK = &HFFFFUI
+        _REG_SENS_EN_READ_COMP_MASK = &HFFFFUI
+        _REG_SPARE1_READ_COMP_MASK = &HFFFFUI
+        _REG_SPARE2_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_BIAS_1_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_BIAS_2_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_BIAS_3_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_BIAS_4_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_DRV_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_PA_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_PS_VGA_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_SET_1_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_SET_2_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_SET_3_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_SET_4_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_SPARE1_READ_COMP_MASK = &HFFFFUI
+        _REG_TXH_SPARE2_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_BIAS_1_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_BIAS_2_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_BIAS_3_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_BIAS_4_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_DRV_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_PA_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_PS_VGA_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_SET_1_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_SET_2_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_SET_3_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_SET_4_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_SPARE1_READ_COMP_MASK = &HFFFFUI
+        _REG_TXV_SPARE2_READ_COMP_MASK = &HFFFFUI
+        _REG_VLUT_READ_COMP_MASK = &HFFFFUI
     End Sub
 #End Region
 

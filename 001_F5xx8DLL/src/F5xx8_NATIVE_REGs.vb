@@ -1,3 +1,3 @@
 Partial Public Class F5xx8
-
+    Inherits SensorCalibration
 End Class

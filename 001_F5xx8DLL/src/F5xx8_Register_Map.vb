@@ -34,7 +34,7 @@ Partial Public Class F5xx8
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
     <XmlIgnore()>
-    Private pvt_TXV_GAIN_MODE_2 As UShort
+    Protected pvt_TXV_GAIN_MODE_2 As UShort
     ''' <summary>
     ''' Gain mode field of the channel 2 TXV_BIAS register. The header gives bits [1:0], so 0 to 3,
     ''' with 0 as most gain. The setter takes any UShort and checks no range. DefaultValue(0) lets
@@ -69,7 +69,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXV_CH_BIAS_2 As UShort
+    Protected pvt_TXV_CH_BIAS_2 As UShort
     ''' <summary>
     ''' Channel bias field of the channel 2 TXV_BIAS register. The header gives bits [3:2], so 0 to
     ''' 3.
@@ -91,7 +91,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RSV_TXV_BIAS_3 As UShort
+    Protected pvt_RSV_TXV_BIAS_3 As UShort
     ''' <summary>
     ''' Channel 3 field, kept under its name as it stands. No matching property is shown for channel
     ''' 2.
@@ -113,7 +113,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXV_GAIN_MODE_3 As UShort
+    Protected pvt_TXV_GAIN_MODE_3 As UShort
     ''' <summary>
     ''' Channel 3 gain mode, 0 to 3, with 0 as most gain.
     ''' </summary>
@@ -132,7 +132,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXV_CH_BIAS_3 As UShort
+    Protected pvt_TXV_CH_BIAS_3 As UShort
     ''' <summary>
     ''' Channel 3 channel bias, 0 to 3 per bits [3:2].
     ''' </summary>
@@ -151,7 +151,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RSV_TXV_BIAS_4 As UShort
+    Protected pvt_RSV_TXV_BIAS_4 As UShort
     ''' <summary>
     ''' Channel 4 field, kept under its name as it stands.
     ''' </summary>
@@ -170,7 +170,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXV_GAIN_MODE_4 As UShort
+    Protected pvt_TXV_GAIN_MODE_4 As UShort
     ''' <summary>
     ''' Channel 4 gain mode, 0 to 3, with 0 as most gain.
     ''' </summary>
@@ -189,7 +189,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXV_CH_BIAS_4 As UShort
+    Protected pvt_TXV_CH_BIAS_4 As UShort
     ''' <summary>
     ''' Channel 4 channel bias, 0 to 3 per bits [3:2].
     ''' </summary>
@@ -236,7 +236,7 @@ Partial Public Class F5xx8
     ' RXH_VGA_VALUE 2     [23:16]    0      RX high VGA gain value
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     <XmlIgnore()>
-    Private pvt_RXH_PHASE_CTRL_1 As UShort
+    Protected pvt_RXH_PHASE_CTRL_1 As UShort
     ''' <summary>
     ''' Phase field of the channel 1 RXH_SET register, bits [8:7]. Each step is 90 degrees: 0 is no
     ''' shift, 1 is 90, 2 is 180 and 3 is 270. For example, 3 gives 3 × 90 = 270 degrees. Values
@@ -261,7 +261,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_GAIN_CTRL_1 As UShort
+    Protected pvt_RXH_GAIN_CTRL_1 As UShort
     ''' <summary>
     ''' Gain field, bits [6:0]: 128 steps, so 0 to 127. The setter does not limit the value to 127.
     ''' </summary>
@@ -280,7 +280,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_VGA_LUT_VALUE_1 As UShort
+    Protected pvt_RXH_VGA_LUT_VALUE_1 As UShort
     ''' <summary>
     ''' The header gives bits [23:16] as the VGA gain in dB, signed. This property stores and
     ''' returns the raw UShort with no sign conversion.
@@ -303,7 +303,7 @@ Partial Public Class F5xx8
     End Property
 
     <XmlIgnore()>
-    Private pvt_RXH_PHASE_CTRL_2 As UShort
+    Protected pvt_RXH_PHASE_CTRL_2 As UShort
     ''' <summary>
     ''' Channel 2 phase: 0 to 3 in 90 degree steps.
     ''' </summary>
@@ -322,7 +322,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_GAIN_CTRL_2 As UShort
+    Protected pvt_RXH_GAIN_CTRL_2 As UShort
     ''' <summary>
     ''' Channel 2 gain, 0 to 127.
     ''' </summary>
@@ -341,7 +341,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_VGA_LUT_VALUE_2 As UShort
+    Protected pvt_RXH_VGA_LUT_VALUE_2 As UShort
     ''' <summary>
     ''' Channel 2 raw VGA value, with no sign conversion.
     ''' </summary>
@@ -361,7 +361,7 @@ Partial Public Class F5xx8
     End Property
 
     <XmlIgnore()>
-    Private pvt_RXH_PHASE_CTRL_3 As UShort
+    Protected pvt_RXH_PHASE_CTRL_3 As UShort
     ''' <summary>
     ''' Channel 3 phase: 0 to 3 in 90 degree steps. For example, 2 gives 180 degrees.
     ''' </summary>
@@ -380,7 +380,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_GAIN_CTRL_3 As UShort
+    Protected pvt_RXH_GAIN_CTRL_3 As UShort
     ''' <summary>
     ''' Channel 3 gain, 0 to 127.
     ''' </summary>
@@ -399,7 +399,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_VGA_LUT_VALUE_3 As UShort
+    Protected pvt_RXH_VGA_LUT_VALUE_3 As UShort
     ''' <summary>
     ''' Channel 3 raw VGA value, with no sign conversion.
     ''' </summary>
@@ -419,7 +419,7 @@ Partial Public Class F5xx8
     End Property
 
     <XmlIgnore()>
-    Private pvt_RXH_PHASE_CTRL_4 As UShort
+    Protected pvt_RXH_PHASE_CTRL_4 As UShort
     ''' <summary>
     ''' Channel 4 phase: 0 to 3 in 90 degree steps.
     ''' </summary>
@@ -438,7 +438,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_GAIN_CTRL_4 As UShort
+    Protected pvt_RXH_GAIN_CTRL_4 As UShort
     ''' <summary>
     ''' Channel 4 gain, 0 to 127.
     ''' </summary>
@@ -457,7 +457,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_VGA_LUT_VALUE_4 As UShort
+    Protected pvt_RXH_VGA_LUT_VALUE_4 As UShort
     ''' <summary>
     ''' Channel 4 raw VGA value, with no sign conversion.
     ''' </summary>
@@ -505,7 +505,7 @@ Partial Public Class F5xx8
     ' TXH_PHASE_CTRL_1  0      [8:7]    0      TX high phase control
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     <XmlIgnore()>
-    Private pvt_TXH_PHASE_CTRL_1 As UShort
+    Protected pvt_TXH_PHASE_CTRL_1 As UShort
     ''' <summary>
     ''' Phase field of the channel 1 TXH_SET register, bits [8:7], with the same 90 degree steps as
     ''' RXH_SET: 1 gives 90, 3 gives 270. The header marks bit 15 as always 0.
@@ -528,7 +528,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_GAIN_CTRL_1 As UShort
+    Protected pvt_TXH_GAIN_CTRL_1 As UShort
     ''' <summary>
     ''' Gain field, bits [6:0]: 128 steps, so 0 to 127.
     ''' </summary>
@@ -547,7 +547,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_VGA_LUT_VALUE_1 As UShort
+    Protected pvt_TXH_VGA_LUT_VALUE_1 As UShort
     ''' <summary>
     ''' The header marks bits [23:16] of TXH_SET as spare. This property is still read and written
     ''' along with the rest of the register.
@@ -568,7 +568,7 @@ Partial Public Class F5xx8
     End Property
 
     <XmlIgnore()>
-    Private pvt_TXH_PHASE_CTRL_2 As UShort
+    Protected pvt_TXH_PHASE_CTRL_2 As UShort
     ''' <summary>
     ''' Channel 2 phase: 0 to 3 in 90 degree steps.
     ''' </summary>
@@ -587,7 +587,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_GAIN_CTRL_2 As UShort
+    Protected pvt_TXH_GAIN_CTRL_2 As UShort
     ''' <summary>
     ''' Channel 2 gain, 0 to 127.
     ''' </summary>
@@ -606,7 +606,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_VGA_LUT_VALUE_2 As UShort
+    Protected pvt_TXH_VGA_LUT_VALUE_2 As UShort
     ''' <summary>
     ''' Channel 2 VGA value, stored as given.
     ''' </summary>
@@ -626,7 +626,7 @@ Partial Public Class F5xx8
     End Property
 
     <XmlIgnore()>
-    Private pvt_TXH_PHASE_CTRL_3 As UShort
+    Protected pvt_TXH_PHASE_CTRL_3 As UShort
     ''' <summary>
     ''' Channel 3 phase: 0 to 3 in 90 degree steps.
     ''' </summary>
@@ -645,7 +645,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_GAIN_CTRL_3 As UShort
+    Protected pvt_TXH_GAIN_CTRL_3 As UShort
     ''' <summary>
     ''' Channel 3 gain, 0 to 127.
     ''' </summary>
@@ -664,7 +664,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_VGA_LUT_VALUE_3 As UShort
+    Protected pvt_TXH_VGA_LUT_VALUE_3 As UShort
     ''' <summary>
     ''' Channel 3 VGA value, stored as given.
     ''' </summary>
@@ -684,7 +684,7 @@ Partial Public Class F5xx8
     End Property
 
     <XmlIgnore()>
-    Private pvt_TXH_PHASE_CTRL_4 As UShort
+    Protected pvt_TXH_PHASE_CTRL_4 As UShort
     ''' <summary>
     ''' Channel 4 phase: 0 to 3 in 90 degree steps.
     ''' </summary>
@@ -703,7 +703,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_GAIN_CTRL_4 As UShort
+    Protected pvt_TXH_GAIN_CTRL_4 As UShort
     ''' <summary>
     ''' Channel 4 gain, 0 to 127.
     ''' </summary>
@@ -722,7 +722,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_TXH_VGA_LUT_VALUE_4 As UShort
+    Protected pvt_TXH_VGA_LUT_VALUE_4 As UShort
     ''' <summary>
     ''' Channel 4 VGA value, stored as given.
     ''' </summary>
@@ -764,7 +764,7 @@ Partial Public Class F5xx8
     ' RXH_CH_BIAS    1     [3:2]
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     <XmlIgnore()>
-    Private pvt_RSV_RXH_BIAS_1 As UShort
+    Protected pvt_RSV_RXH_BIAS_1 As UShort
     ''' <summary>
     ''' Channel 1 field of the RXH_BIAS register, kept under its name as it stands. Only channels 1
     ''' and 2 are exposed for this register here.
@@ -787,7 +787,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_GAIN_MODE_1 As UShort
+    Protected pvt_RXH_GAIN_MODE_1 As UShort
     ''' <summary>
     ''' Gain mode, bits [1:0], so 0 to 3, with 0 as most gain.
     ''' </summary>
@@ -806,7 +806,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_CH_BIAS_1 As UShort
+    Protected pvt_RXH_CH_BIAS_1 As UShort
     ''' <summary>
     ''' Channel bias, bits [3:2], so 0 to 3.
     ''' </summary>
@@ -826,7 +826,7 @@ Partial Public Class F5xx8
     End Property
 
     <XmlIgnore()>
-    Private pvt_RSV_RXH_BIAS_2 As UShort
+    Protected pvt_RSV_RXH_BIAS_2 As UShort
     ''' <summary>
     ''' Channel 2 field, kept under its name as it stands.
     ''' </summary>
@@ -845,7 +845,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_GAIN_MODE_2 As UShort
+    Protected pvt_RXH_GAIN_MODE_2 As UShort
     ''' <summary>
     ''' Channel 2 gain mode, 0 to 3, with 0 as most gain.
     ''' </summary>
@@ -864,7 +864,7 @@ Partial Public Class F5xx8
         End Set
     End Property
     <XmlIgnore()>
-    Private pvt_RXH_CH_BIAS_2 As UShort
+    Protected pvt_RXH_CH_BIAS_2 As UShort
     ''' <summary>
     ''' Channel 2 channel bias, 0 to 3 per bits [3:2].
     ''' </summary>

@@ -100,6 +100,7 @@ Public Class MilaTia
 		DUAL_RS232_HS_B = 16
 		DUAL_RS232_A = 32
 		DUAL_RS232_B = 64
+		FT_ZALNORIA_4_CHIP_UWB_BOARD = 128
 	End Enum
 	'*****************************************************************************
 

@@ -407,9 +407,9 @@ Partial Public Class Form1
                 Next
 
                 ' The gain table checkbox handlers are run with the current checkbox states after
-                ' the defaults are written. The RX one is skipped for the F5738.
+                ' the defaults are written. The RX one is skipped for the transmit-only F6506.
                 chkTxGainTableEnable_CheckedChanged(chkTxGainTableEnable, New EventArgs)
-                If Not dut.CurrentDevice = DEVICE.F5738 Then
+                If Not dut.CurrentDevice = DEVICE.F6506_2P5 Then
                     chkRxGainTableEnable_CheckedChanged(chkRxGainTableEnable, New EventArgs)
                 End If
 

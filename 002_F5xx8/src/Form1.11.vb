@@ -508,7 +508,7 @@ Partial Public Class Form1
         CType(dut_generic, F5xx8_DLL.F5xx8).Close()
       End If
 
-      If deviceType = DEVICE.ERROR Then
+      If deviceType = DEVICE.UNKNOWN Then
         'If the function returned an unknown device, then print a message and return
         Using New CenteredMessageBox(Me)
           MessageBox.Show("Unable to determine the type of device on the evaluation board." & vbCrLf &

@@ -538,6 +538,8 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Delegate Sub ActionHandler()
+
     Public Sub updateStatusBar()
         mainStatusStrip.Update()
     End Sub

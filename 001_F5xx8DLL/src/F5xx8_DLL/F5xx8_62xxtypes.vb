@@ -9,6 +9,26 @@ Namespace F5xx8_DLL
 		UNKNOWN = 5
 	End Enum
 
+	''' <summary>
+	''' The ID fields of one part and the device type they stand for. Two options are equal when
+	''' their ID fields are equal, whatever their DEVICE_TYPE.
+	''' </summary>
+	Public Structure DeviceOptions
+		Public ID_CLASS As UInt16
+		Public ID_FREQ As UInt16
+		Public METAL_REV As UInt16
+		Public BASE_REV As UInt16
+		Public VARIANTS As UInt16
+		Public DEVICE_TYPE As DEVICE
+
+		Public Overrides Function Equals(obj As Object) As Boolean
+			If Not TypeOf obj Is DeviceOptions Then Return False
+			Dim other As DeviceOptions = CType(obj, DeviceOptions)
+			Return ID_CLASS = other.ID_CLASS AndAlso ID_FREQ = other.ID_FREQ AndAlso METAL_REV = other.METAL_REV AndAlso
+				BASE_REV = other.BASE_REV AndAlso VARIANTS = other.VARIANTS
+		End Function
+	End Structure
+
 	Public Enum POLARIZATION As Byte
 		V
 		H
@@ -17,6 +37,12 @@ Namespace F5xx8_DLL
 	Public Enum LUT_SELECT As Byte
 		VERTICAL_LUT = &H0
 		HORIZONTAL_LUT = &H1
+		FAST_BEAM_STEERING_VERTICAL_LUT = VERTICAL_LUT
+		FAST_BEAM_STEERING_HORIZONTAL_LUT = HORIZONTAL_LUT
+		MODE0_SET = VERTICAL_LUT
+		RXV_LUT = VERTICAL_LUT
+		LUT_A = HORIZONTAL_LUT
+		TXVGALUT = HORIZONTAL_LUT
 	End Enum
 
 	Public Enum LUT_TRX_SELECT As Byte
