@@ -284,23 +284,23 @@ Partial Public Class Form1
   Private Sub dutClass_registerWritten(ByVal sender As F5xx8_DLL.F5xx8, ByVal registerAddress As UInteger, ByVal registerValue As UInteger)
     ' CUShort throws OverflowException for values above 65535 when integer overflow checks are on,
     ' so address and value must fit in 16 bits.
-    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, sender.ChipAddress, CUShort(registerAddress), CUShort(registerValue))
+    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, CInt(sender.ChipAddress), CUShort(registerAddress), CUShort(registerValue))
     ' DoEvents lets the log repaint during long read/write sequences, but it also lets other UI
     ' events run before this handler returns.
     Application.DoEvents()
   End Sub
 
   Private Sub dutClass_registerRead(ByVal sender As F5xx8_DLL.F5xx8, ByVal registerAddress As UInteger, ByVal registerValue As UInteger)
-    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, sender.ChipAddress, CUShort(registerAddress), CUShort(registerValue))
+    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, CInt(sender.ChipAddress), CUShort(registerAddress), CUShort(registerValue))
     Application.DoEvents()
   End Sub
   Private Sub dutClass_registerWriteError(ByVal sender As F5xx8_DLL.F5xx8, ByVal registerAddress As UInteger)
     ' X2 sets a minimum of two hex digits: 10 gives "0x0A", 300 gives "0x12C".
-    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE_ERROR, sender.ChipAddress, String.Format("0x{0:X2}", registerAddress))
+    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE_ERROR, CInt(sender.ChipAddress), String.Format("0x{0:X2}", registerAddress))
     Application.DoEvents()
   End Sub
   Private Sub dutClass_registerReadError(ByVal sender As F5xx8_DLL.F5xx8, ByVal registerAddress As UInteger)
-    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ_ERROR, sender.ChipAddress, String.Format("0x{0:X2}", registerAddress))
+    logRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ_ERROR, CInt(sender.ChipAddress), String.Format("0x{0:X2}", registerAddress))
     Application.DoEvents()
   End Sub
 

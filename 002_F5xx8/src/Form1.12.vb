@@ -210,14 +210,14 @@ Partial Public Class Form1
                     ' SEND_SLIDER_DATA is True only while the eight sliders are moved to their
                     ' maximum, and is cleared right after.
                     SEND_SLIDER_DATA = True
-                    galvaRaTxGainSetH1.Value = galvaRaTxGainSetH1.maxValue
-                    galvaRaTxGainSetH2.Value = galvaRaTxGainSetH2.maxValue
-                    galvaRaTxGainSetH3.Value = galvaRaTxGainSetH3.maxValue
-                    galvaRaTxGainSetH4.Value = galvaRaTxGainSetH4.maxValue
-                    galvaRaTxGainSetV1.Value = galvaRaTxGainSetV1.maxValue
-                    galvaRaTxGainSetV2.Value = galvaRaTxGainSetV2.maxValue
-                    galvaRaTxGainSetV3.Value = galvaRaTxGainSetV3.maxValue
-                    galvaRaTxGainSetV4.Value = galvaRaTxGainSetV4.maxValue
+                    zalnoriaTrkTxGainSetH1.Value = zalnoriaTrkTxGainSetH1.maxValue
+                    zalnoriaTrkTxGainSetH2.Value = zalnoriaTrkTxGainSetH2.maxValue
+                    zalnoriaTrkTxGainSetH3.Value = zalnoriaTrkTxGainSetH3.maxValue
+                    zalnoriaTrkTxGainSetH4.Value = zalnoriaTrkTxGainSetH4.maxValue
+                    zalnoriaTrkTxGainSetV1.Value = zalnoriaTrkTxGainSetV1.maxValue
+                    zalnoriaTrkTxGainSetV2.Value = zalnoriaTrkTxGainSetV2.maxValue
+                    zalnoriaTrkTxGainSetV3.Value = zalnoriaTrkTxGainSetV3.maxValue
+                    zalnoriaTrkTxGainSetV4.Value = zalnoriaTrkTxGainSetV4.maxValue
                     SEND_SLIDER_DATA = False
                     Using (New CenteredMessageBox(Me))
                         MessageBox.Show("Tx Gain table loaded successfully.", _
@@ -290,14 +290,14 @@ Partial Public Class Form1
                     ' under SEND_SLIDER_DATA, as in the Tx load.
                     chkRxGainTableEnable_CheckedChanged(sender, e)
                     SEND_SLIDER_DATA = True
-                    galvaRaRxGainSetH1.Value = galvaRaRxGainSetH1.maxValue
-                    galvaRaRxGainSetH2.Value = galvaRaRxGainSetH2.maxValue
-                    galvaRaRxGainSetH3.Value = galvaRaRxGainSetH3.maxValue
-                    galvaRaRxGainSetH4.Value = galvaRaRxGainSetH4.maxValue
-                    galvaRaRxGainSetV1.Value = galvaRaRxGainSetV1.maxValue
-                    galvaRaRxGainSetV2.Value = galvaRaRxGainSetV2.maxValue
-                    galvaRaRxGainSetV3.Value = galvaRaRxGainSetV3.maxValue
-                    galvaRaRxGainSetV4.Value = galvaRaRxGainSetV4.maxValue
+                    zalnoriaTrkRxGainSetH1.Value = zalnoriaTrkRxGainSetH1.maxValue
+                    zalnoriaTrkRxGainSetH2.Value = zalnoriaTrkRxGainSetH2.maxValue
+                    zalnoriaTrkRxGainSetH3.Value = zalnoriaTrkRxGainSetH3.maxValue
+                    zalnoriaTrkRxGainSetH4.Value = zalnoriaTrkRxGainSetH4.maxValue
+                    zalnoriaTrkRxGainSetV1.Value = zalnoriaTrkRxGainSetV1.maxValue
+                    zalnoriaTrkRxGainSetV2.Value = zalnoriaTrkRxGainSetV2.maxValue
+                    zalnoriaTrkRxGainSetV3.Value = zalnoriaTrkRxGainSetV3.maxValue
+                    zalnoriaTrkRxGainSetV4.Value = zalnoriaTrkRxGainSetV4.maxValue
                     SEND_SLIDER_DATA = False
                     Using (New CenteredMessageBox(Me))
                         MessageBox.Show("Rx Gain table loaded successfully.", _
@@ -557,7 +557,7 @@ Partial Public Class Form1
         End If
     End Sub
     '=====================================================================
-    Private Sub galvaRaFbsSelectIndex_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles galvaRaFbsSelectIndex.ValueChanged
+    Private Sub zalnoriaTrkFbsSelectIndex_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles zalnoriaTrkFbsSelectIndex.ValueChanged
         If Not GUI_STARTING_UP Then
             If chkFbsSelectAutoUpdate.Checked Then
                 updateFBSLutSelection()
@@ -565,7 +565,7 @@ Partial Public Class Form1
                 ' Toggle End restores them.
                 If chkLblToggleEnable.Checked Then
                     btnFbsSelectUpdateNow.Enabled = False
-                    galvaRaFbsSelectIndex.Enabled = False
+                    zalnoriaTrkFbsSelectIndex.Enabled = False
                     btnFbsToggleEnd.Enabled = True
                     btnFbsToggleNow.Enabled = True
                 End If
@@ -578,7 +578,7 @@ Partial Public Class Form1
         ' Same lockout as the auto-update path, so the selection cannot change while toggling.
         If chkLblToggleEnable.Checked Then
             btnFbsSelectUpdateNow.Enabled = False
-            galvaRaFbsSelectIndex.Enabled = False
+            zalnoriaTrkFbsSelectIndex.Enabled = False
             btnFbsToggleEnd.Enabled = True
             btnFbsToggleNow.Enabled = True
         End If
@@ -613,7 +613,7 @@ Partial Public Class Form1
 
         btnFbsToggleNow.Enabled = False
         btnFbsToggleEnd.Enabled = False
-        galvaRaFbsSelectIndex.Enabled = True
+        zalnoriaTrkFbsSelectIndex.Enabled = True
         btnFbsSelectUpdateNow.Enabled = True
     End Sub
     '=====================================================================

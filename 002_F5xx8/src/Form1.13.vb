@@ -32,13 +32,13 @@ Partial Public Class Form1
                 immediate = 0
             End If
             If (rbFbsSelectLocal.Checked) Then
-                dut.WriteFastBeamSteeringModeLocal(galvaRaFbsSelectIndex.Value, hv, trx, immediate, 255)
-                logBitFieldObj.SetFastBeamLocalLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), galvaRaFbsSelectIndex.Value)
+                dut.WriteFastBeamSteeringModeLocal(zalnoriaTrkFbsSelectIndex.Value, hv, trx, immediate, 255)
+                logBitFieldObj.SetFastBeamLocalLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), CUInt(zalnoriaTrkFbsSelectIndex.Value))
                 If (chkFbsReadSRAM.Checked) Then
-                    Dim Ch1 As LutEntry = dut.ReadLocalLut_Struct(galvaRaFbsSelectIndex.Value, 0, hv, 255)
-                    Dim Ch2 As LutEntry = dut.ReadLocalLut_Struct(galvaRaFbsSelectIndex.Value, 1, hv, 255)
-                    Dim Ch3 As LutEntry = dut.ReadLocalLut_Struct(galvaRaFbsSelectIndex.Value, 2, hv, 255)
-                    Dim Ch4 As LutEntry = dut.ReadLocalLut_Struct(galvaRaFbsSelectIndex.Value, 3, hv, 255)
+                    Dim Ch1 As LutEntry = dut.ReadLocalLut_Struct(zalnoriaTrkFbsSelectIndex.Value, 0, hv, 255)
+                    Dim Ch2 As LutEntry = dut.ReadLocalLut_Struct(zalnoriaTrkFbsSelectIndex.Value, 1, hv, 255)
+                    Dim Ch3 As LutEntry = dut.ReadLocalLut_Struct(zalnoriaTrkFbsSelectIndex.Value, 2, hv, 255)
+                    Dim Ch4 As LutEntry = dut.ReadLocalLut_Struct(zalnoriaTrkFbsSelectIndex.Value, 3, hv, 255)
                     txtFbsSelectPhaseCh1.Text = Ch1.phaseValue.ToString
                     txtFbsSelectPhaseCh2.Text = Ch2.phaseValue.ToString
                     txtFbsSelectPhaseCh3.Text = Ch3.phaseValue.ToString
@@ -74,8 +74,8 @@ Partial Public Class Form1
                 ' This narrows Decimal to Byte, so the numeric box must stay within 0 to 255 or
                 ' the conversion throws.
                 Dim numSa As Byte = nudFbsSaIndex.Value
-                dut.WriteFastBeamSteeringModeGlobal(galvaRaFbsSelectIndex.Value, hv, trx, immediate, toggleEn, subArrayEn, numSa)
-                logBitFieldObj.SetFastBeamGlobalLogEntry(logWindow.readWriteEnum.WRITE, galvaRaFbsSelectIndex.Value)
+                dut.WriteFastBeamSteeringModeGlobal(zalnoriaTrkFbsSelectIndex.Value, hv, trx, immediate, toggleEn, subArrayEn, numSa)
+                logBitFieldObj.SetFastBeamGlobalLogEntry(logWindow.readWriteEnum.WRITE, CUInt(zalnoriaTrkFbsSelectIndex.Value))
             End If
             ToolStripProgressBar.Maximum = 100
             ToolStripProgressBar.Value = 98
@@ -166,9 +166,9 @@ Partial Public Class Form1
         ' The log shows the selected register name whenever one is selected, even if the address
         ' box was edited afterwards. A chip address must be selected, or Items(-1) throws.
         If (cbRegisterNames.SelectedIndex > -1) Then
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, cbChipAddress.Items(cbChipAddress.SelectedIndex).ToString, cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
+            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
         Else
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, cbChipAddress.Items(cbChipAddress.SelectedIndex).ToString, nudRegAddr.Value, regValue)
+            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), CUShort(nudRegAddr.Value), CUShort(regValue))
         End If
     End Sub
 
@@ -182,9 +182,9 @@ Partial Public Class Form1
         ' box is checked.
         dut.WriteRegister(regAddress, regValue, CType(1, RF_LOAD), 255)
         If (cbRegisterNames.SelectedIndex > -1) Then
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, cbChipAddress.Items(cbChipAddress.SelectedIndex).ToString, cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
+            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
         Else
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, cbChipAddress.Items(cbChipAddress.SelectedIndex).ToString, regAddress, regValue)
+            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), CUShort(regAddress), CUShort(regValue))
         End If
     End Sub
 
@@ -203,7 +203,7 @@ Partial Public Class Form1
         For Each _regName As String In regNames
             regAddress = dut.getPropertyValue(_regName)
             regValue = dut.ReadRegister(regAddress, 255)
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, cbChipAddress.Items(cbChipAddress.SelectedIndex).ToString, _regName, regValue)
+            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), _regName, regValue)
         Next
     End Sub
 
@@ -394,19 +394,19 @@ Partial Public Class Form1
 
                     updateFBSLutSelection()
                     TOGGLE_MODE_ACTIVE = True
-                    galvaRaFbsSelectIndex.Enabled = False
+                    zalnoriaTrkFbsSelectIndex.Enabled = False
                     btnFbsSelectUpdateNow.Enabled = False
                 End If
             Else
                 btnFbsToggleNow.Enabled = False
                 btnFbsToggleEnd.Enabled = False
-                galvaRaFbsSelectIndex.Enabled = True
+                zalnoriaTrkFbsSelectIndex.Enabled = True
                 ' Toggle mode is ended only if it was actually started, since checking the box
                 ' without auto-update never starts it.
                 If (TOGGLE_MODE_ACTIVE) Then
                     EndFbsToggleMode()
                 End If
-                galvaRaFbsSelectIndex.Enabled = True
+                zalnoriaTrkFbsSelectIndex.Enabled = True
                 btnFbsSelectUpdateNow.Enabled = True
             End If
         End If

@@ -9,10 +9,6 @@ Partial Public Class Form1
 
     'User declarations here
 
-    <DllImport("user32.dll", EntryPoint:="LockWindowUpdate")>
-    Public Shared Function LockWindowUpdate(
-        ByVal hWndLock As IntPtr) As <MarshalAs(UnmanagedType.Bool)> Boolean
-    End Function
 
     'Control Declarations
 #Region "Macros"

@@ -10,7 +10,6 @@ Partial Public Class Form1
 
     Private WithEvents dut As F5xx8_DLL.F5xx8
     Private WithEvents tmrDutConnection As Timer
-    Private WithEvents tmrProgressBarClear As Timer
     Private WithEvents tmrSliderDelaySend As Timer
 
     ''' <summary>

@@ -237,7 +237,7 @@ Partial Public Class Form1
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)
                         Dim propinfo = DUT_TYPE.GetProperty(field, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
-                        logBitFieldObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), field, objPointer.Value)
+                        logBitFieldObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), field, CUShort(objPointer.Value))
                         Try
                             Select Case propinfo.PropertyType
                                 Case BOOLEAN_TYPE
