@@ -1,0 +1,66 @@
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs Form1 on its own thread with its own message loop, as the program does, so its timers
+''' poll the adapter stand-in. Tests act on it through Run, which marshals onto that thread.
+''' </summary>
+Public Class MainWindow
+    Implements IDisposable
+
+    Public Form As Global.F5xx8.Form1
+
+    Public Sub New()
+        ' Form1_Load reads the default tables from beside the running executable, which here is
+        ' the test host.
+        Dim exeDir = IO.Path.GetDirectoryName(Application.ExecutablePath)
+        For Each table In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*_Default_Fast_Beam_Steering_Lookup_Table.csv")
+            IO.File.Copy(table, IO.Path.Combine(exeDir, IO.Path.GetFileName(table)), True)
+        Next
+        Dim ready As New ManualResetEvent(False)
+        Dim ui As New Thread(Sub()
+                                 Form = New Global.F5xx8.Form1()
+                                 AddHandler Form.Shown, Sub() ready.Set()
+                                 Application.Run(Form)
+                             End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Assert.True(ready.WaitOne(60000), "Form1 did not show")
+        ' The poll timer fills the serial number list once the window is shown.
+        WaitFor(Function() Run(Function() Find(Of ComboBox)("cbAdapterSerialNumbers").Items.Count > 0 AndAlso
+                                   Find(Of ComboBox)("cbAdapterSerialNumbers").Text <> "None"))
+    End Sub
+
+    Public Function Run(Of T)(work As Func(Of T)) As T
+        Return CType(Form.Invoke(work), T)
+    End Function
+
+    Public Sub Run(work As Action)
+        Form.Invoke(work)
+    End Sub
+
+    Public Function Find(Of T As Control)(name As String) As T
+        Return CType(Form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>The device object the window works on (Form1.dut).</summary>
+    Public Function Dut() As Global.F5xx8_DLL.F5xx8
+        Return CType(GetType(Global.F5xx8.Form1).GetField("dut", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Form), Global.F5xx8_DLL.F5xx8)
+    End Function
+
+    Public Shared Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30)
+        Dim limit = DateTime.Now.AddSeconds(seconds)
+        While Not condition()
+            Assert.True(DateTime.Now < limit, "timed out")
+            Thread.Sleep(100)
+        End While
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(Sub() Form.Dispose())
+    End Sub
+End Class
