@@ -1,7 +1,5 @@
 Option Explicit On
 
-Imports F5xx8_DLL.FTD2XX
-
 
 Partial Public Class MilaTia
 

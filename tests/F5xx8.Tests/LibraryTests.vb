@@ -25,4 +25,46 @@ Public Class LibraryTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub MultiWordWriteAndReadAutoIncrement()
+        Dim dut = OpenDevice(New Global.F5xx8_DLL.F5xx8())
+        dut.WriteRegister(&H20UI, New UInt32() {&H1234UI, &H5678UI, &H9ABCUI})
+        Assert.Equal(New UInt32() {&H1234UI, &H5678UI, &H9ABCUI}, dut.ReadRegister(&H20UI, 3UI))
+        dut.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LutEntryWrittenLocallyReadsBack()
+        Dim dut = OpenDevice(New Global.F5xx8_DLL.F5xx8())
+        Dim entry As New LutEntry With {.phaseValue = 11, .gainValue = 22}
+        dut.WriteLutLocal(&H2A5UI, CByte(2), LUT_SELECT.HORIZONTAL_LUT, entry, CByte(255))
+        Dim back = dut.ReadLocalLut_Struct(&H2A5UI, CByte(2), LUT_SELECT.HORIZONTAL_LUT, CByte(255))
+        Assert.Equal(CByte(11), back.phaseValue)
+        Assert.Equal(CByte(22), back.gainValue)
+        ' The other polarisation of the same entry is a different table.
+        Assert.NotEqual(CByte(22), dut.ReadLocalLut_Struct(&H2A5UI, CByte(2), LUT_SELECT.VERTICAL_LUT, CByte(255)).gainValue)
+        dut.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AutoDetectFindsThePartAtAddressZero()
+        Dim dut = OpenDevice(New Global.F5xx8_DLL.F5xxx_Generic())
+        Dim addresses() As Byte = {}
+        Assert.Equal(DEVICE.F5268_2P5, dut.AutoDetectDevice(addresses))
+        Assert.Equal(New Byte() {0}, addresses)
+        dut.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClosedBoardReadsZeroAndRaisesNoEvent()
+        Dim dut = OpenDevice(New Global.F5xx8_DLL.F5xx8())
+        dut.WriteRegister(&H21UI, &H55UI)
+        dut.Close()
+        Dim raised As Boolean = False
+        AddHandler dut.RegisterRead, Sub(sender, address, value) raised = True
+        Assert.Equal(0UI, dut.ReadRegister(&H21UI))
+        Assert.False(raised)
+        Assert.Equal(DEVICE.UNKNOWN, New Global.F5xx8_DLL.F5xxx_Generic().AutoDetectDevice(New Byte() {}))
+    End Sub
+
 End Class
