@@ -366,6 +366,13 @@ Partial Public Class Form1
         For Each tabpg As TabPage In TabControlSensors.TabPages
             TabControlSensors.TabPages.Item(tabpg.Name).Show()
         Next
+        ' Only the selected page of each stays shown: Mono hides just the page left behind when
+        ' another tab is selected, so a page shown above would cover the one chosen.
+        For Each tabCtrl As TabControl In {tabMainForm, tabControlChipControls, TabControlADC, TabControlTransmit, TabControlReceive, TabControlFastBeamSteering, TabControlSensors}
+            For Each tabpg As TabPage In tabCtrl.TabPages
+                If tabpg IsNot tabCtrl.SelectedTab Then tabpg.Hide()
+            Next
+        Next
         ' These pages are moved into hiddenTabControl instead of being discarded, so their
         ' controls still exist.
         tabMainForm.TabPages.Remove(tabAdvRegRw)

@@ -19,6 +19,11 @@ Public Class StartTests
                        Assert.Same(window.Find(Of Control)("TabPage3"), window.Find(Of Control)("tlpBasicGainPhase").Parent)
                        Assert.NotNull(window.Find(Of Button)("btnReadSramCRC"))
                        Assert.NotNull(window.Find(Of Control)("nudSaIndex").Parent)
+                       ' Choosing a tab shows its page alone.
+                       Dim tabs = window.Find(Of TabControl)("tabMainForm")
+                       tabs.SelectedTab = window.Find(Of TabPage)("tabPageTransmit")
+                       Assert.Equal({"tabPageTransmit"}, tabs.TabPages.Cast(Of TabPage).Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray())
+                       tabs.SelectedIndex = 0
                    End Sub)
         Assert.NotEqual("None", window.Run(Function() window.Find(Of ComboBox)("cbAdapterSerialNumbers").Text))
     End Sub
