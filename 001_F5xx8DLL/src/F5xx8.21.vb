@@ -112,7 +112,7 @@ Partial Public Class F5xx8
             Dim i_write As Integer = 0
 
             ' Up to five write attempts. Without readback, the first write leaves the loop. With
-            ' readback on, the exits only leave the inner loop, so the frame is sent five times.
+            ' readback on, a write that reads back leaves it; a mismatch sends the frame again.
             For i_write = 1 To 5
                 '  The command doesn't work if the write clock frequency is a different than the read clock frequency
                 If pvt_ClockFrequencyMHz <> pvt_WriteFrequencyMHz Then
@@ -135,7 +135,7 @@ Partial Public Class F5xx8
                     ' ReadRegister throws if its header check fails five times, and that exception
                     ' ends this write.
                     receiveBuffer = Me.ReadRegister(registerAddress, values.Length, ChipAddress)
-                    For i = 1 To values.Length - 1
+                    For i = 0 To values.Length - 1
                         If values(i) = receiveBuffer(i) Then
                             Exit For
                         Else
@@ -143,6 +143,7 @@ Partial Public Class F5xx8
 
                             If values(i) <> receiveBuffer(i) Then
                                 writeReadDback = True
+                                Exit For
                             Else
                                 writeReadDback = False
                                 Exit For
@@ -150,6 +151,7 @@ Partial Public Class F5xx8
 
                         End If
                     Next
+                    If Not writeReadDback Then Exit For
                 Else
                     Exit For
                 End If
@@ -160,6 +162,7 @@ Partial Public Class F5xx8
                 ' the last comparison that set writeReadDback.
                 If i_write > 5 Then
                     If writeReadDback Then ' Report errors, if any, occured during write & readback
+                        RaiseEvent RegisterWriteError(Me, registerAddress + i)
                         Throw New Exception(String.Format("F5xx8_300.vb:  Readback error on register address 0x{0:X2}.  Wrote 0x{1:X3} Read 0x{2:X3}.", registerAddress + i, values(i), receiveBuffer(i)))
                     End If
                 End If
@@ -397,6 +400,7 @@ Partial Public Class F5xx8
             ConfigurePort()
         Next testIndex
         If IncorrectData Then
+            RaiseEvent RegisterReadError(Me, registerAddress)
             Throw New Exception("Unable to read from the F5xx8_300")
         End If
 
@@ -464,6 +468,7 @@ Partial Public Class F5xx8
             ConfigurePort()
         Next testIndex
         If IncorrectData Then
+            RaiseEvent RegisterReadError(Me, registerAddress)
             Throw New Exception("Unable to read from the F65xxB")
         End If
 
@@ -471,10 +476,11 @@ Partial Public Class F5xx8
         Dim j As Integer = -1
 
         ' Words start at byte 3, two bytes each, high byte first. For two registers the 7-byte
-        ' reply gives pairs (3,4) and (5,6). This overload raises no RegisterRead event.
+        ' reply gives pairs (3,4) and (5,6). RegisterRead is raised for each word.
         For i As Integer = 3 To inBuffer.Length - 1 Step 2
             j = j + 1
             mReadData(j) = ((CType(inBuffer(i), System.UInt32) << 8) Or (CType(inBuffer(i + 1), System.UInt32)))
+            RaiseEvent RegisterRead(Me, registerAddress + j, mReadData(j))
 
         Next i
 

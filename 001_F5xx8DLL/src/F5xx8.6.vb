@@ -7,7 +7,7 @@ Partial Public Class F5xx8
 
 #Region "SubClass Member Variables"
     ''' <summary>
-    ''' Names of the settings written by SaveSettingsFile, in file order.
+    ''' Not read: SaveSettingsFile writes the names in _FieldPropertyNames, in list order.
     ''' </summary>
     Protected c As List(Of String)
 #End Region
@@ -351,9 +351,10 @@ Partial Public Class F5xx8
                 m_xmlWriter.WriteStartDocument()
                 m_xmlWriter.WriteStartElement("BEAMFORMER_SETTINGS")
 
-                ' Only names in c that exist as "pvt_" fields are written. Element names keep
-                ' their case from c, and loading upper-cases them, so a saved file reloads.
-                For Each propertyName As String In Me.c
+                ' Only names in _FieldPropertyNames that exist as "pvt_" fields are written. Element
+                ' names keep their case from the list, and loading upper-cases them, so a saved
+                ' file reloads.
+                For Each propertyName As String In _FieldPropertyNames
                     If ClassVariableExists(propertyName) Then
                         ' Every value is written as a UInt16, whatever the field's type.
                         Dim propertyValue As UInt16 = GetClassVariableValue(propertyName)

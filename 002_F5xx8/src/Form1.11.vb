@@ -595,6 +595,8 @@ Partial Public Class Form1
   End Sub
 
   Private Sub ProgramFbsLutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProgramFbsLutToolStripMenuItem.Click
+    ' The table is written only to an open board, which the idle timer may have closed.
+    OpenBoard(Nothing)
     writeFastBeamSteeringLut()
 
   End Sub

@@ -373,6 +373,21 @@ Partial Public Class Form1
         End If
     End Sub
     '=====================================================================
+    Private Sub btnReadPcmData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        btnReadPcmData1.Click, btnReadPcmData2.Click, btnReadPcmData3.Click
+        If Not IsNothing(dut) Then
+            OpenBoard(Nothing)
+
+            ' Each box is bound read-only to its DATA_CHn field; the flag keeps control_ValueChanged
+            ' from writing the value read back to the device.
+            Dim pcmBox As NumericUpDown = If(sender Is btnReadPcmData1, nudPcmData1, If(sender Is btnReadPcmData2, nudPcmData2, nudPcmData3))
+            Dim pcmData As Decimal = CDec(If(sender Is btnReadPcmData1, dut.DATA_CH1, If(sender Is btnReadPcmData2, dut.DATA_CH2, dut.DATA_CH3)))
+            SETTING_DEFAULT_VALUES = True
+            pcmBox.Value = pcmData
+            SETTING_DEFAULT_VALUES = False
+        End If
+    End Sub
+    '=====================================================================
     Private Sub chkLblTrxVlut_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLblTrxVlut.CheckedChanged
         ' Skipped during startup and while another handler is mirroring values, so only user
         ' changes reach the device.

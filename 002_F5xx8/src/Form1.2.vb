@@ -303,6 +303,8 @@ Partial Public Class Form1
 
         cbChipDeviceType.Items.Clear()
         dut_generic = New F5xx8_DLL.F5xxx_Generic()
+        AddHandler dut_generic.RegisterWritten, AddressOf Me.dutClass_registerWritten
+        AddHandler dut_generic.RegisterRead, AddressOf Me.dutClass_registerRead
         For Each suppDevice As String In dut_generic.SUPPORTED_DEVICES
             ' Devices containing UNKNOWN or 3P3 are left out, so list index and SUPPORTED_DEVICES
             ' index do not line up.

@@ -363,10 +363,27 @@ Partial Public Class Form1
                         ' Reflection wraps anything the getter throws in a
                         ' TargetInvocationException, so the device's own message is in
                         ' InnerException, which is why the handler below prefers it. A value that
-                        ' does not fit UInt16 also ends up in this Catch.
+                        ' does not fit UInt16, or that its control refuses, also ends up in this Catch.
                         Val16 = propInfo.GetValue(dut)
                         ' Logging needs an item selected in cbChipAddress.
                         logBitFieldObj.AddAddressedLogEntry(READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), propertyName, Val16)
+                        'Put the value in the control.
+                        Select Case ctrl.GetType
+                            Case TRACKBAR_TYPE
+                                CType(ctrl, gTrackBar).Value = Val16
+                            Case ZALNORIA_TRACKBAR_TYPE
+                                CType(ctrl, calneTia).Value = Val16
+                            Case CHECKBOX_TYPE
+                                CType(ctrl, CheckBox).Checked = Convert.ToBoolean(Val16)
+                            Case CHECKBOX_LABEL_TYPE
+                                CType(ctrl, checkBoxWithLabel).Checked = Convert.ToBoolean(Val16)
+                            Case INVERTED_CHECKBOX_TYPE
+                                CType(ctrl, InvertedCheckbox).Checked = Convert.ToBoolean(Val16)
+                            Case COMBOBOX_TYPE
+                                CType(ctrl, ComboBox).SelectedIndex = Val16
+                            Case NUMERIC_UPDOWN_TYPE
+                                CType(ctrl, NumericUpDown).Value = Val16
+                        End Select
                     Catch ex As Exception
                         If IsNothing(ex.InnerException) = False Then
                             logBitFieldObj.AddAddressedLogEntry(Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), logBitFieldObj.RemoveTextUpToColon(ex.InnerException.Message))
@@ -388,24 +405,6 @@ Partial Public Class Form1
                         tmrProgressBarClear.Enabled = True
                         Exit Sub
                     End Try
-
-                    'Put the value in the control.
-                    Select Case ctrl.GetType
-                        Case TRACKBAR_TYPE
-                            CType(ctrl, gTrackBar).Value = Val16
-                        Case ZALNORIA_TRACKBAR_TYPE
-                            CType(ctrl, calneTia).Value = Val16
-                        Case CHECKBOX_TYPE
-                            CType(ctrl, CheckBox).Checked = Convert.ToBoolean(Val16)
-                        Case CHECKBOX_LABEL_TYPE
-                            CType(ctrl, checkBoxWithLabel).Checked = Convert.ToBoolean(Val16)
-                        Case INVERTED_CHECKBOX_TYPE
-                            CType(ctrl, InvertedCheckbox).Checked = Convert.ToBoolean(Val16)
-                        Case COMBOBOX_TYPE
-                            CType(ctrl, ComboBox).SelectedIndex = Val16
-                        Case NUMERIC_UPDOWN_TYPE
-                            CType(ctrl, NumericUpDown).Value = Val16
-                    End Select
 
                 End If
             Next

@@ -360,11 +360,19 @@ Partial Public Class Form1
     ''' Win32 LockWindowUpdate stops the given window from repainting until it is called again with
     ''' a zero handle. Only one window in the system can be locked at a time, so a second lock fails
     ''' and returns False while another is held. Every lock must be paired with an unlock, including
-    ''' on exception paths, or the form stays unpainted. The empty body never runs, because calls
-    ''' are forwarded to user32.dll.
+    ''' on exception paths, or the form stays unpainted. Where user32.dll or its entry point is
+    ''' missing (Mono), nothing is locked and False is returned.
     ''' </summary>
-    <System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="LockWindowUpdate")>
     Public Shared Function LockWindowUpdate(ByVal hWndLock As IntPtr) As Boolean
+        Try
+            Return LockWindowUpdateUser32(hWndLock)
+        Catch ex As TypeLoadException
+            Return False
+        End Try
+    End Function
+
+    <System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="LockWindowUpdate")>
+    Private Shared Function LockWindowUpdateUser32(ByVal hWndLock As IntPtr) As Boolean
     End Function
 
 End Class

@@ -19,6 +19,7 @@ Public Class logWindow
     ''' </summary>
     Private lastRegister As UInt16
     Private lastValue As UInt16
+    Private lastReadWrite As readWriteEnum
     Public MAX_LINES As Integer = 500
 
     ''' <summary>
@@ -115,15 +116,16 @@ Public Class logWindow
             ' previous time into lastDateTime.
             Dim dateTimeString = GetDateTimeStamp()
             Dim timeDiffMs = currentDateTime - lastDateTime
-            ' An entry equal in register and value to the last appended one is skipped unless the
-            ' time test passes; Milliseconds is the 0 to 999 part of the TimeSpan, so a 2.005 s
+            ' An entry equal in kind, register and value to the last appended one is skipped unless
+            ' the time test passes; Milliseconds is the 0 to 999 part of the TimeSpan, so a 2.005 s
             ' gap gives 5. A skipped entry still advances the timestamps.
-            If regAddr <> lastRegister OrElse logValue <> lastValue OrElse timeDiffMs.Milliseconds >= 10 Then
+            If regAddr <> lastRegister OrElse logValue <> lastValue OrElse readWrite <> lastReadWrite OrElse timeDiffMs.Milliseconds >= 10 Then
                 logString = String.Format("{0, -20} {1,5}    0x{2, 2:X2}                0x{3, 2:X2}     0x{4, 4:X4} {5}", dateTimeString, readWrite.ToString(), chipAddress, regAddr, logValue, vbCrLf)
                 ' Only appended entries update the comparison pair, so a run of suppressed repeats
                 ' keeps comparing against the first one.
                 lastRegister = regAddr
                 lastValue = logValue
+                lastReadWrite = readWrite
                 txtBoxObj.AppendText(logString)
             End If
         End If

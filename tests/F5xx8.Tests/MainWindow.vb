@@ -12,6 +12,7 @@ Public Class MainWindow
     Implements IDisposable
 
     Public Form As Global.F5xx8.Form1
+    Private ui As Thread
 
     Public Sub New()
         ' Form1_Load reads the default tables from beside the running executable, which here is
@@ -21,7 +22,7 @@ Public Class MainWindow
             IO.File.Copy(table, IO.Path.Combine(exeDir, IO.Path.GetFileName(table)), True)
         Next
         Dim ready As New ManualResetEvent(False)
-        Dim ui As New Thread(Sub()
+        ui = New Thread(Sub()
                                  Form = New Global.F5xx8.Form1()
                                  AddHandler Form.Shown, Sub() ready.Set()
                                  Application.Run(Form)
@@ -49,7 +50,7 @@ Public Class MainWindow
 
     ''' <summary>The device object the window works on (Form1.dut).</summary>
     Public Function Dut() As Global.F5xx8_DLL.F5xx8
-        Return CType(GetType(Global.F5xx8.Form1).GetField("dut", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Form), Global.F5xx8_DLL.F5xx8)
+        Return CType(GetType(Global.F5xx8.Form1).GetField("_dut", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Form), Global.F5xx8_DLL.F5xx8)
     End Function
 
     Public Shared Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30)
@@ -62,5 +63,8 @@ Public Class MainWindow
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Run(Sub() Form.Dispose())
+        ' Under Mono the message loop does not always end with its disposed form; a loop left
+        ' running takes X events that the next window's thread waits for, which hangs that window.
+        If Not ui.Join(3000) Then ui.Abort()
     End Sub
 End Class
