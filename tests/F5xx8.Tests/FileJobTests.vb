@@ -331,10 +331,14 @@ Public Class FileJobTests
         Assert.True(window.Run(Function() window.Form.Visible))
         For Each choice In {"No", "Yes"}
             Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
-            window.Form.BeginInvoke(Sub() GetType(Form).GetMethod("OnFormClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(window.Form, {closing}))
+            Dim asked As Boolean = False
+            window.Form.BeginInvoke(Sub()
+                                        GetType(Form).GetMethod("OnFormClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(window.Form, {closing})
+                                        asked = True
+                                    End Sub)
             Answer("Exit Confirmation", choice)
-            MainWindow.WaitFor(Function() window.Run(Function() Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Text = "Exit Confirmation")))
-            Assert.Equal(choice = "No", window.Run(Function() closing.Cancel))
+            MainWindow.WaitFor(Function() asked)
+            Assert.Equal(choice = "No", closing.Cancel)
         Next
     End Sub
 
