@@ -113,17 +113,17 @@ Partial Public Class F5xx8
     Public Overridable Property TX_VGA_LUT() As Dictionary(Of Integer, UInteger)
         Get
             ' This returns the live dictionary, not a copy. Entries added or removed through it
-            ' change TX_VGA_LUT_SIZE directly and never pass the more-than-30 check in the setter.
+            ' change TX_VGA_LUT_SIZE directly and never pass the at-least-30 check in the setter.
             Return Me.pvt_TxGainLut
         End Get
         Set(ByVal value As Dictionary(Of Integer, UInteger))
 
-            ' The table is replaced only when the new one has more than 30 entries. A table of 30
-            ' or fewer is dropped without any error, and the previous table stays in place. For
-            ' example, keys 0 to 30 make 31 entries and are stored, while keys 0 to 29 make 30
-            ' entries and leave TX_VGA_LUT_SIZE unchanged. Passing Nothing throws when Count is
-            ' read, before the check runs.
-            If value.Count > 30 Then
+            ' The table is replaced only when the new one has at least 30 entries, the program's
+            ' minimum. A shorter table is dropped without any error, and the previous table stays
+            ' in place. For example, keys 0 to 29 make 30 entries and are stored, while keys 0 to
+            ' 28 leave TX_VGA_LUT_SIZE unchanged. Passing Nothing throws when Count is read,
+            ' before the check runs.
+            If value.Count >= 30 Then
                 ' The caller's dictionary is stored by reference, so any later change the caller
                 ' makes to it changes the table held here.
                 Me.pvt_TxGainLut = value
@@ -135,13 +135,13 @@ Partial Public Class F5xx8
     Public Overridable Property RX_VGA_LUT() As Dictionary(Of Integer, UInteger)
         Get
             ' This returns the live dictionary, not a copy. Changes made through it bypass the
-            ' setter's more-than-30 check.
+            ' setter's at-least-30 check.
             Return Me.pvt_RxGainLut
         End Get
         Set(ByVal value As Dictionary(Of Integer, UInteger))
-            ' The same rule applies as for TX: the table must have more than 30 entries or the
+            ' The same rule applies as for TX: the table must have at least 30 entries or the
             ' assignment is silently ignored. Nothing throws when Count is read.
-            If value.Count > 30 Then
+            If value.Count >= 30 Then
                 ' Stored by reference, as for the TX table.
                 Me.pvt_RxGainLut = value
             End If

@@ -319,9 +319,8 @@ Partial Public Class Form1
     If (e.CloseReason = CloseReason.UserClosing) Then
       Using New CenteredMessageBox(Me)
         Dim result As DialogResult = MessageBox.Show("Are you sure you want to exit?", "Exit Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If (result = DialogResult.No) Then
-          e.Cancel = True
-        End If
+        ' Yes also clears a cancel left by a failed validation, so the window closes.
+        e.Cancel = (result = DialogResult.No)
       End Using
     End If
   End Sub

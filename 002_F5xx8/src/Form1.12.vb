@@ -26,7 +26,8 @@ Partial Public Class Form1
         txtFbsEditPhaseCh4.Validating, txtFbsEditGainCh2.Validating, txtFbsEditGainCh1.Validating, _
         txtFbsEditGainCh3.Validating, txtFbsEditGainCh4.Validating
         ' Byte.TryParse accepts only whole numbers from 0 to 255, so phase and gain entries
-        ' outside that range are rejected.
+        ' outside that range are rejected. The boxes are checked only while editing is on.
+        If Not chkFbsEditEn.Checked Then Exit Sub
         Dim tb As TextBox = DirectCast(sender, TextBox)
         Dim TBDataD As Byte = 0
 
@@ -136,8 +137,8 @@ Partial Public Class Form1
                 ' parse.
                 fbsLutOpenPath = System.IO.Path.GetDirectoryName(fileFound)
                 Try
-                    ' fbsLut is replaced only when the constructor completes. On failure the
-                    ' previous table stays in use.
+                    ' fbsLut is replaced only when the constructor completes. On failure, the
+                    ' reader's own refusal included, the previous table stays in use.
                     fbsLut = New f5xx8_FastBeamSteeringLut(fileFound, Me)
                 Catch ex As Exception
                     Using (New CenteredMessageBox(Me))

@@ -180,7 +180,16 @@ Partial Public Class Form1
         OpenBoard(boardObj)
         ' Raw writes always pass RF_LOAD 1, the same value the FBS path uses when its immediate
         ' box is checked.
-        dut.WriteRegister(regAddress, regValue, CType(1, RF_LOAD), 255)
+        Try
+            dut.WriteRegister(regAddress, regValue, CType(1, RF_LOAD), 255)
+        Catch ex As Exception
+            ' A verified write that does not read back is reported; the Register Log holds its
+            ' WRITE_ERROR line.
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Exception in writing hardware" & vbCrLf & ex.Message)
+            End Using
+            Exit Sub
+        End Try
         If (cbRegisterNames.SelectedIndex > -1) Then
             logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
         Else

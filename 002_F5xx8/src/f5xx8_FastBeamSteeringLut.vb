@@ -136,6 +136,8 @@ Public Class f5xx8_FastBeamSteeringLut
                 Using New CenteredMessageBox(parent)
                     MessageBox.Show(String.Format("Exception in loading fast beam steering lookup table on line number {0}." & vbNewLine & "{1}" & vbNewLine & "{2}", lineNum, value, ex.Message))
                 End Using
+                ' The caller learns of the failure, so it keeps the table it had.
+                Throw
             End Try
         End Set
     End Property

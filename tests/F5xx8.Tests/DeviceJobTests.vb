@@ -258,7 +258,8 @@ Public Class DeviceJobTests
             For Each index In {40, 12}
                 Answering(Sub() gainH1.Value = index)
                 Dim gain = window.Run(Function() window.Dut().TX_VGA_LUT(index))
-                MainWindow.WaitFor(Function() {81, 85, 89, 93}.All(Function(r) (Chip()(r) And &HFF) = gain), 5)
+                ' The deferred send's field loop must have ended before the sync box changes its lists.
+                MainWindow.WaitFor(Function() {81, 85, 89, 93}.All(Function(r) (Chip()(r) And &HFF) = gain) AndAlso Not Member(Of Boolean)("CONTROL_CHANGED_VALUE"), 5)
                 Assert.Equal(index, window.Run(Function() window.Find(Of Global.F5xx8.calneTia)("zalnoriaTrkTxGainSetH3").Value))
             Next
         Finally
@@ -352,8 +353,12 @@ Public Class DeviceJobTests
         Dim before = CType(Chip().Clone(), UShort())
         Chip()(5) = 0
         Chip()(53) = 0
-        Click("btnUpdateAllBitField")
+        Click("btnUpdateAllRegister")
         Assert.Equal(before, Chip())
+        ' On the Register Log tab, shown by that click, both buttons stand side by side in its button row.
+        Dim buttons = window.Run(Function() {"btnReadAllRegister", "btnUpdateAllRegister"}.Select(Function(n) window.Find(Of Button)(n).Bounds).ToArray())
+        Assert.Equal(buttons(0).Top, buttons(1).Top)
+        Assert.False(buttons(0).IntersectsWith(buttons(1)))
         ' A chip value past a control's range (PD_BIAS_PROF 3, box up to 2) is reported, and the
         ' window keeps writing afterwards.
         Chip()(7) = Chip()(7) Or &H60US

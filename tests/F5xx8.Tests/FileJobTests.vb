@@ -22,15 +22,6 @@ Public Class FileJobTests
         Directory.Delete(folder, True)
     End Sub
 
-    Private Function Item(name As String) As ToolStripItem
-        Return CType(GetType(Global.F5xx8.Form1).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window.Form), ToolStripItem)
-    End Function
-
-    ''' <summary>Clicks without waiting, for handlers that open a modal dialog.</summary>
-    Private Sub StartClick(name As String)
-        window.Form.BeginInvoke(Sub() Item(name).PerformClick())
-    End Sub
-
     ''' <summary>Brings the button's tab pages to the front, as a user does, and clicks it.</summary>
     Private Sub Press(button As String, Optional wait As Boolean = True)
         Dim work As Action = Sub()
@@ -44,24 +35,9 @@ Public Class FileJobTests
         If wait Then window.Run(work) Else window.Form.BeginInvoke(work)
     End Sub
 
-    Private Function OpenForm(caption As String) As Form
-        Dim found As Form = Nothing
-        MainWindow.WaitFor(Function()
-                               found = window.Run(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = caption))
-                               Return found IsNot Nothing
-                           End Function)
-        Return found
-    End Function
-
-    ''' <summary>Presses a button of the message box with this caption.</summary>
-    Private Sub Answer(caption As String, button As String)
-        Dim box = OpenForm(caption)
-        box.Invoke(Sub() box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick())
-    End Sub
-
     ''' <summary>Types a file name into the file dialog with this title and presses its button.</summary>
     Private Sub ChooseFile(title As String, fileName As String, button As String)
-        Dim dialog = OpenForm(title)
+        Dim dialog = window.OpenForm(title)
         dialog.Invoke(Sub()
                           dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("(*.")).Text = fileName
                           dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
@@ -78,28 +54,28 @@ Public Class FileJobTests
     <Fact>
     Public Sub Job13_SettingsFileSavedEditedAndLoadedProgramsTheDeviceAndRegistersSaveToCsv()
         Dim saved = Path.Combine(folder, "saved.xml")
-        StartClick("SaveSettingsFileMenuItem")
+        window.StartClick("SaveSettingsFileMenuItem")
         ChooseFile("Select the path and enter a filename for the device settings file to save:", saved, "Save")
-        Answer("Setings File Save Completed", "OK")
+        window.Answer("Setings File Save Completed", "OK")
         Dim edited = Path.Combine(folder, "edited.xml")
         File.WriteAllText(edited, Regex.Replace(Regex.Replace(File.ReadAllText(saved), "<TXV_PHASE_CTRL_1>\d+<", "<TXV_PHASE_CTRL_1>17<"), "<RXH_PHASE_CTRL_3>\d+<", "<RXH_PHASE_CTRL_3>99<"))
-        StartClick("OpenSettingsFileMenuItem")
+        window.StartClick("OpenSettingsFileMenuItem")
         ChooseFile("Select the device settings file to load:", edited, "Open")
-        Answer("DUT Settings File Load Completed", "OK")
+        window.Answer("DUT Settings File Load Completed", "OK")
         Dim csv = Path.Combine(folder, "registers.csv")
-        StartClick("SaveRegistersMenuItem")
+        window.StartClick("SaveRegistersMenuItem")
         ChooseFile("Select the path and enter a filename for the register value file to save:", csv, "Save")
-        Answer("Register values File Save Completed", "OK")
+        window.Answer("Register values File Save Completed", "OK")
         Dim lines = File.ReadAllLines(csv)
         Assert.Equal(129, lines.Length)
         Assert.StartsWith("0x41,0x11", lines(1 + &H41))
         Assert.StartsWith("0x58,0x63", lines(1 + &H58))
         ' An empty field stops the load; the code then reloads the defaults.
         File.WriteAllText(edited, File.ReadAllText(edited).Replace("<RXH_PHASE_CTRL_3>99<", "<RXH_PHASE_CTRL_3><"))
-        StartClick("OpenSettingsFileMenuItem")
+        window.StartClick("OpenSettingsFileMenuItem")
         ChooseFile("Select the device settings file to load:", edited, "Open")
-        Answer("Error loading XML file", "OK")
-        Answer("File Load Error", "OK")
+        window.Answer("Error loading XML file", "OK")
+        window.Answer("File Load Error", "OK")
         MainWindow.WaitFor(Function() Register(&H58UI) >> 8 = 0UI)
         Assert.Equal(0UI, Register(&H41UI) >> 8)
     End Sub
@@ -107,21 +83,27 @@ Public Class FileJobTests
     <Fact>
     Public Sub Job14_GainTablesLoadIntoTheDeviceAndAShortTableIsRefused()
         Dim tx = Path.Combine(folder, "tx.csv")
-        File.WriteAllLines(tx, {"# index,gain"}.Concat(Enumerable.Range(0, 64).Select(Function(i) $"{i},{i * 3 + 7}")))
+        File.WriteAllLines(tx, {"# index,gain"}.Concat(Enumerable.Range(0, 30).Select(Function(i) $"{i},{i * 3 + 7}")))
         Dim rx = Path.Combine(folder, "rx.csv")
         File.WriteAllLines(rx, Enumerable.Range(0, 20).Select(Function(i) $"{i},{i}"))
         Dim rxSize = window.Run(Function() window.Dut().RX_VGA_LUT_SIZE)
         window.Run(Sub() window.Find(Of Global.F5xx8.calneTia)("zalnoriaTrkTxGainSetV1").Value = 0)
         Threading.Thread.Sleep(1000)
-        StartClick("OpenTxGainLutMenuItem")
+        window.StartClick("OpenTxGainLutMenuItem")
         ChooseFile("Select the tx gain lookup table to load:", tx, "Open")
-        Answer("Tx Gain lookup table load completed", "OK")
-        Assert.Equal(63, window.Run(Function() window.Find(Of Global.F5xx8.calneTia)("zalnoriaTrkTxGainSetV1").Value))
+        window.Answer("Tx Gain lookup table load completed", "OK")
+        Assert.Equal(29, window.Run(Function() window.Find(Of Global.F5xx8.calneTia)("zalnoriaTrkTxGainSetV1").Value))
+        Assert.Equal(CUInt(29 * 3 + 7), Register(&H41UI) And &HFFUI)
+        ' A full table again, so the defaults' index 63 stays in range for the other jobs.
+        File.WriteAllLines(tx, Enumerable.Range(0, 64).Select(Function(i) $"{i},{i * 3 + 7}"))
+        window.StartClick("OpenTxGainLutMenuItem")
+        ChooseFile("Select the tx gain lookup table to load:", tx, "Open")
+        window.Answer("Tx Gain lookup table load completed", "OK")
         Assert.Equal(CUInt(63 * 3 + 7), Register(&H41UI) And &HFFUI)
-        StartClick("OpenRxGainLutMenuItem")
+        window.StartClick("OpenRxGainLutMenuItem")
         ChooseFile("Select the rx gain lookup table to load:", rx, "Open")
-        Answer("", "OK")
-        Answer("Rx VGA Gain lookup table load was not successful and was not applied.", "OK")
+        window.Answer("", "OK")
+        window.Answer("Rx VGA Gain lookup table load was not successful and was not applied.", "OK")
         Assert.Equal(rxSize, window.Run(Function() window.Dut().RX_VGA_LUT_SIZE))
     End Sub
 
@@ -130,13 +112,20 @@ Public Class FileJobTests
         Dim fbs = Path.Combine(folder, "fbs.csv")
         File.WriteAllLines(fbs, From p In Enumerable.Range(0, 2), c In Enumerable.Range(0, 4), i In Enumerable.Range(0, 1024)
                                 Select $"{i},{p},{c},{(i * 3 + c * 7 + p * 11) Mod 256},{(i + c * 2 + p * 5) Mod 256}")
-        StartClick("OpenFastBeamSteeringLutMenuItem")
+        window.StartClick("OpenFastBeamSteeringLutMenuItem")
         ChooseFile("Select the fast beam steering lookup table to load:", fbs, "Open")
-        Answer("Fast Beam Steering lookup table load completed", "OK")
+        window.Answer("Fast Beam Steering lookup table load completed", "OK")
+        ' A file the reader refuses (row 101 has four columns) leaves the good table in use.
+        Dim bad = Path.Combine(folder, "bad.csv")
+        File.WriteAllLines(bad, File.ReadAllLines(fbs).Select(Function(line, n) If(n = 100, "100,0,0,5", line)))
+        window.StartClick("OpenFastBeamSteeringLutMenuItem")
+        ChooseFile("Select the fast beam steering lookup table to load:", bad, "Open")
+        window.Answer("", "OK")
+        window.Answer("", "OK")
         window.Run(Sub()
                        ' The idle timer closes the board between user actions.
                        window.Dut().Close()
-                       Item("ProgramFbsLutToolStripMenuItem").PerformClick()
+                       window.Item("ProgramFbsLutToolStripMenuItem").PerformClick()
                    End Sub)
         For Each e In {(Index:=0UI, Hv:=LUT_SELECT.HORIZONTAL_LUT, Ch:=2), (Index:=900UI, Hv:=LUT_SELECT.VERTICAL_LUT, Ch:=3)}
             Dim entry = window.Run(Function() window.Dut().ReadLocalLut_Struct(e.Index, CByte(e.Ch), e.Hv))
@@ -276,21 +265,28 @@ Public Class FileJobTests
                        dut.WriteRegister(&H21UI, &H55UI)
                        dut.WriteRegister(&H22UI, &H66UI)
                        dut.ReadRegister(&H21UI)
-                       ' Register 8 (CHIP_ID) never reads back what is written to it.
-                       dut.READBACK_EVERY_WRITE = True
-                       Assert.ThrowsAny(Of Exception)(Sub() dut.WriteRegister(8UI, &H1234UI))
-                       dut.READBACK_EVERY_WRITE = False
                        Assert.Contains("WRITE    0x00                0x21     0x0055", log.Text)
                        Assert.Contains("READ    0x00                0x21     0x0055", log.Text)
+                       ' Register 8 (CHIP_ID) never reads back what is written to it on the register tab.
+                       GetType(Form).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(window.Form, {New KeyEventArgs(Keys.D Or Keys.Control Or Keys.Alt Or Keys.Shift)})
+                       window.Item("VerifyEveryWriteToolStripMenuItem").PerformClick()
+                       window.Find(Of NumericUpDown)("nudRegAddr").Value = 8
+                       window.Find(Of NumericUpDown)("nudRegValue").Value = &H1234
+                   End Sub)
+        Press("btnWriteRegister", False)
+        window.Answer("", "OK")
+        window.Run(Sub()
+                       window.Item("VerifyEveryWriteToolStripMenuItem").PerformClick()
+                       Assert.True(window.Form.Visible)
                        Assert.Contains("WRITE_ERROR    0x00                 0x08", log.Text)
                    End Sub)
         Dim saved = Path.Combine(folder, "register-log.txt")
         Press("btnSaveRegisterLog", False)
         ChooseFile("Select the path and enter the filename for the log file contents", saved, "Save")
-        Answer("File Save Completed", "OK")
+        window.Answer("File Save Completed", "OK")
         Assert.Contains("0x21     0x0055", File.ReadAllText(saved))
         Press("btnClearRegisterLog", False)
-        Answer("Confirm Clear of Log", "Yes")
+        window.Answer("Confirm Clear of Log", "Yes")
         MainWindow.WaitFor(Function() window.Run(Function() log.Text) = "")
     End Sub
 
@@ -298,47 +294,59 @@ Public Class FileJobTests
     Public Sub Job22_PresetsSetStandbyTxMaxGainAndRxMaxGain()
         window.Run(Sub()
                        Dim dut = window.Dut()
-                       Item("StandbyToolStripMenuItem").PerformClick()
+                       window.Item("StandbyToolStripMenuItem").PerformClick()
                        Assert.False(window.Find(Of Global.F5xx8.checkBoxWithLabel)("chkLblVEn").Checked)
                        Assert.True(window.Find(Of Global.F5xx8.checkBoxWithLabel)("chkLblMasterBiasEn").Checked)
                        Assert.Equal(0US, dut.V_EN)
-                       Item("EnableTxHV14MaxGainToolStripMenuItem").PerformClick()
+                       window.Item("EnableTxHV14MaxGainToolStripMenuItem").PerformClick()
                        Assert.Equal({1US, 1US, 1US, 1US}, {dut.V_EN, dut.H_EN, dut.V_TRN, dut.H_TRN})
-                       Item("EnableRxAllHVMaxGainToolStripMenuItem").PerformClick()
+                       window.Item("EnableRxAllHVMaxGainToolStripMenuItem").PerformClick()
                        Assert.Equal({1US, 1US, 0US, 0US}, {dut.V_EN, dut.H_EN, dut.V_TRN, dut.H_TRN})
                    End Sub)
     End Sub
 
     <Fact>
     Public Sub Job23_HelpAboutDialogsAndWebLink()
-        StartClick("AboutToolStripMenuItem")
-        Answer("Tx/Rx Beamforming Evaluation Software Evaluation Software", "OK")
-        StartClick("InstallIODriversToolStripMenuItem")
-        Dim drivers = OpenForm("Elmerex USB Driver Help")
+        window.StartClick("AboutToolStripMenuItem")
+        window.Answer("Tx/Rx Beamforming Evaluation Software Evaluation Software", "OK")
+        window.StartClick("InstallIODriversToolStripMenuItem")
+        Dim drivers = window.OpenForm("Elmerex USB Driver Help")
         drivers.Invoke(Sub() CType(drivers.Controls.Find("btnClose", True)(0), Button).PerformClick())
-        StartClick("EVBConnectionsToolStripMenuItem")
-        Dim connections = OpenForm("Elmerex F5xx8 Evaluation Hardware Connection Help")
+        window.StartClick("EVBConnectionsToolStripMenuItem")
+        Dim connections = window.OpenForm("Elmerex F5xx8 Evaluation Hardware Connection Help")
         connections.Invoke(Sub() CType(connections.Controls.Find("Button1", True)(0), Button).PerformClick())
         MainWindow.WaitFor(Function() window.Run(Function() Application.OpenForms.Count) = 1)
         ' With no browser the link's Process.Start fails, which the handler ignores.
-        window.Run(Sub() Item("toolStrLblWebLink").PerformClick())
+        window.Run(Sub() window.Item("toolStrLblWebLink").PerformClick())
+    End Sub
+
+End Class
+
+''' <summary>Job 24 closes the window, so it has a window of its own.</summary>
+Public Class ExitTests
+    Implements IClassFixture(Of MainWindow)
+
+    Private ReadOnly window As MainWindow
+
+    Public Sub New(window As MainWindow)
+        Me.window = window
     End Sub
 
     <Fact>
     Public Sub Job24_ExitAsksForConfirmationFromTheMenuAndOnWindowClose()
-        StartClick("ExitToolStripMenuItem")
-        Answer("Exit Confirmation", "No")
+        window.StartClick("ExitToolStripMenuItem")
+        window.Answer("Exit Confirmation", "No")
         Assert.True(window.Run(Function() window.Form.Visible))
+        ' The close button's path under Mono: Form.Close on the window's own thread.
         For Each choice In {"No", "Yes"}
-            Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
-            Dim asked As Boolean = False
+            Dim closed As Boolean = False
             window.Form.BeginInvoke(Sub()
-                                        GetType(Form).GetMethod("OnFormClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(window.Form, {closing})
-                                        asked = True
+                                        window.Form.Close()
+                                        closed = True
                                     End Sub)
-            Answer("Exit Confirmation", choice)
-            MainWindow.WaitFor(Function() asked)
-            Assert.Equal(choice = "No", closing.Cancel)
+            window.Answer("Exit Confirmation", choice)
+            MainWindow.WaitFor(Function() closed)
+            Assert.Equal(choice = "Yes", window.Form.IsDisposed)
         Next
     End Sub
 

@@ -48,6 +48,33 @@ Public Class MainWindow
         Return CType(Form.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>A Form1 menu or status-strip item by name.</summary>
+    Public Function Item(name As String) As ToolStripItem
+        Return CType(GetType(Global.F5xx8.Form1).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Form), ToolStripItem)
+    End Function
+
+    ''' <summary>Clicks without waiting, for handlers that open a modal dialog.</summary>
+    Public Sub StartClick(name As String)
+        Form.BeginInvoke(Sub() Item(name).PerformClick())
+    End Sub
+
+    Public Function OpenForm(caption As String) As Form
+        Dim found As Form = Nothing
+        WaitFor(Function()
+                    found = Run(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = caption))
+                    Return found IsNot Nothing
+                End Function)
+        Return found
+    End Function
+
+    ''' <summary>Presses a button of the message box with this caption.</summary>
+    Public Sub Answer(caption As String, button As String)
+        Dim box = OpenForm(caption)
+        box.Invoke(Sub() box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick())
+        ' A box that follows with the same caption is not this one.
+        WaitFor(Function() Not box.Visible)
+    End Sub
+
     ''' <summary>The device object the window works on (Form1.dut).</summary>
     Public Function Dut() As Global.F5xx8_DLL.F5xx8
         Return CType(GetType(Global.F5xx8.Form1).GetField("_dut", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Form), Global.F5xx8_DLL.F5xx8)
@@ -62,7 +89,8 @@ Public Class MainWindow
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Run(Sub() Form.Dispose())
+        ' A window the test closed is disposed already.
+        If Not Form.IsDisposed Then Run(Sub() Form.Dispose())
         ' Under Mono the message loop does not always end with its disposed form; a loop left
         ' running takes X events that the next window's thread waits for, which hangs that window.
         If Not ui.Join(3000) Then ui.Abort()
