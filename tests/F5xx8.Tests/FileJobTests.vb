@@ -324,30 +324,25 @@ End Class
 
 ''' <summary>Job 24 closes the window, so it has a window of its own.</summary>
 Public Class ExitTests
-    Implements IClassFixture(Of MainWindow)
-
-    Private ReadOnly window As MainWindow
-
-    Public Sub New(window As MainWindow)
-        Me.window = window
-    End Sub
 
     <Fact>
     Public Sub Job24_ExitAsksForConfirmationFromTheMenuAndOnWindowClose()
-        window.StartClick("ExitToolStripMenuItem")
-        window.Answer("Exit Confirmation", "No")
-        Assert.True(window.Run(Function() window.Form.Visible))
-        ' The close button's path under Mono: Form.Close on the window's own thread.
-        For Each choice In {"No", "Yes"}
-            Dim closed As Boolean = False
-            window.Form.BeginInvoke(Sub()
-                                        window.Form.Close()
-                                        closed = True
-                                    End Sub)
-            window.Answer("Exit Confirmation", choice)
-            MainWindow.WaitFor(Function() closed)
-            Assert.Equal(choice = "Yes", window.Form.IsDisposed)
-        Next
+        Using window As New MainWindow()
+            window.StartClick("ExitToolStripMenuItem")
+            window.Answer("Exit Confirmation", "No")
+            Assert.True(window.Run(Function() window.Form.Visible))
+            ' The close button's path under Mono: Form.Close on the window's own thread.
+            For Each choice In {"No", "Yes"}
+                Dim closed As Boolean = False
+                window.Form.BeginInvoke(Sub()
+                                            window.Form.Close()
+                                            closed = True
+                                        End Sub)
+                window.Answer("Exit Confirmation", choice)
+                MainWindow.WaitFor(Function() closed)
+                Assert.Equal(choice = "Yes", window.Form.IsDisposed)
+            Next
+        End Using
     End Sub
 
 End Class
