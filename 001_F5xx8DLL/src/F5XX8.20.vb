@@ -330,13 +330,13 @@ Partial Public Class F5xx8
           txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         If pvt_autoStoreSetValuesInLUT Then
-            ' The table entry ORs the gain correction into the gain, but the table path leaves
-            ' it out of the register word. CByte throws OverflowException if the gain word
+            ' The table entry takes the gain exactly as written to the register word. CByte
+            ' throws OverflowException if the gain word
             ' exceeds 255. The phase is not masked here, so CByte also throws if the phase
             ' field exceeds 255.
             Dim lutEntry As New F5xx8_DLL.LutEntry With
                  {
-                     .gainValue = CByte(CByte(gain_Register) Or CByte(pvt_TXV_GAIN_CORR)),
+                     .gainValue = CByte(gain_Register),
                      .phaseValue = CByte(CByte(FiState_TXV_PHASE_CTRL.GetValue(Me)) Or CByte(pvt_TXV_PHASE_CORR))
                  }
             ' The table slot is the channel minus one, so channels count from 1 here and

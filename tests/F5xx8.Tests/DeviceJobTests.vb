@@ -303,13 +303,21 @@ Public Class DeviceJobTests
             Assert.Equal(CUShort(If(transmit, 1, 0)), window.Run(Function() window.Dut().H_TRN))
             Assert.Equal(transmit, window.Run(Function() Checkbox("chkLblTrxHlut").Checked))
         Next
-        ' Auto-store: a Tx V1 phase change is copied into table entry 1022 of channel 1.
+        ' Auto-store: a Tx V1 phase change is copied into table entry 1022 of channel 1, its gain
+        ' as written: from the gain table, with none of the correction box's bits.
+        Dim index = window.Run(Function() Enumerable.Range(0, 64).First(Function(i) (window.Dut().TX_VGA_LUT(i) And 3UI) <> 3UI))
+        Answering(Sub() window.Find(Of Global.F5xx8.calneTia)("zalnoriaTrkTxGainSetV1").Value = index)
+        MainWindow.WaitFor(Function() (Chip()(65) And &HFF) = window.Run(Function() window.Dut().TX_VGA_LUT(index)), 5)
+        Dim correction = window.Find(Of NumericUpDown)("nudTxGainCorrV")
+        Answering(Sub() correction.Value = 3)
         Dim phaseV1 = window.Find(Of Global.F5xx8.calneTia)("zalnoriaTrkTxPhaseSetV1")
         Answering(Sub() phaseV1.Value = 44)
         MainWindow.WaitFor(Function() ((Chip()(65) >> 8) And &HFC) = 44, 5)
         Dim entry = window.Run(Function() window.Dut().ReadLocalLut_Struct(1022, 0, LUT_SELECT.VERTICAL_LUT))
-        Assert.Equal(CByte(Chip()(65) >> 8), entry.phaseValue)
-        Assert.Equal(CByte(Chip()(65) And &HFF), entry.gainValue)
+        Dim word = Chip()(65)
+        Answering(Sub() correction.Value = 0)
+        Assert.Equal(CByte(word >> 8), entry.phaseValue)
+        Assert.Equal(CByte(word And &HFF), entry.gainValue)
     End Sub
 
     <Fact>
