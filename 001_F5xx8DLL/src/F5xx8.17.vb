@@ -139,7 +139,7 @@ Partial Public Class F5xx8
         ' does, which happens for a PHASE_CORR of 4 or more.
         If pvt_autoStoreSetValuesInLUT Then
             Dim tempVar As New F5xx8_DLL.LutEntry
-            tempVar.gainValue = CByte(rFLO) Or CByte(pvt_RXH_GAIN_CORR)
+            tempVar.gainValue = CByte(rFLO)
             tempVar.phaseValue = CByte(rXH_PHASE_CTRL_field.GetValue(Me)) Or CByte(pvt_RXH_PHASE_CORR << 6)
             ' The entry goes to LUT_A with LUT_ADDRESS_MAX and channel - 1, so channel 1 maps to
             ' index 0.
