@@ -13,7 +13,7 @@ Partial Public Class F5xx8
     Public Overridable Function Write_RXV_SET(ByRef channel As Byte) As List(Of KeyValuePair(Of String, UInt16))
 
         Const MASK_RXV_GAIN_CTRL As UInt32 = &H000000FC
-        Const MASK_RXV_PHASE_CTRL As UInt32 = &H000000FF
+        Const MASK_RXV_PHASE_CTRL As UInt32 = &H0000003F
 
         Dim REGISTER As Byte
         Dim VALUE As UInt32
@@ -81,7 +81,7 @@ Partial Public Class F5xx8
             ' CByte throws OverflowException above 255, so the gain field must fit one byte when
             ' auto-store is on.
             newEntry.gainValue = CByte(rxGainFieldValue)
-            ' The stored phase byte equals the high byte of VALUE. CByte throws if the phase
+            ' The stored phase byte equals the high byte of VALUE when phase control is below 64. CByte throws if the phase
             ' correction shifted by 6 exceeds 255, which happens for corrections above 3.
             newEntry.phaseValue = (CByte(prop1.GetValue(Me)) Or CByte(pvt_RXV_PHASE_CORR << 6))
             ' The LUT channel index is zero-based while channel is one-based. Channel 0 gives -1,
