@@ -411,7 +411,7 @@ Partial Public Class F5xx8
     ''' partly filled.
     ''' </summary>
     Public Overridable Function AutoDetectDevice(ByRef spiAddresses() As Byte) As F5xx8_DLL.DEVICE
-        If IoInterface.IsOpen Then
+        If Not IsNothing(IoInterface) AndAlso IoInterface.IsOpen Then
             Try
                 'get the spi address of the chip on the board
                 ReDim spiAddresses(-1)
