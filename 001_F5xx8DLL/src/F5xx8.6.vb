@@ -376,8 +376,8 @@ Partial Public Class F5xx8
     End Sub
 
     Public Overridable Sub SaveRegisterFile(ByVal fileName As String)
+        Dim file As System.IO.StreamWriter = Nothing
         Try
-            Dim file As System.IO.StreamWriter
             ' Opened in append mode, so each dump adds a new header and 128 lines to any existing
             ' file.
             file = My.Computer.FileSystem.OpenTextFileWriter(fileName, True)
@@ -399,6 +399,8 @@ Partial Public Class F5xx8
                             fileName & vbCrLf & _
                             ex.Message, "Error creating register file", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+            If file IsNot Nothing Then file.Close()
         End Try
     End Sub
 
