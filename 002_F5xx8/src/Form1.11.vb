@@ -181,7 +181,6 @@ Partial Public Class Form1
           End Using
           ' The flag is cleared before leaving so later edits are not ignored.
           CONTROL_CHANGED_VALUE = False
-          Return
         End Try
       Else
         'Control was unchecked, remove all unneeded register/field name pairs from dictionary
@@ -338,8 +337,9 @@ Partial Public Class Form1
   End Sub
 
   Private Sub InstallIODriversToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InstallIODriversToolStripMenuItem.Click
-    Dim ftdiDriverDialog As New frmFtdiDriverHelp
-    ftdiDriverDialog.ShowDialog()
+    Using ftdiDriverDialog As New frmFtdiDriverHelp
+      ftdiDriverDialog.ShowDialog()
+    End Using
   End Sub
 
   Private Sub pbCompanyLogo_Click(sender As Object, e As EventArgs) Handles toolStrLblWebLink.Click, pbCompanyLogo.Click
@@ -481,7 +481,7 @@ Partial Public Class Form1
   End Sub
 
   Private Sub btnAutoDetectDevice_Click(sender As Object, e As EventArgs) Handles btnAutoDetectDevice.Click
-    ' The button stays disabled during detection; the Catch swallows all errors, so it is always
+    ' The button stays disabled during detection; the Catch handles all errors, so it is always
     ' re-enabled at the end.
     btnAutoDetectDevice.Enabled = False
 
@@ -527,7 +527,7 @@ Partial Public Class Form1
           For addr As Byte = 0 To 15
             Me.cbChipAddress.Items.Add(addr)
           Next
-          Me.cbChipAddress.SelectedIndex = 0
+          Me.cbChipAddress.SelectedIndex = deviceValidAddresses(0)
         Else
           Me.cbChipAddress.Items.Clear()
           For Each addr As Byte In deviceValidAddresses
@@ -552,7 +552,9 @@ Partial Public Class Form1
         End If
       End If
     Catch ex As Exception
-
+      Using New CenteredMessageBox(Me)
+        MessageBox.Show(ex.Message, "Error identifying device type", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      End Using
     Finally
       ' The generic device is closed even after an error; a failure while closing is ignored.
       Try
