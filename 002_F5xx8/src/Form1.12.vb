@@ -159,6 +159,7 @@ Partial Public Class Form1
     End Sub
     '=====================================================================
     Private Sub OpenTxGainLutMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenTxGainLutMenuItem.Click
+        If IsNothing(dut) Then Exit Sub
         Dim openFileDialog1 As New OpenFileDialog()
 
         openFileDialog1.CheckFileExists = False
@@ -195,9 +196,9 @@ Partial Public Class Form1
                         dut.TX_VGA_LUT = newGainLut.lut
                     Else
                         Using (New CenteredMessageBox(Me))
-                            MessageBox.Show("Tx Gain table not loaded", _
-                                            "Tx Gain lookup table load was not successful and was not applied." & vbNewLine & _
+                            MessageBox.Show("Tx Gain lookup table load was not successful and was not applied." & vbNewLine & _
                                             "The table does not contain consecutive indexes.", _
+                                            "Tx Gain table not loaded", _
                                             MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Using
                         ' This leaves before the enable handler and slider updates run, so neither
@@ -227,8 +228,8 @@ Partial Public Class Form1
                     End Using
                 Else
                     Using (New CenteredMessageBox(Me))
-                        MessageBox.Show("Tx Gain table not loaded", _
-                                        "Tx Gain lookup table load was not successful and was not applied.", _
+                        MessageBox.Show("Tx Gain lookup table load was not successful and was not applied.", _
+                                        "Tx Gain table not loaded", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Using
                 End If
@@ -245,6 +246,7 @@ Partial Public Class Form1
     End Sub
     '=====================================================================
     Private Sub OpenRxGainLutMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenRxGainLutMenuItem.Click
+        If IsNothing(dut) Then Exit Sub
         Dim openFileDialog1 As New OpenFileDialog()
 
         openFileDialog1.CheckFileExists = False
@@ -279,9 +281,9 @@ Partial Public Class Form1
                         dut.RX_VGA_LUT = newGainLut.lut
                     Else
                         Using (New CenteredMessageBox(Me))
-                            MessageBox.Show("Rx Gain table not loaded", _
-                                            "Rx VGA Gain lookup table load was not successful and was not applied." & vbNewLine & _
+                            MessageBox.Show("Rx VGA Gain lookup table load was not successful and was not applied." & vbNewLine & _
                                             "The table does not contain consecutive indexes.", _
+                                            "Rx Gain table not loaded", _
                                             MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Using
                         Exit Sub
@@ -307,8 +309,8 @@ Partial Public Class Form1
                     End Using
                 Else
                     Using (New CenteredMessageBox(Me))
-                        MessageBox.Show("Rx Gain table not loaded", _
-                                        "Rx VGA Gain lookup table load was not successful and was not applied.", _
+                        MessageBox.Show("Rx VGA Gain lookup table load was not successful and was not applied.", _
+                                        "Rx Gain table not loaded", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Using
                 End If
@@ -549,9 +551,9 @@ Partial Public Class Form1
     End Sub
     '=====================================================================
     Private Sub chkLblTrxLutAutoTrx_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLblTrxLutAutoTrx.CheckedChanged
-        ' Ignored during startup. Afterwards it copies the checkbox into
+        ' Ignored during startup and with no device. Otherwise it copies the checkbox into
         ' dut.autoStoreSetValuesInLUT.
-        If Not GUI_STARTING_UP Then
+        If Not GUI_STARTING_UP AndAlso Not IsNothing(dut) Then
             dut.autoStoreSetValuesInLUT = chkLblTrxLutAutoTrx.Checked
         End If
     End Sub

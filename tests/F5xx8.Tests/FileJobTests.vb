@@ -103,7 +103,7 @@ Public Class FileJobTests
         window.StartClick("OpenRxGainLutMenuItem")
         ChooseFile("Select the rx gain lookup table to load:", rx, "Open")
         window.Answer("", "OK")
-        window.Answer("Rx VGA Gain lookup table load was not successful and was not applied.", "OK")
+        window.Answer("Rx Gain table not loaded", "OK")
         Assert.Equal(rxSize, window.Run(Function() window.Dut().RX_VGA_LUT_SIZE))
     End Sub
 
