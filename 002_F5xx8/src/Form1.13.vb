@@ -355,7 +355,7 @@ Partial Public Class Form1
                                 resetFtdiBoardSyncGui()
                             End Using
                         End If
-
+                        Return
                     End Try
                     ' Leaves the bar one step short of full, at 3 of 4.
                     ToolStripProgressBar.Value = ToolStripProgressBar.Maximum - 1
