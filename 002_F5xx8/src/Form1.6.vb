@@ -231,7 +231,7 @@ Partial Public Class Form1
                         End If
                     Catch ex As Exception
                         Using MB As New CenteredMessageBox(Me)
-                            MessageBox.Show("Exception in writing hardware." + ControlChars.NewLine + ex.InnerException.Message)
+                            MessageBox.Show("Exception in writing hardware." + ControlChars.NewLine + If(ex.InnerException IsNot Nothing, ex.InnerException.Message, ex.Message))
                         End Using
                     End Try
                 End If
