@@ -136,7 +136,7 @@ Partial Public Class Form1
 
                         End Try
                     Next
-                    ' The timer is re-enabled only on this mapped path, after every field of the
+                    ' On this mapped path the timer is re-enabled here, after every field of the
                     ' control has been tried.
                     tmrAutoClose.Enabled = True
                 End If
@@ -676,6 +676,7 @@ Partial Public Class Form1
 
 
         End Try
+        tmrAutoClose.Enabled = True
         CONTROL_CHANGED_VALUE = False
 
     End Sub
