@@ -479,6 +479,9 @@ Partial Public Class Form1
                 End Select
 
                 Dim propInfo As PropertyInfo = DUT_TYPE.GetProperty(propertyName, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+                If IsNothing(propInfo) Then
+                    Continue For
+                End If
                 Try
                     ' The InnerException reasoning also applies to setters. Narrowing conversions
                     ' throw OverflowException rather than truncate, for example 300 into a Byte
