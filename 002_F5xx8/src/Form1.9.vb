@@ -87,7 +87,7 @@ Partial Public Class Form1
 
     Private Sub cbChipReadMHz_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbChipReadMHz.SelectedIndexChanged
         If Not IsNothing(dut) Then
-            If cbChipWriteMHz.SelectedIndex > -1 Then
+            If cbChipReadMHz.SelectedIndex > -1 Then
                 dut.ReadFrequencyMHz = Convert.ToDouble(cbChipReadMHz.Items(cbChipReadMHz.SelectedIndex).ToString, System.Globalization.CultureInfo.InvariantCulture)
             End If
         End If
@@ -199,6 +199,7 @@ Partial Public Class Form1
                                     "The application will now exit.")
                 End Using
                 Application.Exit()
+                Return
             End Try
             ' The device type change alone does not program the chip; the user must program the
             ' recommended values afterwards.
@@ -560,6 +561,7 @@ Partial Public Class Form1
             txtCalVal.Text = ""
             MeasurePdetAdc(Sel, txtDigVal, txtSlope, txtOffset, txtCalVal,
                            fContinueGroup, inputIdx, sampleCount)
+            inputIdx = inputIdx + 1
         Loop While fContinueGroup
         runButton.Enabled = True
         runButton.Focus()
