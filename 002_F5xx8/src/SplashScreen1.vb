@@ -11,7 +11,7 @@ Public NotInheritable Class SplashScreen1
             ' dot-separated parts makes this indexing throw, so the Catch branch runs.
             Version.Text = System.String.Format(Version.Text, versionStrings(0), versionStrings(1), versionStrings(2), versionStrings(3))
         Catch
-            Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
+            Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
         End Try
 
         'Copyright info
