@@ -59,7 +59,7 @@ Public Class f5xx8_FastBeamSteeringLut
                     Next
                 Next
                 'fetch lut file & Load Table
-                Dim sr As New System.IO.StreamReader(value)
+                Using sr As New System.IO.StreamReader(value)
                 Dim nextLine As String
                 Do
                     ' Every physical line is counted, comments and blanks included, so reported
@@ -123,6 +123,7 @@ Public Class f5xx8_FastBeamSteeringLut
                     End If
                 Loop Until nextLine Is Nothing
                 sr.Close()
+                End Using
                 If numParsedLines <> ROW_COUNT Then
                     Throw New Exception(String.Format("Incorrect number of rows. For FBS each file must contain excatly {0} rows.", ROW_COUNT))
                 End If
