@@ -27,7 +27,7 @@ Public Class f5xx8_GainLut
         End If
         Try
             Dim table As New Dictionary(Of Integer, UInteger)
-            Dim reader As New IO.StreamReader(value)
+            Using reader As New IO.StreamReader(value)
             Dim line As String
             Do
                 lineNumber += 1UI
@@ -56,7 +56,7 @@ Public Class f5xx8_GainLut
                     End If
                 End If
             Loop While line IsNot Nothing
-            reader.Close()
+            End Using
             If rowCount < MIN_ROW_COUNT Then
                 Throw New Exception(String.Format("Incorrect number of rows. For gain table must contain at least {0} rows.", MIN_ROW_COUNT))
             End If
