@@ -129,7 +129,7 @@ Partial Public Class F5xx8
         'Write Data
         Dim rF_DATA As UInt32 =
                                       rFLO + _
-                                      ((((CUInt(rXH_PHASE_CTRL_field.GetValue(Me)) And &HFFUI) Or (pvt_RXH_PHASE_CORR << 6)) << 8))
+                                      ((((CUInt(rXH_PHASE_CTRL_field.GetValue(Me)) And &H3FUI) Or (pvt_RXH_PHASE_CORR << 6)) << 8))
         ' Bits 15-8 hold the phase byte, with RXH_PHASE_CORR shifted to its bit 6 (word bit 14).
         ' Bits 7-0 hold rFLO. Example: PHASE_CTRL &H12, PHASE_CORR 1 and rFLO &H7D give ((&H12 Or
         ' &H40) << 8) + &H7D = &H527D.

@@ -69,7 +69,8 @@ Public Class FileJobTests
         Dim lines = File.ReadAllLines(csv)
         Assert.Equal(129, lines.Length)
         Assert.StartsWith("0x41,0x11", lines(1 + &H41))
-        Assert.StartsWith("0x58,0x63", lines(1 + &H58))
+        ' RXH_PHASE_CTRL is six bits wide, so 99 keeps 35 and leaves the correction bits alone.
+        Assert.StartsWith("0x58,0x23", lines(1 + &H58))
         ' An empty field stops the load; the code then reloads the defaults.
         File.WriteAllText(edited, File.ReadAllText(edited).Replace("<RXH_PHASE_CTRL_3>99<", "<RXH_PHASE_CTRL_3><"))
         window.StartClick("OpenSettingsFileMenuItem")
