@@ -79,7 +79,7 @@ Partial Public Class F5xx8
         ' CASCBIAS 6..4, BIAS 3..0. Each field is masked to its width, so + acts as Or. For
         ' INPUTRTUNE 1, INTERCTUNE 2, INPUTCTUNE 1, PT 1, CASCBIAS 5, BIAS 9 and RSV 0, the
         ' word is 0x19D9.
-        Dim txt_Register As UInt32 = ((CUInt(FState_RSV_TXV_DRV.GetValue(Me)) And &H7UI) << 1 * 13) +
+        Dim registerWord As UInt32 = ((CUInt(FState_RSV_TXV_DRV.GetValue(Me)) And &H7UI) << 1 * 13) +
                                  ((CUInt(FState_TXV_DA_INPUTRTUNE.GetValue(Me)) And &H1UI) << 1 * 12) +
                                  ((CUInt(FState_TXV_DA_INTERCTUNE.GetValue(Me)) And &H3UI) << 1 * 10) +
                                  ((CUInt(FState_TXV_DA_INPUTCTUNE.GetValue(Me)) And &H3UI) << 1 * 8) +
@@ -87,7 +87,7 @@ Partial Public Class F5xx8
                                  ((CUInt(FState_TXV_DA_CASCBIAS.GetValue(Me)) And &H7UI) << 1 * 4) +
                                  ((CUInt(FState_TXV_DA_BIAS.GetValue(Me)) And &HFUI) << 1 * 0) + 0UI
         WriteRegister(regAddr,
-          txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+          registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return ret
     End Function
@@ -156,7 +156,7 @@ Partial Public Class F5xx8
 
         ' Layout: RSV 15..13, FB 12, BIASR 11..10, CASCCAP 9..8, BG 7, CASCBIAS 6..4, BIAS
         ' 3..0. The widths match Write_TXV_DRV, but the fields take different slots.
-        Dim txt_Register As UInt32 = ((CUInt(FState_RSV_TXV_PA.GetValue(Me)) And &H7UI) << 1 * 13) +
+        Dim registerWord As UInt32 = ((CUInt(FState_RSV_TXV_PA.GetValue(Me)) And &H7UI) << 1 * 13) +
                                  ((CUInt(FState_TXV_PA_FB.GetValue(Me)) And &H1UI) << 1 * 12) +
                                  ((CUInt(FState_TXV_PA_BIASR.GetValue(Me)) And &H3UI) << 1 * 10) +
                                  ((CUInt(FState_TXV_PA_CASCCAP.GetValue(Me)) And &H3UI) << 1 * 8) +
@@ -164,7 +164,7 @@ Partial Public Class F5xx8
                                  ((CUInt(FState_TXV_PA_CASCBIAS.GetValue(Me)) And &H7UI) << 1 * 4) +
                                  ((CUInt(FState_TXV_PA_BIAS.GetValue(Me)) And &HFUI) << 1 * 0) + 0UI
         WriteRegister(regAddr,
-          txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+          registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return ret
     End Function
@@ -239,7 +239,7 @@ Partial Public Class F5xx8
 
         ' Layout: RSV 15..13, PS_CORR 12, PS_PT 11, PS_BIAS 10..8, VGA2_PT 7, VGA2_BIAS 6..4,
         ' VGA1_PT 3, VGA1_BIAS 2..0.
-        Dim txt_Register As UInt32 = ((CUInt(FState_RSV_TXV_PS_VGA.GetValue(Me)) And &H7UI) << 1 * 13) +
+        Dim registerWord As UInt32 = ((CUInt(FState_RSV_TXV_PS_VGA.GetValue(Me)) And &H7UI) << 1 * 13) +
                                  ((CUInt(FState_TXV_PS_CORR.GetValue(Me)) And &H1UI) << 1 * 12) +
                                  ((CUInt(FState_TXV_PS_PT.GetValue(Me)) And &H1UI) << 1 * 11) +
                                  ((CUInt(FState_TXV_PS_BIAS.GetValue(Me)) And &H7UI) << 1 * 8) +
@@ -248,7 +248,7 @@ Partial Public Class F5xx8
                                  ((CUInt(FState_TXV_VGA1_PT.GetValue(Me)) And &H1UI) << 1 * 3) +
                                  ((CUInt(FState_TXV_VGA1_BIAS.GetValue(Me)) And &H7UI) << 1 * 0) + 0UI
         WriteRegister(regAddr,
-          txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+          registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return ret
     End Function
@@ -324,10 +324,10 @@ Partial Public Class F5xx8
         ' Phase goes to bits 15..8 and gain to bits 7..0. And binds tighter than Or, so the
         ' phase correction is ORed into the masked phase before the shift. For gain 0x56,
         ' phase 0x40 and correction 0x1, the word is (0x41 << 8) + 0x56 = 0x4156.
-        Dim txt_Register As UInt32 = gain_Register +
+        Dim registerWord As UInt32 = gain_Register +
                                  ((CUInt(FiState_TXV_PHASE_CTRL.GetValue(Me)) And &HFFUI Or pvt_TXV_PHASE_CORR) << 1 * 8)
         WriteRegister(regAddr,
-          txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+          registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         If pvt_autoStoreSetValuesInLUT Then
             ' The table entry takes the gain exactly as written to the register word. CByte
@@ -368,9 +368,9 @@ Partial Public Class F5xx8
         Dim value_RSV_TXV_SPARE1 As UShort = FState_RSV_TXV_SPARE1.GetValue(Me)
         ret.Add(New KeyValuePair(Of String, UShort)("RSV_TXV_SPARE1", value_RSV_TXV_SPARE1))
 
-        Dim txt_Register As UInt32 = ((CUInt(FState_RSV_TXV_SPARE1.GetValue(Me)) And &HFFFFUI) << 1 * 0) + 0UI
+        Dim registerWord As UInt32 = ((CUInt(FState_RSV_TXV_SPARE1.GetValue(Me)) And &HFFFFUI) << 1 * 0) + 0UI
         WriteRegister(regAddr,
-          txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+          registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return ret
     End Function
@@ -395,9 +395,9 @@ Partial Public Class F5xx8
         Dim value_RSV_TXV_SPARE2 As UShort = FState_RSV_TXV_SPARE2.GetValue(Me)
         ret.Add(New KeyValuePair(Of String, UShort)("RSV_TXV_SPARE2", value_RSV_TXV_SPARE2))
 
-        Dim txt_Register As UInt32 = ((CUInt(FState_RSV_TXV_SPARE2.GetValue(Me)) And &HFFFFUI) << 1 * 0) + 0UI
+        Dim registerWord As UInt32 = ((CUInt(FState_RSV_TXV_SPARE2.GetValue(Me)) And &HFFFFUI) << 1 * 0) + 0UI
         WriteRegister(regAddr,
-          txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+          registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return ret
     End Function
@@ -460,14 +460,14 @@ Partial Public Class F5xx8
         ' VLUT_TRN is bit 14, VLUT_PTR starts at bit 4, and V4..V1 are bits 3..0. PTR is ANDed
         ' with LUT_ADDRESS_MAX, and it stays clear of TRN only while that mask keeps it within
         ' 10 bits. Once fields overlap, + carries into the next field instead of acting as Or.
-        Dim txt_Register As UInt32 = ((CUInt(FState_VLUT_TRN.GetValue(Me)) And &H1UI) << 1 * 14) +
+        Dim registerWord As UInt32 = ((CUInt(FState_VLUT_TRN.GetValue(Me)) And &H1UI) << 1 * 14) +
                                  ((CUInt(FState_VLUT_PTR.GetValue(Me)) And LUT_ADDRESS_MAX) << 1 * 4) +
                                  ((CUInt(FState_V4_EN.GetValue(Me)) And &H1UI) << 1 * 3) +
                                  ((CUInt(FState_V3_EN.GetValue(Me)) And &H1UI) << 1 * 2) +
                                  ((CUInt(FState_V2_EN.GetValue(Me)) And &H1UI) << 1 * 1) +
                                  ((CUInt(FState_V1_EN.GetValue(Me)) And &H1UI) << 1 * 0) + 0UI
         WriteRegister(regAddr,
-          txt_Register, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+          registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return ret
     End Function

@@ -86,27 +86,27 @@ Partial Public Class F5xx8
         'Address
         Dim REG_ADDR As Byte = meType.GetProperty(String.Format("REG_RXH_SET_{0}_ADDR", channel), BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.Public).GetValue(Me)
         jsonList.Add(New KeyValuePair(Of String, UInt16)("REGISTER", REG_ADDR))
-        Dim rFLO As UInt32 = 0
+        Dim gainByte As UInt32 = 0
         ' In LUT mode the gain part comes from pvt_RxGainLut, and GAIN_CTRL_n and RXH_GAIN_CORR
         ' are neither read nor logged.
         If pvt_RX_VGA_LUT_ENABLED Then
             Dim rXH_VGA_LUT_VALUE_Value As UInt16 = meType.GetField(String.Format("pvt_RXH_VGA_LUT_VALUE_{0}", channel), BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.Public).GetValue(Me)
-            rFLO = 0
+            gainByte = 0
             ' A missing key throws before any register write, so the device and GAIN_CTRL_n stay
             ' unchanged. The UInt16 LUT value widens to the Integer key.
             If pvt_RxGainLut.ContainsKey(rXH_VGA_LUT_VALUE_Value) Then
 
-                rFLO = pvt_RxGainLut(rXH_VGA_LUT_VALUE_Value)
+                gainByte = pvt_RxGainLut(rXH_VGA_LUT_VALUE_Value)
                 ' This keeps GAIN_CTRL_n in step with what the table supplied, with bits 1-0
                 ' cleared by &HFC. A later non-LUT write then rebuilds the same bits 7-2.
-                meType.GetField(String.Format("pvt_RXH_GAIN_CTRL_{0}", channel), BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.Public).SetValue(Me, CUShort(rFLO And &HFC))
+                meType.GetField(String.Format("pvt_RXH_GAIN_CTRL_{0}", channel), BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.Public).SetValue(Me, CUShort(gainByte And &HFC))
             Else
                 Throw New Exception("Invalid Rx VGA Lookup Table.")
             End If
 
             ' This logs the table entry, not the LUT index, even though the key names the index
             ' field.
-            jsonList.Add(New KeyValuePair(Of String, UInt16)(String.Format("pvt_RXH_VGA_LUT_VALUE_{0}", channel), rFLO))
+            jsonList.Add(New KeyValuePair(Of String, UInt16)(String.Format("pvt_RXH_VGA_LUT_VALUE_{0}", channel), gainByte))
 
         Else
             Dim rXH_GAIN_CTRL_field As FieldInfo = meType.GetField(String.Format("pvt_RXH_GAIN_CTRL_{0}", channel), BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.Public)
@@ -119,7 +119,7 @@ Partial Public Class F5xx8
 
             ' Gain control keeps bits 7-2 and the correction fills the low bits. Example:
             ' GAIN_CTRL &H7F and GAIN_CORR 1 give &H7C Or 1 = &H7D.
-            rFLO = ((rXH_GAIN_CTRL_Value And &HFCUI) << 0) Or rXH_GAIN_CORR_Value
+            gainByte = ((rXH_GAIN_CTRL_Value And &HFCUI) << 0) Or rXH_GAIN_CORR_Value
         End If
         'Aggregate Data
         Dim rXH_PHASE_CTRL_field As FieldInfo = meType.GetField(String.Format("pvt_RXH_PHASE_CTRL_{0}", channel), BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.Public)
@@ -128,22 +128,22 @@ Partial Public Class F5xx8
 
         'Write Data
         Dim rF_DATA As UInt32 =
-                                      rFLO + _
+                                      gainByte + _
                                       ((((CUInt(rXH_PHASE_CTRL_field.GetValue(Me)) And &H3FUI) Or (pvt_RXH_PHASE_CORR << 6)) << 8))
         ' Bits 15-8 hold the phase byte, with RXH_PHASE_CORR shifted to its bit 6 (word bit 14).
-        ' Bits 7-0 hold rFLO. Example: PHASE_CTRL &H12, PHASE_CORR 1 and rFLO &H7D give ((&H12 Or
+        ' Bits 7-0 hold gainByte. Example: PHASE_CTRL &H12, PHASE_CORR 1 and gainByte &H7D give ((&H12 Or
         ' &H40) << 8) + &H7D = &H527D.
         WriteRegister(REG_ADDR, rF_DATA, pvt_REGISTER_LOAD_IMMEDIATE, 255)
         ' This runs only after the register write, so the device is already updated if this step
-        ' throws. CByte throws OverflowException when rFLO exceeds 255, or when PHASE_CORR << 6
+        ' throws. CByte throws OverflowException when gainByte exceeds 255, or when PHASE_CORR << 6
         ' does, which happens for a PHASE_CORR of 4 or more.
         If pvt_autoStoreSetValuesInLUT Then
-            Dim tempVar As New F5xx8_DLL.LutEntry
-            tempVar.gainValue = CByte(rFLO)
-            tempVar.phaseValue = CByte(rXH_PHASE_CTRL_field.GetValue(Me)) Or CByte(pvt_RXH_PHASE_CORR << 6)
+            Dim lutEntry As New F5xx8_DLL.LutEntry
+            lutEntry.gainValue = CByte(gainByte)
+            lutEntry.phaseValue = CByte(rXH_PHASE_CTRL_field.GetValue(Me)) Or CByte(pvt_RXH_PHASE_CORR << 6)
             ' The entry goes to LUT_A with LUT_ADDRESS_MAX and channel - 1, so channel 1 maps to
             ' index 0.
-            WriteLutLocal(LUT_ADDRESS_MAX, channel - 1, F5xx8_DLL.LUT_SELECT.LUT_A, tempVar, 255)
+            WriteLutLocal(LUT_ADDRESS_MAX, channel - 1, F5xx8_DLL.LUT_SELECT.LUT_A, lutEntry, 255)
         End If
         Return jsonList
     End Function

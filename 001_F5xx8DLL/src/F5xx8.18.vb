@@ -19,7 +19,7 @@ Partial Public Class F5xx8
         Dim VALUE As UInt32
 
         Dim pvtRxvPhaseCtrl As UInt16
-        Dim prop1 As System.Reflection.FieldInfo
+        Dim phaseCtrlField As System.Reflection.FieldInfo
         Dim codes As New List(Of KeyValuePair(Of String, UInt16))
 
         ' The channel number is built into the member name. A channel with no matching
@@ -63,13 +63,13 @@ Partial Public Class F5xx8
             codes.Add(New KeyValuePair(Of String, UInt16)("RXV_GAIN_CORR", pvt_RXV_GAIN_CORR))
         End If
 
-        prop1 = meType.GetField(String.Format("pvt_RXV_PHASE_CTRL_{0}", channel), BindingFlags.IgnoreCase Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        pvtRxvPhaseCtrl = prop1.GetValue(Me)
+        phaseCtrlField = meType.GetField(String.Format("pvt_RXV_PHASE_CTRL_{0}", channel), BindingFlags.IgnoreCase Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        pvtRxvPhaseCtrl = phaseCtrlField.GetValue(Me)
         codes.Add(New KeyValuePair(Of String, UInt16)(String.Format("RXV_PHASE_CTRL_{0}", channel), pvtRxvPhaseCtrl))
         ' Packed word: low byte is the gain field, high byte is phase control with the phase
         ' correction shifted to bits 6-7. Example: gain ctrl 0x28, gain corr 1, phase ctrl 0x10,
         ' phase corr 2 gives 0x29 + ((0x10 Or 0x80) << 8) = 0x9029.
-        VALUE = rxGainFieldValue + (((CUInt(prop1.GetValue(Me)) And MASK_RXV_PHASE_CTRL) Or (pvt_RXV_PHASE_CORR << 6)) << 8)
+        VALUE = rxGainFieldValue + (((CUInt(phaseCtrlField.GetValue(Me)) And MASK_RXV_PHASE_CTRL) Or (pvt_RXV_PHASE_CORR << 6)) << 8)
 
         ' The register is written before the optional LUT store, so an exception in the store
         ' leaves the device already updated.
@@ -83,7 +83,7 @@ Partial Public Class F5xx8
             newEntry.gainValue = CByte(rxGainFieldValue)
             ' The stored phase byte equals the high byte of VALUE when phase control is below 64. CByte throws if the phase
             ' correction shifted by 6 exceeds 255, which happens for corrections above 3.
-            newEntry.phaseValue = (CByte(prop1.GetValue(Me)) Or CByte(pvt_RXV_PHASE_CORR << 6))
+            newEntry.phaseValue = (CByte(phaseCtrlField.GetValue(Me)) Or CByte(pvt_RXV_PHASE_CORR << 6))
             ' The LUT channel index is zero-based while channel is one-based. Channel 0 gives -1,
             ' and CByte(-1) throws OverflowException.
             WriteLutLocal(LUT_ADDRESS_MAX, CByte(channel - 1), LUT_SELECT.RXV_LUT, newEntry, 255)

@@ -162,14 +162,14 @@ Partial Public Class F5xx8
             combinedValue_TXH_SET_GAINCTRL = ((CUInt(fld_TXH_GAIN_CTRL.GetValue(Me)) And 252UI) << 0) Or pvt_TXH_GAIN_CORR
         End If
 
-        Dim fld_TXS_PHASE_CTRL As System.Reflection.FieldInfo = meType.GetField(String.Format("pvt_TXH_PHASE_CTRL_{0}", channel), BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
-        Dim value_TXS_PHASE_CTRL As UShort = fld_TXS_PHASE_CTRL.GetValue(Me)
-        argvalues.Add(New KeyValuePair(Of String, UShort)(String.Format("TXH_PHASE_CTRL_{0}", channel), value_TXS_PHASE_CTRL))
+        Dim fld_TXH_PHASE_CTRL As System.Reflection.FieldInfo = meType.GetField(String.Format("pvt_TXH_PHASE_CTRL_{0}", channel), BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
+        Dim value_TXH_PHASE_CTRL As UShort = fld_TXH_PHASE_CTRL.GetValue(Me)
+        argvalues.Add(New KeyValuePair(Of String, UShort)(String.Format("TXH_PHASE_CTRL_{0}", channel), value_TXH_PHASE_CTRL))
 
         ' The phase byte, ORed with TXH_PHASE_CORR, goes in bits 8 to 15 above the gain byte. E.g.
         ' phase 0x40, correction 0x01 and gain 0xFD give 0x41FD. The correction is not masked, so
         ' it must fit in one byte.
-        Dim combinedValue_TXH_SET As UInteger = combinedValue_TXH_SET_GAINCTRL Or ((((CUInt(fld_TXS_PHASE_CTRL.GetValue(Me)) And &HFFUI) Or pvt_TXH_PHASE_CORR) << 8) + 0UI)
+        Dim combinedValue_TXH_SET As UInteger = combinedValue_TXH_SET_GAINCTRL Or ((((CUInt(fld_TXH_PHASE_CTRL.GetValue(Me)) And &HFFUI) Or pvt_TXH_PHASE_CORR) << 8) + 0UI)
         WriteRegister(ADDRs_TXH_SET, combinedValue_TXH_SET, pvt_REGISTER_LOAD_IMMEDIATE, CByte(255))
 
         ' This runs only after the register write, so the stored entry mirrors what was sent to
@@ -179,7 +179,7 @@ Partial Public Class F5xx8
             entry.gainValue = combinedValue_TXH_SET_GAINCTRL
             ' CByte throws OverflowException if the phase field or TXH_PHASE_CORR exceeds 255,
             ' because neither is masked here as it is for the register word.
-            entry.phaseValue = (CByte(fld_TXS_PHASE_CTRL.GetValue(Me)) Or CByte(pvt_TXH_PHASE_CORR))
+            entry.phaseValue = (CByte(fld_TXH_PHASE_CTRL.GetValue(Me)) Or CByte(pvt_TXH_PHASE_CORR))
 
             ' The table slot is one below the channel number, so channel 1 fills slot 0. The
             ' stored gain is the same word written to the register, correction bits included.

@@ -107,7 +107,7 @@ Partial Public Class F5xx8
                 k = k + 2
             Next
 
-            Dim writeReadDback As Boolean = False
+            Dim readbackMismatch As Boolean = False
             Dim receiveBuffer(sendBufferLength) As UInt32
             Dim i_write As Integer = 0
 
@@ -142,16 +142,16 @@ Partial Public Class F5xx8
                             receiveBuffer = Me.ReadRegister(registerAddress, values.Length, ChipAddress)
 
                             If values(i) <> receiveBuffer(i) Then
-                                writeReadDback = True
+                                readbackMismatch = True
                                 Exit For
                             Else
-                                writeReadDback = False
+                                readbackMismatch = False
                                 Exit For
                             End If
 
                         End If
                     Next
-                    If Not writeReadDback Then Exit For
+                    If Not readbackMismatch Then Exit For
                 Else
                     Exit For
                 End If
@@ -159,9 +159,9 @@ Partial Public Class F5xx8
 
             If READBACK_EVERY_WRITE Then
                 ' i_write is 6 here whenever all attempts ran. Whether it throws depends only on
-                ' the last comparison that set writeReadDback.
+                ' the last comparison that set readbackMismatch.
                 If i_write > 5 Then
-                    If writeReadDback Then ' Report errors, if any, occured during write & readback
+                    If readbackMismatch Then ' Report errors, if any, occured during write & readback
                         RaiseEvent RegisterWriteError(Me, registerAddress + i)
                         Throw New Exception(String.Format("F5xx8_300.vb:  Readback error on register address 0x{0:X2}.  Wrote 0x{1:X3} Read 0x{2:X3}.", registerAddress + i, values(i), receiveBuffer(i)))
                     End If

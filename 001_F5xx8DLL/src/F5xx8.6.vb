@@ -308,8 +308,8 @@ Partial Public Class F5xx8
                         ElseIf rType Is DECIMAL_TYPE Then
                             ' Double.Parse uses the current culture, so decimal separators in the
                             ' file must match it.
-                            Dim myDecimal As Double = Double.Parse(dataEle.InnerText)
-                            SetClassVariableValue(fieldName, myDecimal)
+                            Dim myDouble As Double = Double.Parse(dataEle.InnerText)
+                            SetClassVariableValue(fieldName, myDouble)
                         End If
                     Else
                         ' Unknown tags do not stop the load. Known fields are still applied, but
@@ -342,14 +342,14 @@ Partial Public Class F5xx8
     End Function
 
     Public Overridable Sub SaveSettingsFile(ByVal fileName As String)
-        Dim m_xslWriterSettings As XmlWriterSettings
+        Dim writerSettings As XmlWriterSettings
         Try
-            m_xslWriterSettings = New XmlWriterSettings()
-            m_xslWriterSettings.Indent = True
+            writerSettings = New XmlWriterSettings()
+            writerSettings.Indent = True
 
-            Using m_xmlWriter As XmlWriter = XmlWriter.Create(fileName, m_xslWriterSettings)
-                m_xmlWriter.WriteStartDocument()
-                m_xmlWriter.WriteStartElement("BEAMFORMER_SETTINGS")
+            Using settingsWriter As XmlWriter = XmlWriter.Create(fileName, writerSettings)
+                settingsWriter.WriteStartDocument()
+                settingsWriter.WriteStartElement("BEAMFORMER_SETTINGS")
 
                 ' Only names in _FieldPropertyNames that exist as "pvt_" fields are written. Element
                 ' names keep their case from the list, and loading upper-cases them, so a saved
@@ -358,12 +358,12 @@ Partial Public Class F5xx8
                     If ClassVariableExists(propertyName) Then
                         ' Every value is written as a UInt16, whatever the field's type.
                         Dim propertyValue As UInt16 = GetClassVariableValue(propertyName)
-                        m_xmlWriter.WriteElementString(propertyName, propertyValue.ToString)
+                        settingsWriter.WriteElementString(propertyName, propertyValue.ToString)
                     End If
                 Next
 
-                m_xmlWriter.WriteEndElement()
-                m_xmlWriter.WriteEndDocument()
+                settingsWriter.WriteEndElement()
+                settingsWriter.WriteEndDocument()
             End Using
         Catch ex As Exception
             ' Errors are shown, not thrown, so the caller cannot tell that the save failed. The

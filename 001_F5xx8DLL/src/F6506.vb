@@ -421,16 +421,16 @@ Public Class F6506
         Dim regs As List(Of KeyValuePair(Of String, UInt16)) = New List(Of KeyValuePair(Of String, UInt16))
         Dim PI As Reflection.PropertyInfo
         Dim FI As Reflection.FieldInfo
-        Dim iV As Byte
-        Dim defaultVal As UInt32
+        Dim regAddr As Byte
+        Dim registerWord As UInt32
 
         ' The address comes from the property named "REG_ENV_ADDR". If no such property exists, PI
         ' is Nothing and the next line throws NullReferenceException.
         PI = meType.GetProperty("REG_ENV_ADDR", Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
         ' GetValue returns Object, and the late conversion to Byte throws OverflowException if the
         ' address is above 255.
-        iV = PI.GetValue(Me)
-        regs.Add(New KeyValuePair(Of String, UInt16)("REGISTER", iV))
+        regAddr = PI.GetValue(Me)
+        regs.Add(New KeyValuePair(Of String, UInt16)("REGISTER", regAddr))
 
         ' Bits 15..13 are read through the field "pvt_RSV_ENV_15_13". setDeviceDefaultsF6506
         ' clears that field, and its spelling must match for GetField to find it.
@@ -467,7 +467,7 @@ Public Class F6506
         ' cannot spill into a neighbouring field. For example, 0x1FF in RSV_ENV_7_0 keeps only
         ' 0xFF. Because the fields do not overlap, + gives the same result as Or. With the
         ' defaults (both reserved fields 0, all five enables 1) the word is &H1F00, which is 7936.
-        defaultVal = ((CUInt(RSV_ENV_15_13) And &H7UI) << 13) +
+        registerWord = ((CUInt(RSV_ENV_15_13) And &H7UI) << 13) +
                      ((CUInt(RSV_ENV_7_0) And &HFFUI) << 0) +
                      ((CUInt(TXV_DA_EN) And &H1UI) << 11) +
                      ((CUInt(TXV_PA_EN) And &H1UI) << 12) +
@@ -477,7 +477,7 @@ Public Class F6506
 
         ' The whole 16-bit word is written in one transfer, so every field in REG_ENV is replaced
         ' at once.
-        WriteRegister(iV, defaultVal, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+        WriteRegister(regAddr, registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return regs
 
@@ -551,13 +551,13 @@ Public Class F6506
         Dim regs As List(Of KeyValuePair(Of String, UInt16)) = New List(Of KeyValuePair(Of String, UInt16))
         Dim PI As Reflection.PropertyInfo
         Dim FI As Reflection.FieldInfo
-        Dim iV As Byte
-        Dim defaultVal As UInt32
+        Dim regAddr As Byte
+        Dim registerWord As UInt32
 
         ' The same Nothing and Byte overflow rules as Write_ENV apply to "REG_ENH_ADDR".
         PI = meType.GetProperty("REG_ENH_ADDR", Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
-        iV = PI.GetValue(Me)
-        regs.Add(New KeyValuePair(Of String, UInt16)("REGISTER", iV))
+        regAddr = PI.GetValue(Me)
+        regs.Add(New KeyValuePair(Of String, UInt16)("REGISTER", regAddr))
 
         FI = meType.GetField("pvt_RSV_ENH_15_13", Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)
         Dim RSV_ENH_15_13 As UInt16 = FI.GetValue(Me)
@@ -589,7 +589,7 @@ Public Class F6506
 
         ' REG_ENH uses the same bit positions as REG_ENV: 15..13 reserved, 12 PA_EN, 11 DA_EN, 10
         ' PS_EN, 9 VGA2_EN, 8 VGA1_EN, 7..0 reserved. With the defaults the word is &H1F00.
-        defaultVal = ((CUInt(RSV_ENH_15_13) And &H7UI) << 13) +
+        registerWord = ((CUInt(RSV_ENH_15_13) And &H7UI) << 13) +
                      ((CUInt(RSV_ENH_7_0) And &HFFUI) << 0) +
                      ((CUInt(TXH_DA_EN) And &H1UI) << 11) +
                      ((CUInt(TXH_PA_EN) And &H1UI) << 12) +
@@ -599,7 +599,7 @@ Public Class F6506
 
         ' The whole 16-bit word is written in one transfer, so every field in REG_ENH is replaced
         ' at once.
-        WriteRegister(iV, defaultVal, pvt_REGISTER_LOAD_IMMEDIATE, 255)
+        WriteRegister(regAddr, registerWord, pvt_REGISTER_LOAD_IMMEDIATE, 255)
 
         Return regs
 

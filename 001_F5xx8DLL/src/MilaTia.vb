@@ -442,7 +442,7 @@ Public Class MilaTia
 						serialNumberOkay = True
 
 						If typeOkay AndAlso descriptionOkay AndAlso serialNumberOkay Then
-							Dim isNewDevice As Boolean = False
+							Dim alreadyListed As Boolean = False
 							Dim foundSN As String
 
 							' Process new connected Device
@@ -451,14 +451,14 @@ Public Class MilaTia
 								' case-insensitively. Serials sharing that prefix are listed once.
 								' A serial shorter than eight characters makes Substring throw.
 								If String.Compare(deviceInfoNode.SerialNumber.Substring(0, 8), foundSN, True) = 0 Then
-									isNewDevice = True
+									alreadyListed = True
 									Exit For
 								End If
 							Next
 
-							' isNewDevice is True when the prefix is already in the list. In that
+							' alreadyListed is True when the prefix is already in the list. In that
 							' case nothing is added.
-							If isNewDevice = False Then
+							If alreadyListed = False Then
 								foundDeviceCount += 1
 
 								ReDim Preserve serialNumber(foundDeviceCount - 1)
@@ -702,13 +702,11 @@ Public Class MilaTia
 	End Sub
 
 	Public Sub setMpsseFlushBufferToHost()
-		Dim rxLength As UInt32 = 0
-		Dim readLength As UInt32 = 0 'Returns the number of bytes read from the rx buffer.
-		Dim writeLength As UInt32 = 0 'Returns the number of bytes written per call to WriteBuff
+		Dim responseLength As UInt32 = 0
 		Dim writeData(-1) As Byte
 		Dim readData(-1) As Byte
-		' writeLength is 0 and is passed as responseLength, so no reply is read.
-		sendMpsseCommand(FT_MPSSE_FLUSH_COMMAND, writeData, writeLength, readData)
+		' responseLength is 0, so no reply is read.
+		sendMpsseCommand(FT_MPSSE_FLUSH_COMMAND, writeData, responseLength, readData)
 	End Sub
 
 	'Form to write and read to the FTDI drive.
@@ -781,52 +779,52 @@ Public Class MilaTia
 	Public Sub setMpsseEnableLoopback()
 		' An array with bound 0 holds one zero byte. The frame sent is the command, one zero byte,
 		' then FLUSH.
-		Dim writeDataLenght(0) As Byte
+		Dim writeData(0) As Byte
 		Dim readData(0) As Byte
 		Dim readLength As UInt32 = 0
-		sendMpsseCommand(FT_MPSSE_ENABLE_LOOPBACK_COMMAND, writeDataLenght, readLength, readData)
+		sendMpsseCommand(FT_MPSSE_ENABLE_LOOPBACK_COMMAND, writeData, readLength, readData)
 	End Sub
 
 	Public Sub setMpsseDisableClockDivideByFive()
-		Dim writeDataLenght(0) As Byte
+		Dim writeData(0) As Byte
 		Dim readData(0) As Byte
 		Dim readLength As UInt32 = 0
-		sendMpsseCommand(FT_MPSSE_DISABLE_CLOCK_DIVIDE_BY_FIVE_COMMAND, writeDataLenght, readLength, readData)
+		sendMpsseCommand(FT_MPSSE_DISABLE_CLOCK_DIVIDE_BY_FIVE_COMMAND, writeData, readLength, readData)
 	End Sub
 
 	Public Sub setMpsseEnableClockDivideByFive()
-		Dim writeDataLenght(0) As Byte
+		Dim writeData(0) As Byte
 		Dim readData(0) As Byte
 		Dim readLength As UInt32 = 0
-		sendMpsseCommand(FT_MPSSE_ENABLE_CLOCK_DIVIDE_BY_FIVE_COMMAND, writeDataLenght, readLength, readData)
+		sendMpsseCommand(FT_MPSSE_ENABLE_CLOCK_DIVIDE_BY_FIVE_COMMAND, writeData, readLength, readData)
 	End Sub
 
 	Public Sub setMpsseDisableAdaptiveClocking()
-		Dim writeDataLenght(0) As Byte
+		Dim writeData(0) As Byte
 		Dim readData(0) As Byte
 		Dim readLength As UInt32 = 0
-		sendMpsseCommand(FT_MPSSE_DISABLE_ADAPTIVE_CLOCKING_COMMAND, writeDataLenght, readLength, readData)
+		sendMpsseCommand(FT_MPSSE_DISABLE_ADAPTIVE_CLOCKING_COMMAND, writeData, readLength, readData)
 	End Sub
 
 	Public Sub setMpsseEnableAdaptiveClocking()
-		Dim writeDataLenght(0) As Byte
+		Dim writeData(0) As Byte
 		Dim readData(0) As Byte
 		Dim readLength As UInt32 = 0
-		sendMpsseCommand(FT_MPSSE_ENABLE_ADAPTIVE_CLOCKING_COMMAND, writeDataLenght, readLength, readData)
+		sendMpsseCommand(FT_MPSSE_ENABLE_ADAPTIVE_CLOCKING_COMMAND, writeData, readLength, readData)
 	End Sub
 
 	Public Sub setMpsseDisableThreePhaseClocking()
-		Dim writeDataLenght(0) As Byte
+		Dim writeData(0) As Byte
 		Dim readData(0) As Byte
 		Dim readLength As UInt32 = 0
-		sendMpsseCommand(FT_MPSSE_DISABLE_THREE_PHASE_CLOCKING_COMMAND, writeDataLenght, readLength, readData)
+		sendMpsseCommand(FT_MPSSE_DISABLE_THREE_PHASE_CLOCKING_COMMAND, writeData, readLength, readData)
 	End Sub
 
 	Public Sub setMpsseEnableThreePhaseClocking()
-		Dim writeDataLenght(0) As Byte
+		Dim writeData(0) As Byte
 		Dim readData(0) As Byte
 		Dim readLength As UInt32 = 0
-		sendMpsseCommand(FT_MPSSE_ENABLE_THREE_PHASE_CLOCKING_COMMAND, writeDataLenght, readLength, readData)
+		sendMpsseCommand(FT_MPSSE_ENABLE_THREE_PHASE_CLOCKING_COMMAND, writeData, readLength, readData)
 	End Sub
 
 End Class
