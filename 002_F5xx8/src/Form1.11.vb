@@ -7,7 +7,7 @@ Partial Public Class Form1
   Inherits Form
 
 
-  Private Sub chkTransmitHGainSync_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub SyncCheckbox_CheckedChanged(sender As Object, e As EventArgs)
 
     ' Handlers fire while the form is being initialised; syncing is skipped until startup ends.
     If (GUI_STARTING_UP) Then
@@ -602,7 +602,7 @@ Partial Public Class Form1
 
   End Sub
 
-  Private Sub nudBasicFastBeamEditIdx_ValueChanged(sender As Object, e As EventArgs) Handles nudFbsEditIdx.ValueChanged
+  Private Sub nudFbsEditIdx_ValueChanged(sender As Object, e As EventArgs) Handles nudFbsEditIdx.ValueChanged
     updateFbsEditTable()
   End Sub
   ''' <summary>

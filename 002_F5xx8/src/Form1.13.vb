@@ -17,19 +17,19 @@ Partial Public Class Form1
             OpenBoard(boardObj)
             ' Encoding: Tx = 1 and Rx = 0, horizontal = 1 and vertical = 0, immediate load = 1.
             If (rbFbsSelectTx.Checked) Then
-                trx = 1
+                trx = LUT_TRX_SELECT.LUT_TRANSMIT
             Else
-                trx = 0
+                trx = LUT_TRX_SELECT.LUT_RECEIVE
             End If
             If (rbFbsSelectHorizontal.Checked) Then
-                hv = 1
+                hv = LUT_SELECT.HORIZONTAL_LUT
             Else
-                hv = 0
+                hv = LUT_SELECT.VERTICAL_LUT
             End If
             If (chkLblFbsImmediateEnable.Checked) Then
-                immediate = 1
+                immediate = RF_LOAD.REGISTER_IMMEDIATE
             Else
-                immediate = 0
+                immediate = RF_LOAD.REGISTER_BUFFERED
             End If
             If (rbFbsSelectLocal.Checked) Then
                 dut.WriteFastBeamSteeringModeLocal(zalnoriaTrkFbsSelectIndex.Value, hv, trx, immediate, 255)
@@ -62,14 +62,14 @@ Partial Public Class Form1
                 Dim toggleEn As TOGGLE_MODE
                 Dim subArrayEn As SUBARRAY_MODE
                 If (chkLblToggleEnable.Checked) Then
-                    toggleEn = 1
+                    toggleEn = TOGGLE_MODE.CLK_LUT_INCREMENT
                 Else
-                    toggleEn = 0
+                    toggleEn = TOGGLE_MODE.NO_LUT_INCREMENT
                 End If
                 If (chkLblFbsSaEnable.Checked) Then
-                    subArrayEn = 1
+                    subArrayEn = SUBARRAY_MODE.SUBARRAY
                 Else
-                    subArrayEn = 0
+                    subArrayEn = SUBARRAY_MODE.GLOBAL_MODE
                 End If
                 ' This narrows Decimal to Byte, so the numeric box must stay within 0 to 255 or
                 ' the conversion throws.
@@ -181,7 +181,7 @@ Partial Public Class Form1
         ' Raw writes always pass RF_LOAD 1, the same value the FBS path uses when its immediate
         ' box is checked.
         Try
-            dut.WriteRegister(regAddress, regValue, CType(1, RF_LOAD), 255)
+            dut.WriteRegister(regAddress, regValue, RF_LOAD.REGISTER_IMMEDIATE, 255)
         Catch ex As Exception
             ' A verified write that does not read back is reported; the Register Log holds its
             ' WRITE_ERROR line.
@@ -216,7 +216,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub chkBasicFastBeachkFbsEditEn_CheckedChangedmEditEn_CheckedChanged(sender As Object, e As EventArgs) Handles chkFbsEditEn.CheckedChanged
+    Private Sub chkFbsEditEn_CheckedChanged(sender As Object, e As EventArgs) Handles chkFbsEditEn.CheckedChanged
         If (Not GUI_STARTING_UP) Then
             updateFbsEditTable()
         End If
@@ -224,11 +224,11 @@ Partial Public Class Form1
 
     Private Sub btnFbsEditProgramSend_Click(sender As Object, e As EventArgs) Handles btnFbsEditProgramSend.Click
         Dim index As UInt16 = nudFbsEditIdx.Value
-        Dim hor As LUT_SELECT
+        Dim lutSelect As LUT_SELECT
         If (rbFbsEditHorizontal.Checked) Then
-            hor = 1
+            lutSelect = LUT_SELECT.HORIZONTAL_LUT
         Else
-            hor = 0
+            lutSelect = LUT_SELECT.VERTICAL_LUT
         End If
         ' Nothing happens unless editing is enabled and both dut and fbsLut exist.
         If (chkFbsEditEn.Checked) Then
@@ -246,9 +246,9 @@ Partial Public Class Form1
                         End Using
                         Return
                     End If
-                    Dim configValue As Byte = 0
-                    If (Byte.TryParse(txtFbsEditGainCh1.Text, configValue) AndAlso configValue > -1 AndAlso configValue < 256) Then
-                        entry0.gainValue = configValue
+                    Dim gainValue As Byte = 0
+                    If (Byte.TryParse(txtFbsEditGainCh1.Text, gainValue) AndAlso gainValue > -1 AndAlso gainValue < 256) Then
+                        entry0.gainValue = gainValue
                     Else
                         Using centeredMsgBox As New CenteredMessageBox(Me)
                             MessageBox.Show("Data entry error in channel 1 GAIN_SET value. Please correct and retry.")
@@ -265,8 +265,8 @@ Partial Public Class Form1
                         End Using
                         Return
                     End If
-                    If (Byte.TryParse(txtFbsEditGainCh2.Text, configValue) AndAlso configValue > -1 AndAlso configValue < 256) Then
-                        entry1.gainValue = configValue
+                    If (Byte.TryParse(txtFbsEditGainCh2.Text, gainValue) AndAlso gainValue > -1 AndAlso gainValue < 256) Then
+                        entry1.gainValue = gainValue
                     Else
                         Using centeredMsgBox As New CenteredMessageBox(Me)
                             MessageBox.Show("Data entry error in channel 2 GAIN_SET value. Please correct and retry.")
@@ -283,8 +283,8 @@ Partial Public Class Form1
                         End Using
                         Return
                     End If
-                    If (Byte.TryParse(txtFbsEditGainCh3.Text, configValue) AndAlso configValue > -1 AndAlso configValue < 256) Then
-                        entry2.gainValue = configValue
+                    If (Byte.TryParse(txtFbsEditGainCh3.Text, gainValue) AndAlso gainValue > -1 AndAlso gainValue < 256) Then
+                        entry2.gainValue = gainValue
                     Else
                         Using centeredMsgBox As New CenteredMessageBox(Me)
                             MessageBox.Show("Data entry error in channel 3 GAIN_SET value. Please correct and retry.")
@@ -301,8 +301,8 @@ Partial Public Class Form1
                         End Using
                         Return
                     End If
-                    If (Byte.TryParse(txtFbsEditGainCh4.Text, configValue) AndAlso configValue > -1 AndAlso configValue < 256) Then
-                        entry3.gainValue = configValue
+                    If (Byte.TryParse(txtFbsEditGainCh4.Text, gainValue) AndAlso gainValue > -1 AndAlso gainValue < 256) Then
+                        entry3.gainValue = gainValue
                     Else
                         Using centeredMsgBox As New CenteredMessageBox(Me)
                             MessageBox.Show("Data entry error in channel 4 GAIN_SET value. Please correct and retry.")
@@ -311,10 +311,10 @@ Partial Public Class Form1
                     End If
                     ' The cached table is updated before the hardware writes, so if a write below
                     ' throws, the cache holds values the chip may not have.
-                    fbsLut.Update(index, hor, 0, entry0)
-                    fbsLut.Update(index, hor, 1, entry1)
-                    fbsLut.Update(index, hor, 2, entry2)
-                    fbsLut.Update(index, hor, 3, entry3)
+                    fbsLut.Update(index, lutSelect, 0, entry0)
+                    fbsLut.Update(index, lutSelect, 1, entry1)
+                    fbsLut.Update(index, lutSelect, 2, entry2)
+                    fbsLut.Update(index, lutSelect, 3, entry3)
 
                     Try
                         ' Four writes, one per channel. The bar's maximum matches that count.
@@ -325,18 +325,18 @@ Partial Public Class Form1
                         ToolStripProgressBar.Maximum = totalWrites
                         Dim boardObj As SensorCalibration = Nothing
                         OpenBoard(boardObj)
-                        dut.WriteLutLocal(index, 0, hor, entry0, 255)
+                        dut.WriteLutLocal(index, 0, lutSelect, entry0, 255)
                         ' The log's last argument counts channels 1 to 4, while the write above
                         ' addresses them 0 to 3.
                         logBitFieldObj.AddFastBeamLocalLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), index, 1)
                         If (Not RUNNING_MACRO) Then Invoke(Sub() updateProgressBar())
-                        dut.WriteLutLocal(index, 1, hor, entry1, 255)
+                        dut.WriteLutLocal(index, 1, lutSelect, entry1, 255)
                         logBitFieldObj.AddFastBeamLocalLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), index, 2)
                         If (Not RUNNING_MACRO) Then Invoke(Sub() updateProgressBar())
-                        dut.WriteLutLocal(index, 2, hor, entry2, 255)
+                        dut.WriteLutLocal(index, 2, lutSelect, entry2, 255)
                         logBitFieldObj.AddFastBeamLocalLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), index, 3)
                         If (Not RUNNING_MACRO) Then Invoke(Sub() updateProgressBar())
-                        dut.WriteLutLocal(index, 3, hor, entry3, 255)
+                        dut.WriteLutLocal(index, 3, lutSelect, entry3, 255)
                         logBitFieldObj.AddFastBeamLocalLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), index, 4)
                         If (Not RUNNING_MACRO) Then Invoke(Sub() updateProgressBar())
                     Catch ex As Exception

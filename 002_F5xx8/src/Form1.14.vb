@@ -139,8 +139,8 @@ Partial Public Class Form1
         DefineSyncCheckboxControlsCommon()
         ' The sync handler is called directly with each checkbox as sender instead of toggling the
         ' boxes, so their Checked state is left as it is.
-        chkTransmitHGainSync_CheckedChanged(cbSyncTxHGain, New EventArgs) 'Reset the Gain Sync control PATH determinatino variables before doing something
-        chkTransmitHGainSync_CheckedChanged(cbSyncTxVGain, New EventArgs)
+        SyncCheckbox_CheckedChanged(cbSyncTxHGain, New EventArgs) 'Reset the Gain Sync control PATH determinatino variables before doing something
+        SyncCheckbox_CheckedChanged(cbSyncTxVGain, New EventArgs)
         If chkTxGainTableEnable.Checked = True Then 'Enabled
             dut.TX_VGA_LUT_ENABLED = True
             ' In LUT mode the slider value is a table index, so it runs from 0 to size - 1. For
@@ -290,8 +290,8 @@ Partial Public Class Form1
         End If
         SETTING_DEFAULT_VALUES = True
         DefineSyncCheckboxControls()
-        chkTransmitHGainSync_CheckedChanged(cbSyncRxHGain, New EventArgs) 'Reset the Gain Sync control PATH determinatino variables before doing something
-        chkTransmitHGainSync_CheckedChanged(cbSyncRxVGain, New EventArgs)
+        SyncCheckbox_CheckedChanged(cbSyncRxHGain, New EventArgs) 'Reset the Gain Sync control PATH determinatino variables before doing something
+        SyncCheckbox_CheckedChanged(cbSyncRxVGain, New EventArgs)
         If chkRxGainTableEnable.Checked = True Then 'Enabled
             dut.RX_VGA_LUT_ENABLED = True
             ' Rx LUT index range, for example 0..15 for a 16-entry table.
@@ -451,9 +451,8 @@ Partial Public Class Form1
                 sfd.InitialDirectory = deviceSettingOpenPath
                 ' Cancel leaves the Try without saving and without the success message.
                 If sfd.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-                Dim folderName As String = sfd.FileName
                 ' The chosen folder becomes the starting folder for the next save dialog.
-                deviceSettingOpenPath = Path.GetDirectoryName(folderName)
+                deviceSettingOpenPath = Path.GetDirectoryName(sfd.FileName)
                 'Now grab the current register settings of the device
                 OpenBoard(Nothing)
                 ' The registers are read after the dialog closes, so the file holds the device

@@ -385,10 +385,10 @@ Partial Public Class Form1
         ' Lowered only after every control has been filled and set from the class values.
         GUI_STARTING_UP = False
         ' One handler serves all four sync checkboxes; the sender tells them apart.
-        chkTransmitHGainSync_CheckedChanged(cbSyncTxHGain, New EventArgs)
-        chkTransmitHGainSync_CheckedChanged(cbSyncTxVGain, New EventArgs)
-        chkTransmitHGainSync_CheckedChanged(cbSyncRxHGain, New EventArgs)
-        chkTransmitHGainSync_CheckedChanged(cbSyncRxVGain, New EventArgs)
+        SyncCheckbox_CheckedChanged(cbSyncTxHGain, New EventArgs)
+        SyncCheckbox_CheckedChanged(cbSyncTxVGain, New EventArgs)
+        SyncCheckbox_CheckedChanged(cbSyncRxHGain, New EventArgs)
+        SyncCheckbox_CheckedChanged(cbSyncRxVGain, New EventArgs)
         ' Runs the connection check once now rather than waiting for a timer tick, since
         ' tmrDutConnection was created disabled.
         tmrDutConnection_Tick(sender, e)

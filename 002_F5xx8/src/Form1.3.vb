@@ -183,27 +183,27 @@ Partial Public Class Form1
                         ' Removing before adding keeps a single subscription per checkbox across
                         ' repeated calls. Otherwise each call would stack another handler, and the
                         ' sync would run several times per click.
-                        RemoveHandler currentCheckbox.CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                        RemoveHandler currentCheckbox.CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                     Catch
                     End Try
                     ' One handler serves every sync checkbox, including the V, gain-step and bias
                     ' boxes. It can only tell them apart by sender.
-                    AddHandler currentCheckbox.CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                    AddHandler currentCheckbox.CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                 Case INVERTED_CHECKBOX_TYPE
                     Dim currentCheckbox As InvertedCheckbox = currentControl
                     Try
-                        RemoveHandler currentCheckbox.CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                        RemoveHandler currentCheckbox.CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                     Catch
                     End Try
-                    AddHandler currentCheckbox.CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                    AddHandler currentCheckbox.CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                 Case CHECKBOX_LABEL_TYPE
                     Dim currentCheckbox As checkBoxWithLabel = currentControl
                     Try
-                        RemoveHandler currentCheckbox.CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                        RemoveHandler currentCheckbox.CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                     Catch ex As Exception
 
                     End Try
-                    AddHandler currentCheckbox.CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                    AddHandler currentCheckbox.CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
             End Select
         Next
     End Sub

@@ -172,13 +172,13 @@ Partial Public Class Form1
                         Try
                             'try to remove the event if it is already there.  In a lambda (inline event
                             ' handler this will fail, that's okay)
-                            RemoveHandler .CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                            RemoveHandler .CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                         Catch
                         End Try
                         ' All twelve sync checkboxes, whether TX or RX, gain, phase, gain mode or
-                        ' bias, share this one handler despite its name. The subscription itself
+                        ' bias, share this one handler. The subscription itself
                         ' carries nothing about which group changed; only the sender does.
-                        AddHandler .CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                        AddHandler .CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                     End With
                 ' Same remove-then-add as the plain CheckBox case. The DirectCast needs ctrl to be
                 ' an InvertedCheckbox or a class derived from it.
@@ -187,10 +187,10 @@ Partial Public Class Form1
                         Try
                             'try to remove the event if it is already there.  In a lambda (inline event
                             ' handler this will fail, that's okay)
-                            RemoveHandler .CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                            RemoveHandler .CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                         Catch
                         End Try
-                        AddHandler .CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                        AddHandler .CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                     End With
                 ' Same pattern for checkBoxWithLabel. Catching into ex instead of a bare Catch
                 ' behaves the same, since ex is never used.
@@ -199,11 +199,11 @@ Partial Public Class Form1
                         Try
                             'try to remove the event if it is already there.  In a lambda (inline event
                             ' handler this will fail, that's okay)
-                            RemoveHandler .CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                            RemoveHandler .CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                         Catch ex As Exception
 
                         End Try
-                        AddHandler .CheckedChanged, AddressOf chkTransmitHGainSync_CheckedChanged
+                        AddHandler .CheckedChanged, AddressOf SyncCheckbox_CheckedChanged
                     End With
             End Select
         Next

@@ -572,7 +572,7 @@ Partial Public Class Form1
     ''' This runs whenever a cell loses focus. If the device object exists but is closed, it tries
     ''' to reopen it and ignores any failure.
     ''' </summary>
-    Private Sub dgvDut_CellContentClick3(sender As Object, e As EventArgs) Handles dgvDut.CellLeave
+    Private Sub dgvDut_CellLeave(sender As Object, e As EventArgs) Handles dgvDut.CellLeave
         If IsNothing(dut) = False Then
             If dut.IsOpen = False Then
                 Try

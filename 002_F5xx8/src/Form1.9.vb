@@ -462,8 +462,8 @@ Partial Public Class Form1
         End If
 
         Dim txtDigVal As TextBox = Nothing
-        Dim txtSlope As TextBox = Nothing
-        Dim txtOffset As TextBox = Nothing
+        Dim txtConstant As TextBox = Nothing
+        Dim txtCoefficient As TextBox = Nothing
         Dim txtCalVal As TextBox = Nothing
         Dim fContinueGroup As Boolean = False
         Dim Sel As PdetSelectEnum = PdetSelectEnum.NONE
@@ -493,64 +493,64 @@ Partial Public Class Form1
 
                 Case "btnSensorAdcMeasPdetH1"
                     txtDigVal = txtSensorDigValPDetH1
-                    txtSlope = txtSensorSlopePDetH1
-                    txtOffset = txtSensorOffsetPDetH1
+                    txtConstant = txtSensorSlopePDetH1
+                    txtCoefficient = txtSensorOffsetPDetH1
                     txtCalVal = txtSensorCalValPDetH1
                     Sel = PdetSelectEnum.H1
                     buttonName = "btnSensorAdcMeasPdetH2"
 
                 Case "btnSensorAdcMeasPdetH2"
                     txtDigVal = txtSensorDigValPDetH2
-                    txtSlope = txtSensorSlopePDetH2
-                    txtOffset = txtSensorOffsetPDetH2
+                    txtConstant = txtSensorSlopePDetH2
+                    txtCoefficient = txtSensorOffsetPDetH2
                     txtCalVal = txtSensorCalValPDetH2
                     Sel = PdetSelectEnum.H2
                     buttonName = "btnSensorAdcMeasPdetH3"
 
                 Case "btnSensorAdcMeasPdetH3"
                     txtDigVal = txtSensorDigValPDetH3
-                    txtSlope = txtSensorSlopePDetH3
-                    txtOffset = txtSensorOffsetPDetH3
+                    txtConstant = txtSensorSlopePDetH3
+                    txtCoefficient = txtSensorOffsetPDetH3
                     txtCalVal = txtSensorCalValPDetH3
                     Sel = PdetSelectEnum.H3
                     buttonName = "btnSensorAdcMeasPdetH4"
 
                 Case "btnSensorAdcMeasPdetH4"
                     txtDigVal = txtSensorDigValPDetH4
-                    txtSlope = txtSensorSlopePDetH4
-                    txtOffset = txtSensorOffsetPDetH4
+                    txtConstant = txtSensorSlopePDetH4
+                    txtCoefficient = txtSensorOffsetPDetH4
                     txtCalVal = txtSensorCalValPDetH4
                     Sel = PdetSelectEnum.H4
                     fContinueGroup = False
 
                 Case "btnSensorAdcMeasPdetV1"
                     txtDigVal = txtSensorDigValPDetV1
-                    txtSlope = txtSensorSlopePDetV1
-                    txtOffset = txtSensorOffsetPDetV1
+                    txtConstant = txtSensorSlopePDetV1
+                    txtCoefficient = txtSensorOffsetPDetV1
                     txtCalVal = txtSensorCalValPDetV1
                     Sel = PdetSelectEnum.V1
                     buttonName = "btnSensorAdcMeasPdetV2"
 
                 Case "btnSensorAdcMeasPdetV2"
                     txtDigVal = txtSensorDigValPDetV2
-                    txtSlope = txtSensorSlopePDetV2
-                    txtOffset = txtSensorOffsetPDetV2
+                    txtConstant = txtSensorSlopePDetV2
+                    txtCoefficient = txtSensorOffsetPDetV2
                     txtCalVal = txtSensorCalValPDetV2
                     Sel = PdetSelectEnum.V2
                     buttonName = "btnSensorAdcMeasPdetV3"
 
                 Case "btnSensorAdcMeasPdetV3"
                     txtDigVal = txtSensorDigValPDetV3
-                    txtSlope = txtSensorSlopePDetV3
-                    txtOffset = txtSensorOffsetPDetV3
+                    txtConstant = txtSensorSlopePDetV3
+                    txtCoefficient = txtSensorOffsetPDetV3
                     txtCalVal = txtSensorCalValPDetV3
                     Sel = PdetSelectEnum.V3
                     buttonName = "btnSensorAdcMeasPdetV4"
 
                 Case "btnSensorAdcMeasPdetV4"
                     txtDigVal = txtSensorDigValPDetV4
-                    txtSlope = txtSensorSlopePDetV4
-                    txtOffset = txtSensorOffsetPDetV4
+                    txtConstant = txtSensorSlopePDetV4
+                    txtCoefficient = txtSensorOffsetPDetV4
                     txtCalVal = txtSensorCalValPDetV4
                     Sel = PdetSelectEnum.V4
                     fContinueGroup = False
@@ -559,7 +559,7 @@ Partial Public Class Form1
             ' shown.
             txtDigVal.Text = ""
             txtCalVal.Text = ""
-            MeasurePdetAdc(Sel, txtDigVal, txtSlope, txtOffset, txtCalVal,
+            MeasurePdetAdc(Sel, txtDigVal, txtConstant, txtCoefficient, txtCalVal,
                            fContinueGroup, inputIdx, sampleCount)
             inputIdx = inputIdx + 1
         Loop While fContinueGroup
