@@ -337,12 +337,12 @@ Partial Public Class F5xx8
             Dim lutEntry As New F5xx8_DLL.LutEntry With
                  {
                      .gainValue = CByte(gain_Register),
-                     .phaseValue = CByte(CByte(FiState_TXV_PHASE_CTRL.GetValue(Me)) Or CByte(pvt_TXV_PHASE_CORR))
+                     .phaseValue = CByte(FiState_TXV_PHASE_CTRL.GetValue(Me)) Or CByte(pvt_TXV_PHASE_CORR)
                  }
             ' The table slot is the channel minus one, so channels count from 1 here and
             ' channel 1 fills slot 0. For channel 0, channel - 1 is the Integer -1 and CByte
             ' throws OverflowException, after the register has already been written.
-            Me.WriteLutLocal(1022, CByte(channel - 1), F5xx8_DLL.LUT_SELECT.MODE0_SET, lutEntry, 255)
+            Me.WriteLutLocal(FBS_GUI_TX_INDEX, CByte(channel - 1), F5xx8_DLL.LUT_SELECT.MODE0_SET, lutEntry, 255)
         End If
 
         Return ret

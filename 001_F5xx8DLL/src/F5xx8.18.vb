@@ -44,7 +44,7 @@ Partial Public Class F5xx8
             If pvt_RxGainLut.ContainsKey(VGA_LUT_VALUE) Then
                 ' In the LUT path the table entry is used whole as the gain field and
                 ' pvt_RXV_GAIN_CORR is not ORed in, so the entry must already hold any trim bits.
-                rxGainFieldValue = CUInt(pvt_RxGainLut.Item(VGA_LUT_VALUE))
+                rxGainFieldValue = pvt_RxGainLut.Item(VGA_LUT_VALUE)
                 ' The masked LUT value (bits 0-1 cleared) is copied back into pvt_RXV_GAIN_CTRL_n,
                 ' so a later write with the LUT disabled reuses this gain.
                 meType.GetField(String.Format("pvt_RXV_GAIN_CTRL_{0}", channel), BindingFlags.IgnoreCase Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(Me, CUShort(rxGainFieldValue And MASK_RXV_GAIN_CTRL))

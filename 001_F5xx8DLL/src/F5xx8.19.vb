@@ -183,7 +183,7 @@ Partial Public Class F5xx8
 
             ' The table slot is one below the channel number, so channel 1 fills slot 0. The
             ' stored gain is the same word written to the register, correction bits included.
-            WriteLutLocal(1022UI, channel - 1, F5xx8_DLL.LUT_SELECT.TXVGALUT, entry, 255)
+            WriteLutLocal(FBS_GUI_TX_INDEX, channel - 1, F5xx8_DLL.LUT_SELECT.TXVGALUT, entry, 255)
         End If
         Return argvalues
     End Function

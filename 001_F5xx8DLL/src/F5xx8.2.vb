@@ -81,30 +81,20 @@ Partial Public Class F5xx8
     Protected Sub DefineTypes() 'Populate the data type variables
 
 
-        ' These locals are never assigned. As value types they hold zero, so calling GetType on
-        ' them is valid and returns the declared type. It cannot throw a NullReferenceException
-        ' the way it would on a reference type.
-        Dim OTPword As UInt16
-        Dim PCMword As Int16
-        Dim Codewords As UInt32
-        Dim Varword As Int32
-        Dim MTPword As UInt64
-        Dim Devword As Int64
-
         BOOLEAN_TYPE = GetType(Boolean)
         BYTE_TYPE = GetType(Byte)
 
-        ' Same Type as UINT16_TYPE below, because both come from the same UInt16 local.
-        USHORT_TYPE = OTPword.GetType
-        ' Same Type as INT16_TYPE below, because both come from the same Int16 local.
-        SHORT_TYPE = PCMword.GetType
-        UINT16_TYPE = OTPword.GetType
-        INT16_TYPE = PCMword.GetType
-        UINT32_TYPE = Codewords.GetType
-        INT32_TYPE = Varword.GetType
+        ' Same Type as UINT16_TYPE below: UShort is UInt16.
+        USHORT_TYPE = GetType(UShort)
+        ' Same Type as INT16_TYPE below: Short is Int16.
+        SHORT_TYPE = GetType(Short)
+        UINT16_TYPE = GetType(UInt16)
+        INT16_TYPE = GetType(Int16)
+        UINT32_TYPE = GetType(UInt32)
+        INT32_TYPE = GetType(Int32)
 
-        UINT64_TYPE = MTPword.GetType
-        INT64_TYPE = Devword.GetType
+        UINT64_TYPE = GetType(UInt64)
+        INT64_TYPE = GetType(Int64)
 
 
         ' Integer is an alias for Int32 in VB, so this Type compares equal to INT32_TYPE.

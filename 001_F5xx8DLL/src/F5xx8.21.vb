@@ -122,7 +122,7 @@ Partial Public Class F5xx8
                     ClockFrequencyMHz = pvt_WriteFrequencyMHz
                 End If
 
-                IoInterface.WriteSpiBytes(sendBuffer, sendBuffer.Length, ChipSelect, True, 49)
+                IoInterface.WriteSpiBytes(sendBuffer, sendBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
                 For i = 0 To values.Length - 1
                     ' RegisterWritten fires once per value on every attempt, with the address
@@ -222,7 +222,7 @@ Partial Public Class F5xx8
             ' data associated with this command.  However, there is no commmand where the chip selects are raised between widdle writes.
             ' To SCK timing is the same (high 8 bits then low 8 bits) but the chip select stay dropped for every 8 bits - it is just do
             ' not rissed during the command.
-            IoInterface.WriteSpiBytes(sendBuffer, sendBuffer.Length, ChipSelect, True, 49)
+            IoInterface.WriteSpiBytes(sendBuffer, sendBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
             ' Global writes are never read back. The event reports the value sent, not a value
             ' confirmed on a chip.
@@ -289,7 +289,7 @@ Partial Public Class F5xx8
             ' data associated with this command.  However, there is no commmand where the chip selects are raised between widdle writes.
             ' To SCK timing is the same (high 8 bits then low 8 bits) but the chip select stay dropped for every 8 bits - it is just do
             ' not rissed during the command.
-            IoInterface.WriteSpiBytes(sendBuffer, sendBuffer.Length, ChipSelect, True, 49)
+            IoInterface.WriteSpiBytes(sendBuffer, sendBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
             For i = 0 To values.Length - 1
                 ' The event fires once per value, with the address advanced by the value's index.
@@ -549,7 +549,7 @@ Partial Public Class F5xx8
                 ClockFrequencyMHz = pvt_WriteFrequencyMHz
             End If
 
-            IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, 49)
+            IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
             If READBACK_EVERY_WRITE = False Then
                 Exit Do
@@ -619,7 +619,7 @@ Partial Public Class F5xx8
                 ClockFrequencyMHz = pvt_WriteFrequencyMHz
             End If
 
-            IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, 49)
+            IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
             If READBACK_EVERY_WRITE = False Then
                 Exit Do
@@ -670,7 +670,7 @@ Partial Public Class F5xx8
         outBuffer(2) = CByte(lutAddress And &HFFUS)
 
         Dim k As Integer = 3
-        For i As Integer = 0 To 3
+        For i As Integer = 0 To LUT_CHANNEL_MAX
             outBuffer(k) = CByte(lutEntry(i).phaseValue And &HFFS)
             outBuffer(k + 1) = CByte(lutEntry(i).gainValue And &HFFS)
             k = k + 2
@@ -690,11 +690,11 @@ Partial Public Class F5xx8
 
         ' This write is sent once with no retry. The readback below only compares values and never
         ' rewrites.
-        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, 49)
+        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
         If READBACK_EVERY_WRITE Then
             ' lutChannel is reused as the readback index, 0..3.
-            For lutChannel = 0 To 3
+            For lutChannel = 0 To LUT_CHANNEL_MAX
                 Dim tempLutEntry As LutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
                 If Not tempLutEntry.phaseValue = lutEntry(lutChannel).phaseValue Or Not tempLutEntry.gainValue = lutEntry(lutChannel).gainValue Then
                     tempLutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
@@ -740,7 +740,7 @@ Partial Public Class F5xx8
         If pvt_ClockFrequencyMHz <> pvt_WriteFrequencyMHz Then
             ClockFrequencyMHz = pvt_WriteFrequencyMHz
         End If
-        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, 49)
+        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
     End Sub
 
@@ -762,7 +762,7 @@ Partial Public Class F5xx8
         If pvt_ClockFrequencyMHz <> pvt_WriteFrequencyMHz Then
             ClockFrequencyMHz = pvt_WriteFrequencyMHz
         End If
-        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, 49)
+        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
     End Sub
 
@@ -801,7 +801,7 @@ Partial Public Class F5xx8
             ClockFrequencyMHz = pvt_WriteFrequencyMHz
         End If
 
-        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, 49)
+        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, True, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
 
     End Sub
 
@@ -839,7 +839,7 @@ Partial Public Class F5xx8
             ClockFrequencyMHz = pvt_WriteFrequencyMHz
         End If
 
-        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, writeClkInhibit, 49)
+        IoInterface.WriteSpiBytes(outBuffer, outBuffer.Length, ChipSelect, writeClkInhibit, FT_MPSSE_WR_BYTES_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
     End Sub
 
     ' Partial timing valid only while chip select is down with clock - no data - specifies "Rise chip select low while clock stays low and no bus contension.
@@ -859,7 +859,7 @@ Partial Public Class F5xx8
 
         ' This call carries no command or address. It passes a one-byte zero buffer to
         ' WriteSpiBits with inhibit False.
-        IoInterface.WriteSpiBits(OutBuffer, OutBuffer.Length, ChipSelect, writeClkInhibit, 51)
+        IoInterface.WriteSpiBits(OutBuffer, OutBuffer.Length, ChipSelect, writeClkInhibit, FT_MPSSE_WR_BITS_CMD_FALLING_CLOCK_EDGE_WITH_READ_MSB_FIRST)
     End Sub
 
     ' Partial timing valid only while chip select is down with clock - no data - specifies "Rise chip select low while clock stays low and no bus contension.

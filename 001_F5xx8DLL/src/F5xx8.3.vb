@@ -39,7 +39,7 @@ Partial Public Class F5xx8
     ''' CByte(0) converts to False, so the GPIO state starts False. Its name is also the last entry
     ''' in _FieldPropertyNames.
     ''' </summary>
-    Public pvt_LNA_SW_GPIO_STATE As Boolean = Convert.ToBoolean(CByte(0))
+    Public pvt_LNA_SW_GPIO_STATE As Boolean = False
 
 #Region "'REGISTER MAP:'"
     Public pvt_REGISTER_LOAD_IMMEDIATE As Global.F5xx8_DLL.F5xx8_DLL.RF_LOAD = Global.F5xx8_DLL.F5xx8_DLL.RF_LOAD.REGISTER_IMMEDIATE

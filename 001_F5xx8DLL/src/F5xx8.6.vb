@@ -19,8 +19,7 @@ Partial Public Class F5xx8
     ''' set, RX bias, TX bias. The lookup tables come last.
     ''' </summary>
     Public Overridable Function ProgramDevice() As List(Of KeyValuePair(Of String, UInt16))
-        Dim wordList As New List(Of KeyValuePair(Of String, UInt16))
-        wordList = Write_CTRL_CFG()
+        Dim wordList As List(Of KeyValuePair(Of String, UInt16)) = Write_CTRL_CFG()
         wordList.AddRange(Write_MBIAS)
         wordList.AddRange(Write_SENS_EN)
         wordList.AddRange(Write_SENS_CTRL)
@@ -386,7 +385,7 @@ Partial Public Class F5xx8
 
             Dim registerAddress As UInt32
 
-            For registerAddress = 0 To 127
+            For registerAddress = 0 To MAX_REGISTER_ADDRESS
                 Dim registerValue As UInt32 = ReadRegister(registerAddress, CByte(255))
                 ' Address 10 with value 0x1234 is written as "0x0A,0x1234".
                 file.WriteLine(String.Format("0x{0:X2},0x{1:X4}", registerAddress, registerValue))
@@ -417,10 +416,10 @@ Partial Public Class F5xx8
         Dim A3hi As Boolean = Convert.ToBoolean((externalAddress And 8) >> 3)
         ' When the interface is not open, the pins are left unchanged and no error is raised.
         If IsOpen Then
-            IoInterface.SetPortDLowByteBitValue(A0hi, 4)
-            IoInterface.SetPortDLowByteBitValue(A1hi, 6)
-            IoInterface.SetPortDLowByteBitValue(A2hi, 5)
-            IoInterface.SetPortDLowByteBitValue(A3hi, 7)
+            IoInterface.SetPortDLowByteBitValue(A0hi, GPIO_ADDR0_BIT_NUMBER)
+            IoInterface.SetPortDLowByteBitValue(A1hi, GPIO_ADDR1_BIT_NUMBER)
+            IoInterface.SetPortDLowByteBitValue(A2hi, GPIO_ADDR2_BIT_NUMBER)
+            IoInterface.SetPortDLowByteBitValue(A3hi, GPIO_ADDR3_BIT_NUMBER)
         End If
     End Sub
 

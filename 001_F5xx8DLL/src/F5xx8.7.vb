@@ -78,15 +78,14 @@ Partial Public Class F5xx8
         Dim bitstate As Boolean = False
         ' Selector for the strobe line in SetPortCHighByteBitValue; it must stay equal to the one
         ' in SetStrobeLine.
-        Dim outputMask As Byte = &H0
         ' Set Strobe low to begin loading DAC values.
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_STROBE_BIT_NUMBER)
         ' toggle Strobe high to latch DAC values into PPA.
         bitstate = True
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_STROBE_BIT_NUMBER)
         ' toggle Strobe back low to latch DAC values into PPA.
         bitstate = False
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_STROBE_BIT_NUMBER)
     End Sub
 
     ''' <summary>
@@ -97,8 +96,7 @@ Partial Public Class F5xx8
         'SetStrobeLine makes public the internal call to set output interface GPIO 
         'port <c>IOH3</c> value.
         ' gpio3 controls F5_STROBE
-        Dim outputMask As Byte = &H0
-        IoInterface.SetPortCHighByteBitValue(state, outputMask)
+        IoInterface.SetPortCHighByteBitValue(state, GPIO_STROBE_BIT_NUMBER)
     End Sub
 
     ''' <summary>
@@ -109,22 +107,20 @@ Partial Public Class F5xx8
         'ToggleTriggerLine toggles Trigger GPIO to initiate Data readout.
         Dim bitstate As Boolean = False
         ' Must stay equal to the selector in SetTriggerLine.
-        Dim outputMask As Byte = &H6
         ' Set trigger low.
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_TRIGGER_BIT_NUMBER)
         ' toggle trigger high.
         bitstate = True
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_TRIGGER_BIT_NUMBER)
         ' toggle trigger back low.
         bitstate = False
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_TRIGGER_BIT_NUMBER)
     End Sub
 
     Public Overridable Sub SetTriggerLine(ByRef state As Boolean)
         'SetTriggerLine makes public the internal call to set output interface GPIO port <c>IOH2</c> value.
-        Dim outputMask As Byte = &H6
         ' gpio2 controls F5_TRIGGER
-        IoInterface.SetPortCHighByteBitValue(state, outputMask)
+        IoInterface.SetPortCHighByteBitValue(state, GPIO_TRIGGER_BIT_NUMBER)
     End Sub
 
     Public Overridable Sub ToggleResetLine()
@@ -132,24 +128,22 @@ Partial Public Class F5xx8
         Dim bitstate As Boolean = True
         ' Must match the selector in SetResetLine, or the pulse and the direct set would drive
         ' different lines.
-        Dim outputMask As Byte = &H2
         ' reset is active low
         ' toggle RESET low.
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_RESET_BIT_NUMBER)
         ' This is the assert step. The sequence ends with the line high, so the chip is always
         ' left out of reset.
         bitstate = False
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_RESET_BIT_NUMBER)
         'Release reset line to high.
         bitstate = True
-        IoInterface.SetPortCHighByteBitValue(bitstate, outputMask)
+        IoInterface.SetPortCHighByteBitValue(bitstate, GPIO_RESET_BIT_NUMBER)
     End Sub
 
     Public Overridable Sub SetResetLine(ByRef state As Boolean)
         'SetReset makes public the internal call to set output interface GPIO port IOH1 value.
         ' gpio1 controls F5_RESET
-        Dim outputMask As Byte = &H2
-        IoInterface.SetPortCHighByteBitValue(state, outputMask)
+        IoInterface.SetPortCHighByteBitValue(state, GPIO_RESET_BIT_NUMBER)
     End Sub
 
     Public Overridable Sub SetLnaSwLine(ByRef state As Boolean)
@@ -157,8 +151,7 @@ Partial Public Class F5xx8
         ' reports the requested state rather than the line's actual level.
         pvt_LNA_SW_GPIO_STATE = state
         ' Selector for the LNA switch line; no other method here passes this value.
-        Dim outputMask As Byte = &H4
-        IoInterface.SetPortCHighByteBitValue(state, outputMask)
+        IoInterface.SetPortCHighByteBitValue(state, GPIO_LNA_SW_BIT_NUMBER)
     End Sub
 
     Public Overridable Sub SetAllGpioLow()

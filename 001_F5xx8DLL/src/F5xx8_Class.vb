@@ -39,7 +39,7 @@ Partial Public Class F5xx8
         pvt_RX_VGA_LUT_ENABLED = True
         ' Convert.ToBoolean on a zero byte returns False, so the LNA switch GPIO state starts
         ' as False.
-        pvt_LNA_SW_GPIO_STATE = Convert.ToBoolean(CByte(0))
+        pvt_LNA_SW_GPIO_STATE = False
         ' Readback after every write starts off. READ_MODIFY_WRITE, set a few lines below,
         ' also starts False.
         READBACK_EVERY_WRITE = False

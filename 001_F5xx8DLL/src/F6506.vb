@@ -1285,11 +1285,8 @@ Public Class F6506
     ''' </summary>
     Public Overrides Function ProgramDevice() As List(Of KeyValuePair(Of String, UShort))
 
-        Dim regs As List(Of KeyValuePair(Of String, UInt16)) = New List(Of KeyValuePair(Of String, UInt16))
-
-        ' This replaces the empty list created above with the list returned by Write_ADC_CLK_CTRL.
-        ' Later registers are appended to it.
-        regs = Write_ADC_CLK_CTRL()                 'REG_ADC_CLK_CTRL
+        ' Later registers are appended to the list returned by Write_ADC_CLK_CTRL.
+        Dim regs As List(Of KeyValuePair(Of String, UInt16)) = Write_ADC_CLK_CTRL()                 'REG_ADC_CLK_CTRL
         regs.AddRange(Write_ADC_CTRL())             'REG_ADC_CTRL
         regs.AddRange(Write_ADC_SEL1())             'REG_ADC_SEL1
         regs.AddRange(Write_ADC_SEL2())             'REG_ADC_SEL2

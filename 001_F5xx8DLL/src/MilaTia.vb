@@ -604,7 +604,6 @@ Public Class MilaTia
 		Dim rxTimeoutCount As UInt32 = 50000
 		Dim readTimeoutError As Boolean = False
 		Dim totalRxBytes As UInt32 = 0
-		Dim readData As Byte()
 		Dim writeData As Byte()
 
 		' The frame is the command, then dataArray, then FLUSH. With two data bytes, the upper
@@ -628,7 +627,7 @@ Public Class MilaTia
 		'We will throw a system exception if the require number of bytes was not received.
 		Dim writeLength As UInt32 = 0 'Returns the number of bytes written per call to WriteBuff
 
-		ftStatus = Write(writeData, CInt(writeData.Length), writeLength)
+		ftStatus = Write(writeData, writeData.Length, writeLength)
 		If ftStatus <> FT_STATUS.FT_OK Then
 			Throw New System.Exception("MilaTia.vb Call to FTD2XX_NET.Write returned error " & ftStatus.ToString())
 
@@ -640,8 +639,7 @@ Public Class MilaTia
 		' responseLength = 0 means no reply is expected. Anything that arrives anyway is drained
 		' so it does not corrupt the next command's response.
 		If responseLength > 0 Then
-			readData = Me.readData(responseLength)
-			responseData = readData
+			responseData = Me.readData(responseLength)
 		Else
 			GetNumberRxBytesAvailable(rxBytes)
 
@@ -680,7 +678,7 @@ Public Class MilaTia
 		Dim readLength As UInt32 = 0 'Returns the number of bytes read from the rx buffer.
 		Dim writeLength As UInt32 = 0 'Returns the number of bytes written per call to WriteBuff
 
-		ftStatus = Write(writeData, CInt(writeData.Length), writeLength)
+		ftStatus = Write(writeData, writeData.Length, writeLength)
 		If ftStatus <> FT_STATUS.FT_OK Then
 			Throw New System.Exception("MilaTia.vb Call to FTD2XX_NET.Write returned error " & ftStatus.ToString())
 

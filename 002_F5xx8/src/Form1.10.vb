@@ -91,8 +91,7 @@ Partial Public Class Form1
                 Dim ADC_DONE_propInfo As PropertyInfo = DUT_TYPE.GetProperty(adc_done_property_string, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
 
                 Dim dummyIdx As Integer
-                Dim boardDut As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(boardDut)
+                OpenBoard()
 
                 dut.TSENS_SEL = tsense_sel_value
 
@@ -267,8 +266,7 @@ Partial Public Class Form1
                 Dim ADC_DONE_propInfo As PropertyInfo = DUT_TYPE.GetProperty(adc_done_property_string, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
 
                 Dim dummyIdx As Integer
-                Dim boardDut As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(boardDut)
+                OpenBoard()
 
                 ' PD_BIAS_EN is shared across channels and follows the same first-read / last-read
                 ' sweep rule as OSC_EN.
@@ -378,8 +376,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub programDeviceDefaults()
-        Dim boardDut As F5xx8_DLL.SensorCalibration = Nothing
-        OpenBoard(boardDut)
+        OpenBoard()
 
         If Not IsNothing(dut) Then
             ' Clear the controls to the PTF tag's values.
@@ -480,8 +477,7 @@ Partial Public Class Form1
         ClearAllSyncControls()
 
         If Not IsNothing(dut) Then
-            Dim boardDut As F5xx8_DLL.SensorCalibration = Nothing
-            OpenBoard(boardDut)
+            OpenBoard()
             setClassValuesWithControlValues()
         End If
 
@@ -492,8 +488,7 @@ Partial Public Class Form1
         Try
             btnReadAllRegister.Enabled = False
             If Not IsNothing(dut) Then
-                Dim boardDut As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(boardDut)
+                OpenBoard()
                 setControlsWithDeviceValues()
             End If
         Catch ex As Exception
@@ -508,8 +503,7 @@ Partial Public Class Form1
 
     Private Sub btnToggleStrobeGPIO_Click(sender As Object, e As EventArgs) Handles btnToggleStrobeGPIO.Click
         If Not IsNothing(dut) Then
-            Dim boardDut As F5xx8_DLL.SensorCalibration = Nothing
-            OpenBoard(boardDut)
+            OpenBoard()
 
             ' The strobe is sent only when the board reports open; otherwise the click does
             ' nothing.
@@ -532,8 +526,7 @@ Partial Public Class Form1
                 ' Controls are cleared before the reset because their values no longer match the
                 ' chip afterwards.
                 ClearAllSyncControls()
-                Dim boardDut As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(boardDut)
+                OpenBoard()
 
                 ' Reset and the follow-up prompt happen only when the board reports open.
                 If dut.IsOpen Then
@@ -545,8 +538,7 @@ Partial Public Class Form1
                     ' No reads back what the chip holds after the hardware reset. Yes writes the
                     ' recommended defaults instead.
                     If retVal = DialogResult.No Then
-                        boardDut = Nothing
-                        OpenBoard(boardDut)
+                        OpenBoard()
                         setControlsWithDeviceValues()
                         Using New CenteredMessageBox(Me)
                             MessageBox.Show("Reset complete.", "Done!", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -245,8 +245,7 @@ Partial Public Class Form1
     If (Not IsNothing(dut)) Then
       If (VerifyEveryWriteToolStripMenuItem.Checked) Then
         'Make sure we can communicate with device reliably before allowing the every write verify option to be enabled
-        Dim fTemp As F5xx8_DLL.F5xx8 = Nothing
-        OpenBoard(fTemp)
+        OpenBoard()
         If Not dut.SpiWriteReadTest() Then
           Using New CenteredMessageBox(Me)
             MessageBox.Show("Unable to communicate reliably with the device." & vbCrLf &
@@ -410,8 +409,7 @@ Partial Public Class Form1
           ' Items(SelectedIndex) throws when no chip address is selected; the error is reported by
           ' the Catch below.
           logBitFieldObj.AddAddressedLogEntry(Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), "Programming device from settings file")
-          Dim fTemp As F5xx8_DLL.F5xx8 = Nothing
-          OpenBoard(fTemp)
+          OpenBoard()
           Dim regList As List(Of KeyValuePair(Of String, UShort)) = dut.ProgramDevice
           For Each kvp As KeyValuePair(Of String, UShort) In regList
             ' Entries starting with "REGISTER", "pvt_" or "RSV_" are left out of the bit-field
@@ -502,9 +500,9 @@ Partial Public Class Form1
 
       Dim deviceValidAddresses() As Byte = {}
       Dim deviceType As DEVICE
-      deviceType = CType(dut_generic, F5xx8_DLL.F5xx8).AutoDetectDevice(deviceValidAddresses)
-      If CType(dut_generic, F5xx8_DLL.F5xx8).IsOpen Then
-        CType(dut_generic, F5xx8_DLL.F5xx8).Close()
+      deviceType = dut_generic.AutoDetectDevice(deviceValidAddresses)
+      If dut_generic.IsOpen Then
+        dut_generic.Close()
       End If
 
       If deviceType = DEVICE.UNKNOWN Then
@@ -537,10 +535,9 @@ Partial Public Class Form1
         End If
 
         'If the function returned a valid device, then try to set it
-        Dim temp_str As String = deviceType.ToString
         ' The device type is matched by its enum name against the combo box text; no match shows
         ' the same error as a failed detection.
-        Dim idx As Integer = cbChipDeviceType.Items.IndexOf(temp_str)
+        Dim idx As Integer = cbChipDeviceType.Items.IndexOf(deviceType.ToString)
         If (idx > -1) Then
           Me.cbChipDeviceType.SelectedIndex = idx
         Else
@@ -558,8 +555,8 @@ Partial Public Class Form1
     Finally
       ' The generic device is closed even after an error; a failure while closing is ignored.
       Try
-        If CType(dut_generic, F5xx8_DLL.F5xx8).IsOpen Then
-          CType(dut_generic, F5xx8_DLL.F5xx8).Close()
+        If dut_generic.IsOpen Then
+          dut_generic.Close()
         End If
       Catch ex As Exception
       End Try
@@ -626,8 +623,7 @@ Partial Public Class Form1
     ' The table is read only when editing is on and both dut and fbsLut exist; otherwise all
     ' fields are blanked.
     If ((chkFbsEditEn.Checked = True) AndAlso (Not IsNothing(dut)) AndAlso (Not IsNothing(fbsLut))) Then
-      Dim fTemp As F5xx8_DLL.F5xx8 = Nothing
-      OpenBoard(fTemp)
+      OpenBoard()
 
       Dim selectedLut As LUT_SELECT
       If ((rbFbsEditHorizontal.Checked) = True) Then

@@ -404,11 +404,11 @@ Partial Public Class Form1
                 If chkLblTrxLutAutoTrx.Checked Then
                     SETTING_DEFAULT_VALUES = True
                     If chkLblTrxVlut.Checked Then
-                        nudVlutTablePointer.Value = 1022
-                        dut.SetClassVariableValue("VLUT_PTR", CType(1022, UShort))
+                        nudVlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX
+                        dut.SetClassVariableValue("VLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX)
                     Else
-                        nudVlutTablePointer.Value = 1023
-                        dut.SetClassVariableValue("VLUT_PTR", CType(1023, UShort))
+                        nudVlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX
+                        dut.SetClassVariableValue("VLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX)
                     End If
                     SETTING_DEFAULT_VALUES = False
                 End If
@@ -446,11 +446,11 @@ Partial Public Class Form1
                 If chkLblTrxLutAutoTrx.Checked Then
                     SETTING_DEFAULT_VALUES = True
                     If chkLblTrxHlut.Checked Then
-                        nudHlutTablePointer.Value = 1022
-                        dut.SetClassVariableValue("HLUT_PTR", CType(1022, UShort))
+                        nudHlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX
+                        dut.SetClassVariableValue("HLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX)
                     Else
-                        nudHlutTablePointer.Value = 1023
-                        dut.SetClassVariableValue("HLUT_PTR", CType(1023, UShort))
+                        nudHlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX
+                        dut.SetClassVariableValue("HLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX)
                     End If
                     SETTING_DEFAULT_VALUES = False
                 End If
@@ -492,11 +492,11 @@ Partial Public Class Form1
                 chkLblTrxVlut.Checked = chkLblTrxV.Checked
                 If chkLblTrxLutAutoTrx.Checked Then
                     If chkLblTrxVlut.Checked Then
-                        nudVlutTablePointer.Value = 1022
-                        dut.SetClassVariableValue("VLUT_PTR", CType(1022, UShort))
+                        nudVlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX
+                        dut.SetClassVariableValue("VLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX)
                     Else
-                        nudVlutTablePointer.Value = 1023
-                        dut.SetClassVariableValue("VLUT_PTR", CType(1023, UShort))
+                        nudVlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX
+                        dut.SetClassVariableValue("VLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX)
                     End If
                 End If
                 SETTING_DEFAULT_VALUES = False
@@ -528,11 +528,11 @@ Partial Public Class Form1
                 chkLblTrxHlut.Checked = chkLblTrxH.Checked
                 If chkLblTrxLutAutoTrx.Checked Then
                     If chkLblTrxHlut.Checked Then
-                        nudHlutTablePointer.Value = 1022
-                        dut.SetClassVariableValue("HLUT_PTR", CType(1022, UShort))
+                        nudHlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX
+                        dut.SetClassVariableValue("HLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_TX_INDEX)
                     Else
-                        nudHlutTablePointer.Value = 1023
-                        dut.SetClassVariableValue("HLUT_PTR", CType(1023, UShort))
+                        nudHlutTablePointer.Value = F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX
+                        dut.SetClassVariableValue("HLUT_PTR", F5xx8_DLL.F5xx8.FBS_GUI_RX_INDEX)
                     End If
                 End If
                 SETTING_DEFAULT_VALUES = False

@@ -13,8 +13,7 @@ Partial Public Class Form1
             Dim hv As LUT_SELECT
             Dim immediate As RF_LOAD
 
-            Dim boardObj As SensorCalibration = Nothing
-            OpenBoard(boardObj)
+            OpenBoard()
             ' Encoding: Tx = 1 and Rx = 0, horizontal = 1 and vertical = 0, immediate load = 1.
             If (rbFbsSelectTx.Checked) Then
                 trx = LUT_TRX_SELECT.LUT_TRANSMIT
@@ -158,8 +157,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnReadRegister_Click(sender As Object, e As EventArgs) Handles btnReadRegister.Click
-        Dim boardObj As SensorCalibration = Nothing
-        OpenBoard(boardObj)
+        OpenBoard()
         Dim regAddress As UInt32 = nudRegAddr.Value
         Dim regValue As UInt32 = dut.ReadRegister(regAddress, 255)
         nudRegValue.Value = regValue
@@ -176,8 +174,7 @@ Partial Public Class Form1
         Dim regAddress As UInt32 = nudRegAddr.Value
         Dim regValue As UInt32 = nudRegValue.Value
 
-        Dim boardObj As SensorCalibration = Nothing
-        OpenBoard(boardObj)
+        OpenBoard()
         ' Raw writes always pass RF_LOAD 1, the same value the FBS path uses when its immediate
         ' box is checked.
         Try
@@ -202,8 +199,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnReadAllRawRegisters_Click(sender As Object, e As EventArgs) Handles btnReadAllRawRegisters.Click
-        Dim boardObj As SensorCalibration = Nothing
-        OpenBoard(boardObj)
+        OpenBoard()
         ' Each register is read and logged in turn. An empty list logs nothing, and an exception
         ' stops the loop with the earlier reads already logged.
         Dim regNames As List(Of String) = dut.RegPropertyNames
@@ -323,8 +319,7 @@ Partial Public Class Form1
                         ToolStripProgressBar.Minimum = 0
                         ToolStripProgressBar.Step = 1
                         ToolStripProgressBar.Maximum = totalWrites
-                        Dim boardObj As SensorCalibration = Nothing
-                        OpenBoard(boardObj)
+                        OpenBoard()
                         dut.WriteLutLocal(index, 0, lutSelect, entry0, 255)
                         ' The log's last argument counts channels 1 to 4, while the write above
                         ' addresses them 0 to 3.

@@ -168,10 +168,7 @@ Partial Public Class Form1
         End Try
         'program default values
         needsSpiConfiguration = True
-        ' b starts as Nothing, so OpenBoard opens the newly created dut and assigns it back to b
-        ' through ByRef.
-        Dim b As F5xx8_DLL.F5xx8 = Nothing
-        OpenBoard(b)
+        OpenBoard()
         ' The reset line is toggled only if the reopen succeeded.
         If dut.IsOpen Then
             dut.ToggleResetLine()
@@ -291,7 +288,6 @@ Partial Public Class Form1
                         needsSpiConfiguration = True
                         UpdateInterfaceSerialNumberComboBox()
                         _connectedInterfaceCount = numDevices
-                        String.Format("{0} USB Interface boards were detected.", numDevices)
                         logBitFieldObj.AddLogEntry(String.Format("{0} USB Interface boards were detected.", numDevices))
                     End If
                 Else

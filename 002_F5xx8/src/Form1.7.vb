@@ -47,8 +47,7 @@ Partial Public Class Form1
                 If controlDictionarySyncControls.ContainsKey(objPointer.Name) Then
                     updateDuplicateTrackbars(objPointer, controlDictionarySyncControls.Item(objPointer.Name), True)
                 End If
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 ' The timer is kept off for the whole field loop. MessageBox.Show in the catch
                 ' runs a modal message loop, during which an enabled Windows Forms timer could
                 ' tick, so disabling it first keeps that tick from landing between writes.
@@ -165,8 +164,7 @@ Partial Public Class Form1
                 If controlDictionarySyncControls.ContainsKey(objPointer.Name) Then
                     updateDuplicateTrackbars(objPointer, controlDictionarySyncControls.Item(objPointer.Name), True)
                 End If
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 tmrAutoClose.Enabled = False
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)
@@ -231,8 +229,7 @@ Partial Public Class Form1
                 If controlDictionarySyncControls.ContainsKey(objPointer.Name) Then
                     updateDuplicateNumericUpDowns(objPointer, controlDictionarySyncControls.Item(objPointer.Name), True)
                 End If
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 tmrAutoClose.Enabled = False
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)
@@ -276,7 +273,7 @@ Partial Public Class Form1
                                 Case SINGLE_TYPE
                                     propinfo.SetValue(dut, Convert.ToSingle(objPointer.Value))
                                 Case DECIMAL_TYPE
-                                    propinfo.SetValue(dut, Convert.ToDecimal(objPointer.Value))
+                                    propinfo.SetValue(dut, objPointer.Value)
                             End Select
                         Catch ex As Exception
                             If Not IsNothing(ex.InnerException) Then
@@ -306,8 +303,7 @@ Partial Public Class Form1
                 If controlDictionarySyncControls.ContainsKey(objPointer.Name) Then
                     updateDuplicateCheckboxes(objPointer, controlDictionarySyncControls.Item(objPointer.Name), True)
                 End If
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 tmrAutoClose.Enabled = False
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)
@@ -316,7 +312,7 @@ Partial Public Class Form1
                         Try
                             Select Case propinfo.PropertyType
                                 Case BOOLEAN_TYPE
-                                    propinfo.SetValue(dut, Convert.ToBoolean(objPointer.Checked))
+                                    propinfo.SetValue(dut, objPointer.Checked)
                                 Case BYTE_TYPE
                                     ' Convert maps Checked to 1 or 0 for every numeric case except
                                     ' Integer below.
@@ -378,8 +374,7 @@ Partial Public Class Form1
                 If controlDictionarySyncControls.ContainsKey(objPointer.Name) Then
                     updateDuplicateCheckboxes(objPointer, controlDictionarySyncControls.Item(objPointer.Name), True)
                 End If
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 tmrAutoClose.Enabled = False
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)
@@ -388,7 +383,7 @@ Partial Public Class Form1
                         Try
                             Select Case propinfo.PropertyType
                                 Case BOOLEAN_TYPE
-                                    propinfo.SetValue(dut, Convert.ToBoolean(objPointer.Checked))
+                                    propinfo.SetValue(dut, objPointer.Checked)
                                 Case BYTE_TYPE
                                     propinfo.SetValue(dut, Convert.ToByte(objPointer.Checked))
                                 Case USHORT_TYPE
@@ -446,8 +441,7 @@ Partial Public Class Form1
                 If controlDictionarySyncControls.ContainsKey(objPointer.Name) Then
                     updateDuplicateCheckboxes(objPointer, controlDictionarySyncControls.Item(objPointer.Name), True)
                 End If
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 tmrAutoClose.Enabled = False
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)
@@ -456,7 +450,7 @@ Partial Public Class Form1
                         Try
                             Select Case propinfo.PropertyType
                                 Case BOOLEAN_TYPE
-                                    propinfo.SetValue(dut, Convert.ToBoolean(objPointer.Checked))
+                                    propinfo.SetValue(dut, objPointer.Checked)
                                 Case BYTE_TYPE
                                     propinfo.SetValue(dut, Convert.ToByte(objPointer.Checked))
                                 Case USHORT_TYPE
@@ -514,8 +508,7 @@ Partial Public Class Form1
                 If controlDictionarySyncControls.ContainsKey(objPointer.Name) Then
                     updateDuplicateComboBoxes(objPointer, controlDictionarySyncControls.Item(objPointer.Name), True)
                 End If
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 tmrAutoClose.Enabled = False
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)
@@ -582,8 +575,7 @@ Partial Public Class Form1
                 ' Menu items have no duplicate or sync entries, and only their mapped fields are
                 ' written. Checked becomes 1 or 0 through Convert.ToInt32 before each conversion.
                 Dim objPointer As MenuItem = DirectCast(sender, MenuItem)
-                Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                OpenBoard(board)
+                OpenBoard()
                 tmrAutoClose.Enabled = False
                 If controlDictionaryToField.ContainsKey(objPointer.Name) Then
                     For Each field As String In controlDictionaryToField.Item(objPointer.Name)

@@ -277,7 +277,6 @@ Partial Public Class Form1
                 Dim ctrl As Control = Controls.Find(controlName, True)(0)
                 For Each propertyName As String In controlDictionaryToField.Item(controlName)
                     Dim Val16 As UInt16 = dut.GetClassVariableValue(propertyName)
-                    ctrl.GetType.ToString()
                     ' Matching is on the exact runtime type. A control of any other type,
                     ' including a subclass, is left unchanged.
                     Select Case ctrl.GetType
@@ -429,8 +428,7 @@ Partial Public Class Form1
         SETTING_DEFAULT_VALUES = False
         FBS_COMMAND_EXECUTED = False
 
-        Dim newBoard As SensorCalibration = Nothing
-        OpenBoard(newBoard)
+        OpenBoard()
 
         Dim totalControls As Integer = controlDictionaryToField.Keys.Count
         ToolStripProgressBar.Value = 0
@@ -505,7 +503,7 @@ Partial Public Class Form1
                         Case INT32_TYPE
                             propInfo.SetValue(dut, Convert.ToInt32(valULng))
                         Case UINT64_TYPE
-                            propInfo.SetValue(dut, Convert.ToUInt64(valULng))
+                            propInfo.SetValue(dut, valULng)
                         Case INT64_TYPE
                             propInfo.SetValue(dut, Convert.ToInt64(valULng))
                         Case INTEGER_TYPE
@@ -576,8 +574,7 @@ Partial Public Class Form1
         If IsNothing(dut) = False Then
             If dut.IsOpen = False Then
                 Try
-                    Dim newDut As SensorCalibration = Nothing
-                    OpenBoard(newDut)
+                    OpenBoard()
                 Catch ex As Exception
 
                 End Try

@@ -9,14 +9,12 @@ Partial Public Class Form1
         If Not IsNothing(dut) Then
             If cbChipAddress.SelectedIndex > -1 Then
                 Try
-                    Dim board As F5xx8_DLL.SensorCalibration = Nothing
-                    Dim temp As Byte
-                    OpenBoard(board)
+                    OpenBoard()
                     ' The list item must convert to a byte. Example: "255" gives 255, while "256"
                     ' or non-numeric text throws and is reported in the Catch below.
-                    temp = Convert.ToByte(cbChipAddress.Items(cbChipAddress.SelectedIndex))
-                    dut.SetExternalGpioAddress(temp)
-                    dut.ChipAddress = Convert.ToByte(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+                    Dim chipAddress As Byte = Convert.ToByte(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+                    dut.SetExternalGpioAddress(chipAddress)
+                    dut.ChipAddress = chipAddress
 
                     ' The write/read test runs only when sync-on-address-change is ticked. After a
                     ' failure the option is cleared, so later address changes do not repeat the
