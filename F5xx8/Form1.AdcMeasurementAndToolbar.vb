@@ -177,7 +177,7 @@ Partial Public Class Form1
     ''' Same sequence as MeasureTempAdc, but for a transmit power detector. The result is
     ''' logarithmic rather than linear.
     ''' </summary>
-    Private Sub MeasurePdetAdc(ByRef enumValue As PdetSelectEnum, ByRef adcControl As TextBox, ByRef constantControl As TextBox, ByRef coeficientControl As TextBox, ByRef valueControl As TextBox, Optional ByRef multiRead As Boolean = False, Optional ByRef multiReadCount As Integer = 0, Optional ByRef maxMultiReadCount As Integer = 0)
+    Private Sub MeasurePdetAdc(ByRef enumValue As PdetSelectEnum, ByRef adcControl As TextBox, ByRef constantControl As TextBox, ByRef coefficientControl As TextBox, ByRef valueControl As TextBox, Optional ByRef multiRead As Boolean = False, Optional ByRef multiReadCount As Integer = 0, Optional ByRef maxMultiReadCount As Integer = 0)
         Dim checkDoneStatus As Boolean = False
         Dim ENABLE As UShort = 1
         Dim DISABLE As UShort = 0
@@ -192,7 +192,7 @@ Partial Public Class Form1
 
         Dim adc_value As UShort
         Dim constant_value As Double
-        Dim coeficient_value As Double
+        Dim coefficient_value As Double
         Dim pdet_v_out As Double
 
         Select Case enumValue
@@ -311,7 +311,7 @@ Partial Public Class Form1
                 End If
 
                 constant_value = Double.Parse(constantControl.Text)
-                coeficient_value = Double.Parse(coeficientControl.Text)
+                coefficient_value = Double.Parse(coefficientControl.Text)
 
                 adcControl.Text = adc_value.ToString()
 
@@ -326,7 +326,7 @@ Partial Public Class Form1
                     ' The value is in decibels relative to code 1023. Code 1023 gives log10(1) =
                     ' 0, so the result equals the constant. Code 512 gives 10 * log10(512 / 1023)
                     ' ≈ -3.01, which is multiplied by the coefficient and added to the constant.
-                    pdet_v_out = constant_value + coeficient_value * 10.0 * Math.Log10(System.Convert.ToDouble(adc_value) / 1023.0)
+                    pdet_v_out = constant_value + coefficient_value * 10.0 * Math.Log10(System.Convert.ToDouble(adc_value) / 1023.0)
                     valueControl.Text = String.Format("{0:###0.00}", pdet_v_out)
 
                 End If

@@ -213,7 +213,7 @@ Partial Public Class Form1
     ''' names the next sensor. H4 and V4 clear fContinueGroup, which ends a group run after four
     ''' passes.
     ''' </summary>
-    Private Sub MeaureTempSensor_Click(sender As Object, e As EventArgs) Handles _
+    Private Sub MeasureTempSensor_Click(sender As Object, e As EventArgs) Handles _
         btnSensorMeasTempCore.Click,
         btnSensorMeasTempV1.Click, btnSensorMeasTempV2.Click, btnSensorMeasTempV3.Click, btnSensorMeasTempV4.Click,
         btnSensorMeasTempH1.Click, btnSensorMeasTempH2.Click, btnSensorMeasTempH3.Click, btnSensorMeasTempH4.Click,

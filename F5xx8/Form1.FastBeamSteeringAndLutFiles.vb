@@ -29,9 +29,9 @@ Partial Public Class Form1
         ' outside that range are rejected. The boxes are checked only while editing is on.
         If Not chkFbsEditEn.Checked Then Exit Sub
         Dim tb As TextBox = DirectCast(sender, TextBox)
-        Dim TBDataD As Byte = 0
+        Dim parsedByte As Byte = 0
 
-        If Not Byte.TryParse(tb.Text, TBDataD) Then
+        If Not Byte.TryParse(tb.Text, parsedByte) Then
             Using (New CenteredMessageBox(Me))
                 tb.Focus()
                 tb.SelectAll()

@@ -164,9 +164,9 @@ Partial Public Class Form1
         ' The log shows the selected register name whenever one is selected, even if the address
         ' box was edited afterwards. A chip address must be selected, or Items(-1) throws.
         If (cbRegisterNames.SelectedIndex > -1) Then
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
+            logDebugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
         Else
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), CUShort(nudRegAddr.Value), CUShort(regValue))
+            logDebugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), CUShort(nudRegAddr.Value), CUShort(regValue))
         End If
     End Sub
 
@@ -188,9 +188,9 @@ Partial Public Class Form1
             Exit Sub
         End Try
         If (cbRegisterNames.SelectedIndex > -1) Then
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
+            logDebugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString, regValue)
         Else
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), CUShort(regAddress), CUShort(regValue))
+            logDebugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), CUShort(regAddress), CUShort(regValue))
         End If
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public Class Form1
         For Each _regName As String In regNames
             regAddress = dut.getPropertyValue(_regName)
             regValue = dut.ReadRegister(regAddress, 255)
-            logDegugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), _regName, regValue)
+            logDebugRegisterObj.AddAddressedLogEntry(logWindow.readWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), _regName, regValue)
         Next
     End Sub
 

@@ -76,7 +76,7 @@ Partial Public Class Form1
         ' This checkbox is never added to the form and nothing here unticks it, so the register
         ' read/write log has no user toggle and stays on.
         dummyCheck.Checked = True
-        logDegugRegisterObj = New logWindow(Me, txtRegisterRdWrLog, dummyCheck)
+        logDebugRegisterObj = New logWindow(Me, txtRegisterRdWrLog, dummyCheck)
 
         ' No slider send is pending at start-up.
         SliderDelaySender = Nothing

@@ -576,10 +576,10 @@ Partial Public Class Form1
 
   Private Sub tbBasicAdcOffsetTemp_Validating(sender As Object, e As CancelEventArgs)
     Dim obj = CType(sender, TextBox)
-    Dim tempInt As Double = 0
+    Dim parsedValue As Double = 0
     ' Cancelling validation keeps focus in the box until the text parses as a Double, e.g. "-1.5"
     ' passes, "-" or "1..2" does not.
-    Dim isValid As Boolean = Double.TryParse(obj.Text, tempInt)
+    Dim isValid As Boolean = Double.TryParse(obj.Text, parsedValue)
     If (Not isValid) Then
       Using New CenteredMessageBox(Me)
         obj.SelectAll()

@@ -162,7 +162,7 @@ Partial Public Class Form1
 
     Private logBitFieldObj As logWindow 'class that handles the bit field log window
     Private logRegisterObj As logWindow 'class that handles the register and bit field log window
-    Private logDegugRegisterObj As logWindow
+    Private logDebugRegisterObj As logWindow
 
 
     'FBS LUT specific fields 

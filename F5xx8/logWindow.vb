@@ -115,11 +115,11 @@ Public Class logWindow
             ' The stamp must be taken before the difference is computed, since taking it moves the
             ' previous time into lastDateTime.
             Dim dateTimeString = GetDateTimeStamp()
-            Dim timeDiffMs = currentDateTime - lastDateTime
+            Dim timeSinceLast = currentDateTime - lastDateTime
             ' An entry equal in kind, register and value to the last appended one is skipped unless
             ' the time test passes; Milliseconds is the 0 to 999 part of the TimeSpan, so a 2.005 s
             ' gap gives 5. A skipped entry still advances the timestamps.
-            If regAddr <> lastRegister OrElse logValue <> lastValue OrElse readWrite <> lastReadWrite OrElse timeDiffMs.Milliseconds >= 10 Then
+            If regAddr <> lastRegister OrElse logValue <> lastValue OrElse readWrite <> lastReadWrite OrElse timeSinceLast.Milliseconds >= 10 Then
                 logString = String.Format("{0, -20} {1,5}    0x{2, 2:X2}                0x{3, 2:X2}     0x{4, 4:X4} {5}", dateTimeString, readWrite.ToString(), chipAddress, regAddr, logValue, vbCrLf)
                 ' Only appended entries update the comparison pair, so a run of suppressed repeats
                 ' keeps comparing against the first one.
@@ -136,8 +136,8 @@ Public Class logWindow
             'Add a log entry
             Dim logString As String
             Dim dateTimeString = GetDateTimeStamp()
-            Dim timeDiffMs = currentDateTime - lastDateTime
-            If regAddr <> lastRegister OrElse logValue <> lastValue OrElse timeDiffMs.Milliseconds >= 10 Then
+            Dim timeSinceLast = currentDateTime - lastDateTime
+            If regAddr <> lastRegister OrElse logValue <> lastValue OrElse timeSinceLast.Milliseconds >= 10 Then
                 ' Byte registers use a separate column layout from the chip-addressed UInt16 form,
                 ' so the two kinds of lines do not line up.
                 logString = String.Format("{0, -20} {1,5}                        0x{2, 2:X2}      0x{3, 2:X2} {4}", dateTimeString, readWrite.ToString(), regAddr, logValue, vbCrLf)

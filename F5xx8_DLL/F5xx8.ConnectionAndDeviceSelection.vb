@@ -425,10 +425,10 @@ Partial Public Class F5xx8
                 Me.SetExternalGpioAddress(0)
 
                 For spiAddr As Byte = 0 To &HF
-                    Dim possibleIntegers() As UInt32 = {1, 2, 4, 8, 16, 32, 64, 0}
+                    Dim testPatterns() As UInt32 = {1, 2, 4, 8, 16, 32, 64, 0}
                     Dim reg As UInt16 = REG_SPARE1_ADDR
                     Dim pass As Boolean = True
-                    For Each i As UInt32 In possibleIntegers
+                    For Each i As UInt32 In testPatterns
                         Me.WriteRegister(reg, i, pvt_REGISTER_LOAD_IMMEDIATE, spiAddr)
                         Dim readValue As UInt32 = Me.ReadRegister(reg, spiAddr)
                         If i <> readValue Then

@@ -586,22 +586,22 @@ Partial Public Class F5xx8
         ' Both name lists are complete before this call and before every setup call after it.
         DefineTypes()
 
-        Dim channelI = New MilaTia.FTDI_BOARD_CONFIGURATION
-        Dim channelII = New MilaTia.FTDI_BOARD_CONFIGURATION
+        Dim channelAConfig = New MilaTia.FTDI_BOARD_CONFIGURATION
+        Dim channelBConfig = New MilaTia.FTDI_BOARD_CONFIGURATION
 
         ' Both channels use the FT2232H model. The two configurations differ only in
         ' FT_DESCRIPTION.
-        channelI.FT_MODEL = Global.F5xx8_DLL.FTD2XX.FTDI.FT_DEVICE.FT_DEVICE_2232H
-        channelI.FT_DESCRIPTION = MilaTia.CALTERO.DUAL_RS232_HS_A
+        channelAConfig.FT_MODEL = Global.F5xx8_DLL.FTD2XX.FTDI.FT_DEVICE.FT_DEVICE_2232H
+        channelAConfig.FT_DESCRIPTION = MilaTia.CALTERO.DUAL_RS232_HS_A
         ' Serial matching is off for both channels. To tie the driver to one board, set
         ' FT_SPECIFY_SERIAL_NUMBER and FT_DESIRED_SERIAL together on both channels.
-        channelI.FT_SPECIFY_SERIAL_NUMBER = False
-        channelI.FT_DESIRED_SERIAL = ""
+        channelAConfig.FT_SPECIFY_SERIAL_NUMBER = False
+        channelAConfig.FT_DESIRED_SERIAL = ""
 
-        channelII.FT_MODEL = Global.F5xx8_DLL.FTD2XX.FTDI.FT_DEVICE.FT_DEVICE_2232H
-        channelII.FT_DESCRIPTION = MilaTia.CALTERO.DUAL_RS232_HS_B
-        channelII.FT_SPECIFY_SERIAL_NUMBER = False
-        channelII.FT_DESIRED_SERIAL = ""
+        channelBConfig.FT_MODEL = Global.F5xx8_DLL.FTD2XX.FTDI.FT_DEVICE.FT_DEVICE_2232H
+        channelBConfig.FT_DESCRIPTION = MilaTia.CALTERO.DUAL_RS232_HS_B
+        channelBConfig.FT_SPECIFY_SERIAL_NUMBER = False
+        channelBConfig.FT_DESIRED_SERIAL = ""
 
         setDefaultTxGainLut()
         setDefaultRxGainLut()
@@ -609,9 +609,9 @@ Partial Public Class F5xx8
         DefineDeviceStructures()
 
         ' Both channel configurations are fully filled in before they reach
-        ' InstantiateIoInterface. Any further option on channelI or channelII has to be set above
+        ' InstantiateIoInterface. Any further option on channelAConfig or channelBConfig has to be set above
         ' this call.
-        InstantiateIoInterface(channelI, channelII)
+        InstantiateIoInterface(channelAConfig, channelBConfig)
 
         ' This runs last, after the LUTs, the device structures and the I/O interface are in
         ' place. Whatever it assigns overrides the same members set earlier in this constructor.

@@ -540,7 +540,7 @@ Partial Public Class F5xx8
         ' then more may be written.  Overcomes problem earlier with writing a 0UI that never returns to zero 
         ' It has now overcome issues caused by clock frequency changes.
         Dim writeReadbackError As Boolean = False
-        Dim forLoopIndex As Integer = 1
+        Dim attemptNumber As Integer = 1
 
         Do
 
@@ -555,14 +555,14 @@ Partial Public Class F5xx8
                 Exit Do
             Else
                 ' If the first readback matches, the loop ends after a single write.
-                Dim tempLutEntry As LutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
-                If tempLutEntry.phaseValue = phaseValue And tempLutEntry.gainValue = gainValue Then
+                Dim readBackEntry As LutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
+                If readBackEntry.phaseValue = phaseValue And readBackEntry.gainValue = gainValue Then
                     Exit Do
                 End If
                 ' On a mismatch the entry is read again before rewriting, so one bad read does not
                 ' trigger another write. A match on the second read returns at once.
-                tempLutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
-                If Not tempLutEntry.phaseValue = phaseValue Or Not tempLutEntry.gainValue = gainValue Then
+                readBackEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
+                If Not readBackEntry.phaseValue = phaseValue Or Not readBackEntry.gainValue = gainValue Then
                     writeReadbackError = True
                 Else
                     writeReadbackError = False
@@ -572,8 +572,8 @@ Partial Public Class F5xx8
 
             ' After five failed attempts the sub returns normally. writeReadbackError is set but
             ' never reported, so callers get no error.
-            forLoopIndex = forLoopIndex + 1
-        Loop Until forLoopIndex > 5
+            attemptNumber = attemptNumber + 1
+        Loop Until attemptNumber > 5
 
     End Sub
 
@@ -610,7 +610,7 @@ Partial Public Class F5xx8
         ' then more may be written.  Overcomes problem earlier with writing a 0UI that never returns to zero 
         ' It has now overcome issues caused by clock frequency changes.
         Dim writeReadbackError As Boolean = False
-        Dim forLoopIndex As Integer = 1
+        Dim attemptNumber As Integer = 1
 
         Do
 
@@ -624,12 +624,12 @@ Partial Public Class F5xx8
             If READBACK_EVERY_WRITE = False Then
                 Exit Do
             Else
-                Dim tempLutEntry As LutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
-                If tempLutEntry.phaseValue = lutEntry.phaseValue And tempLutEntry.gainValue = lutEntry.gainValue Then
+                Dim readBackEntry As LutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
+                If readBackEntry.phaseValue = lutEntry.phaseValue And readBackEntry.gainValue = lutEntry.gainValue Then
                     Exit Do
                 Else
-                    tempLutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
-                    If Not tempLutEntry.phaseValue = lutEntry.phaseValue Or Not tempLutEntry.gainValue = lutEntry.gainValue Then
+                    readBackEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
+                    If Not readBackEntry.phaseValue = lutEntry.phaseValue Or Not readBackEntry.gainValue = lutEntry.gainValue Then
                         writeReadbackError = True
                     Else
                         writeReadbackError = False
@@ -638,8 +638,8 @@ Partial Public Class F5xx8
                 End If
             End If
 
-            forLoopIndex = forLoopIndex + 1
-        Loop Until forLoopIndex > 5
+            attemptNumber = attemptNumber + 1
+        Loop Until attemptNumber > 5
 
     End Sub
 
@@ -681,7 +681,7 @@ Partial Public Class F5xx8
         ' then more may be written.  Overcomes problem earlier with writing a 0UI that never returns to zero 
         ' It has now overcome issues caused by clock frequency changes.
         Dim writeReadbackError As Boolean = False
-        Dim forLoopIndex As Integer = 1
+        Dim attemptNumber As Integer = 1
 
         ' The command doesn't work if the write clock frequency is a different than the read clock frequency
         If pvt_ClockFrequencyMHz <> pvt_WriteFrequencyMHz Then
@@ -695,10 +695,10 @@ Partial Public Class F5xx8
         If READBACK_EVERY_WRITE Then
             ' lutChannel is reused as the readback index, 0..3.
             For lutChannel = 0 To LUT_CHANNEL_MAX
-                Dim tempLutEntry As LutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
-                If Not tempLutEntry.phaseValue = lutEntry(lutChannel).phaseValue Or Not tempLutEntry.gainValue = lutEntry(lutChannel).gainValue Then
-                    tempLutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
-                    If Not tempLutEntry.phaseValue = lutEntry(lutChannel).phaseValue Or Not tempLutEntry.gainValue = lutEntry(lutChannel).gainValue Then
+                Dim readBackEntry As LutEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
+                If Not readBackEntry.phaseValue = lutEntry(lutChannel).phaseValue Or Not readBackEntry.gainValue = lutEntry(lutChannel).gainValue Then
+                    readBackEntry = ReadLocalLut_Struct(lutAddress, lutChannel, lutSelectHV, ChipAddress)
+                    If Not readBackEntry.phaseValue = lutEntry(lutChannel).phaseValue Or Not readBackEntry.gainValue = lutEntry(lutChannel).gainValue Then
                         writeReadbackError = True
                     Else
                         writeReadbackError = False
