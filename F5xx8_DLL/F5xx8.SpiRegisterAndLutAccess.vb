@@ -256,9 +256,9 @@ Partial Public Class F5xx8
         End If
 
         If IoInterface.IsOpen Then
-            ' The length is 2n+3, as in WriteRegister, and the values go out high byte first from
-            ' index 3.
-            Dim sendBuffer(3 + ((2 * values.Length) - 1)) As Byte
+            ' The length is 2n+2, as in the single-value write: with no chip address byte, the
+            ' values go out high byte first from index 2.
+            Dim sendBuffer(2 + ((2 * values.Length) - 1)) As Byte
 
             ' START = 1
             ' COMMAND="0.5 & subarray modifier" = 011=0x3
@@ -273,7 +273,7 @@ Partial Public Class F5xx8
             sendBuffer(1) = CByte(registerAddress And &H7FUS)
 
             Dim i As Integer = 0
-            Dim k As Integer = 3
+            Dim k As Integer = 2
             For i = 0 To values.Length - 1
                 sendBuffer(k) = CByte((values(i) And &HFF00US) >> 8)
                 sendBuffer(k + 1) = CByte(values(i) And &HFFUS)

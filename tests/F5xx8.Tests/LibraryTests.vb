@@ -30,6 +30,9 @@ Public Class LibraryTests
         Dim dut = OpenDevice(New Global.F5xx8_DLL.F5xx8())
         dut.WriteRegister(&H20UI, New UInt32() {&H1234UI, &H5678UI, &H9ABCUI})
         Assert.Equal(New UInt32() {&H1234UI, &H5678UI, &H9ABCUI}, dut.ReadRegister(&H20UI, 3UI))
+        ' The global frame has no chip address byte: the words follow the register byte.
+        dut.WriteRegisterGlobal(&H24UI, New UInt32() {&H1357UI, &H2468UI})
+        Assert.Equal(New UInt32() {&H1357UI, &H2468UI}, dut.ReadRegister(&H24UI, 2UI))
         dut.Close()
     End Sub
 
