@@ -13,13 +13,19 @@ Partial Public Class Form1
         CONTROL_CHANGED_VALUE = True
         Try
             Dim senderType As System.Type = sender.GetType
+            ' A different slider's pending move is sent now, before this one takes its place.
+            If (senderType = TRACKBAR_TYPE OrElse senderType = ZALNORIA_TRACKBAR_TYPE) AndAlso Not SEND_SLIDER_DATA AndAlso
+                tmrSliderDelaySend.Enabled AndAlso SliderDelaySender IsNot sender Then
+                tmrSliderDelaySend_Tick(tmrSliderDelaySend, EventArgs.Empty)
+                CONTROL_CHANGED_VALUE = True
+            End If
             ' GetType gives the exact runtime type, so each control class needs its own branch. A
             ' subclass of CheckBox or TrackBar does not fall into its base class's branch. A type
             ' with no branch writes nothing but still sets the status text below.
             If senderType = TRACKBAR_TYPE Then
                 ' Slider changes are not written here while SEND_SLIDER_DATA is False. Each event
-                ' overwrites the stored sender and event arguments, so only the latest slider
-                ' position is kept.
+                ' of the same slider overwrites the stored sender and event arguments, so only
+                ' its latest position is kept.
                 If Not SEND_SLIDER_DATA Then
 
                     If tmrSliderDelaySend.Enabled = True Then

@@ -78,8 +78,8 @@ Partial Public Class Form1
     ''' </summary>
     Private SEND_SLIDER_DATA As Boolean 'True if slider data should be written to device, False otherwise
     ''' <summary>
-    ''' A single field, not a queue. Each slider move overwrites it, so when the delay timer fires
-    ''' only the most recent sender can be replayed.
+    ''' A single field, not a queue. A move of the same slider overwrites it; a move of another
+    ''' slider sends the stored one first.
     ''' </summary>
     Private SliderDelaySender As Object 'tracks the control type such as gTrackBar
     ''' <summary>

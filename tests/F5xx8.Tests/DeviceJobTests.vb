@@ -250,6 +250,13 @@ Public Class DeviceJobTests
             Answering(Sub() phaseV3.Value = phase)
             MainWindow.WaitFor(Function() ((Chip()(72) >> 8) And &H3F) = phase, 5)
         Next
+        ' A second slider moved within the send delay does not drop the first one's move.
+        Answering(Sub()
+                      phaseV3.Value = 28
+                      window.Find(Of Global.F5xx8.calneTia)("zalnoriaTrkRxPhaseSetV2").Value = 16
+                  End Sub)
+        MainWindow.WaitFor(Function() ((Chip()(68) >> 8) And &H3F) = 16, 5)
+        Assert.Equal(28, (Chip()(72) >> 8) And &H3F)
         ' Gain table on: the slider is a table index; with Sync, H1 drives H2 to H4 (registers
         ' 81, 85, 89, 93), whose sliders are disabled.
         Answering(Sub() syncTxH.Checked = True)
